@@ -1,0 +1,6 @@
+Option Strict Off
+Option Explicit On 
+Imports RTBExVB.RTBExVB
+'Output routines
+Module Output_Routines
+End Module
