@@ -248,7 +248,7 @@ Module Calculation_Functions
         b = New metricNo(nValue, sValue, "g", 1)
         a = New metricNo(nBMI, sType, "m", 1)
         BMIAnswer = New BMI(b, a, "person")
-        qTemp.set_help(1, BMIAnswer.help)
+        qTemp.help(1) = BMIAnswer.help
         qTemp.answer = BMIAnswer.value
         Return qTemp
 
@@ -321,8 +321,8 @@ Module Calculation_Functions
                 d.text = "Convert " & c.shortValue & "s" & " to " & returnshort(sTypeTo) & returnshortbase(sTypeFrom) & "s."
             End If
 
-            d.set_help(1, c.MetricConvertHelp(sTypeTo))
-            d.set_help(2, c.MetricConvertHelp1(sTypeTo))
+            d.help(1) = c.MetricConvertHelp(sTypeTo)
+            d.help(2) = c.MetricConvertHelp1(sTypeTo)
             d.answer = c.MetricConvert(sTypeTo)
         Catch
         End Try
@@ -512,9 +512,9 @@ Module Calculation_Functions
 
                     myquest.text = sText
                     myquest.answer = DropRate.value
-                    myquest.set_help(1, sText & vbCrLf & vbCrLf & DropRate.help)
+                    myquest.help(1) = sText & vbCrLf & vbCrLf & DropRate.help
                     If DropRate.help1 <> "" Then
-                        myquest.set_help(2, sText & vbCrLf & vbCrLf & DropRate.help1)
+                        myquest.help(2) = sText & vbCrLf & vbCrLf & DropRate.help1
                     End If
 
                 Case 2
@@ -575,9 +575,9 @@ Module Calculation_Functions
                     myquest.text = sText
 
                     myquest.answer = DropRate.value
-                    myquest.set_help(1, sText & s & DropRate.help)
+                    myquest.help(1) = sText & s & DropRate.help
                     If DropRate.help1 <> "" Then
-                        myquest.set_help(2, sText & s & DropRate.help1)
+                        myquest.help(2) = sText & s & DropRate.help1
                     End If
             End Select
             ' Only this range check decides whether the loop ends. The flag set in case 1 is
@@ -703,9 +703,9 @@ Module Calculation_Functions
                                 & vbCrLf & vbCrLf & "How many tablets will you give?"
                             End If
                             TabletDose = New CalculateTabletDose(md1, mhave, "", "")
-                            myquest.set_help(1, myquest.text & vbCrLf & vbCrLf & TabletDose.help)
+                            myquest.help(1) = myquest.text & vbCrLf & vbCrLf & TabletDose.help
                             If TabletDose.help1 <> "" Then
-                                myquest.set_help(2, myquest.text & vbCrLf & vbCrLf & TabletDose.help1)
+                                myquest.help(2) = myquest.text & vbCrLf & vbCrLf & TabletDose.help1
                             End If
                             myquest.answer = TabletDose.value
                         Case Else
@@ -791,9 +791,9 @@ Module Calculation_Functions
 
                             myquest.text = myquest.text & ". On hand you have " & sText1 & " " & LCase(DBDrug(CInt(h)).DoseForm) & "s." & vbCrLf & vbCrLf & "How many " & LCase(DBDrug(CInt(h)).DoseForm) & "s will you give?"
                             myquest.answer = TabletDose.value
-                            myquest.set_help(1, myquest.text & vbCrLf & vbCrLf & TabletDose.help)
+                            myquest.help(1) = myquest.text & vbCrLf & vbCrLf & TabletDose.help
                             If TabletDose.help1 <> "" Then
-                                myquest.set_help(2, myquest.text & vbCrLf & vbCrLf & TabletDose.help1)
+                                myquest.help(2) = myquest.text & vbCrLf & vbCrLf & TabletDose.help1
                             End If
 
                             myquest.DrugLabelName = sDrugName
@@ -996,9 +996,9 @@ Module Calculation_Functions
                                 myquest.text = myquest.text & "." & vbCrLf & vbCrLf & "How many mls will you administer?"
                             End If
                             FluidDose = New CalculateFluidDose(ndosedrug, mhave, mDoseIn, "", "")
-                            myquest.set_help(1, FluidDose.help)
+                            myquest.help(1) = FluidDose.help
                             If FluidDose.help1 <> "" Then
-                                myquest.set_help(2, FluidDose.help1)
+                                myquest.help(2) = FluidDose.help1
                             End If
                             myquest.answer = FluidDose.value
                         Case Else
@@ -1098,10 +1098,10 @@ Module Calculation_Functions
 
                             ansnum = System.Math.Round(FluidDose.value, 1)
 
-                            myquest.set_help(1, FluidDose.help)
+                            myquest.help(1) = FluidDose.help
 
                             If FluidDose.help1 <> "" Then
-                                myquest.set_help(2, FluidDose.help1)
+                                myquest.help(2) = FluidDose.help1
                             End If
 
                             myquest.DrugLabelName = sDrugName & " " & DBDrug(CInt(h)).DoseForm
@@ -1508,9 +1508,9 @@ Module Calculation_Functions
         ' The help is built from ansn in every branch. The second help page is set only when the
         ' fluid calculation produced a help1 text.
         quest.text = sps
-        quest.set_help(1, ansn)
+        quest.help(1) = ansn
         If newhelp2 <> "" Then
-            quest.set_help(2, newhelp2)
+            quest.help(2) = newhelp2
         End If
 
         quest.Picture = spicture
@@ -1580,5 +1580,30 @@ Module Calculation_Functions
         End Try
     End Sub
 
+
+    Public Enum questiontype
+        Info = -1
+        Abbreviations = 1
+        Clock
+        Conversions
+        BMI
+        Dose
+        FluidDose
+        Droprate
+        IV
+        doseperkg
+    End Enum
+
+    Public Function GenerateAbbreviation(ByVal level As Integer) As question
+        Return New question
+    End Function
+
+    Public Function GenerateTwentyForHourConversion(ByVal level As Integer) As question
+        Return New question
+    End Function
+
+    Public Function GenerateTimeToFinish(ByVal a As Integer) As question
+        Return New question
+    End Function
 
 End Module

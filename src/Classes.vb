@@ -846,7 +846,7 @@ End Property
 ''' The setter ignores Val and appends. After two sets, NoOfAnswers is 2 and the values are at
 ''' indexes 1 and 2.
 ''' </summary>
-Public Property StringAnswer(ByVal Val As Integer) As String
+Default Public Property answers(ByVal Val As Integer) As String
 Get
     Return pSAnswer(Val)
 End Get
@@ -1002,7 +1002,7 @@ End Get
 
 End Property
 
-Public Property Answer(ByVal Val As Integer) As String
+Default Public Property Answer(ByVal Val As Integer) As String
 Get
     Return pAnswer(Val)
 End Get
@@ -1367,7 +1367,7 @@ End Property
 ''' Append pattern again: images sit at 1..NumberOfImages, and index 0 holds the 0 written by the
 ''' constructor.
 ''' </summary>
-Public Property ImageIndex(ByVal Val As Integer) As Integer
+Default Public Property ImageIndex(ByVal Val As Integer) As Integer
 Get
     Return pImageIndex(Val)
 End Get

@@ -150,7 +150,7 @@ Imports System.xml
     ''' <summary>
     ''' The setter ignores Val and always appends; only the getter uses the index.
     ''' </summary>
-    Public Property Frequency_and_instructions(ByVal Val As Integer) As String
+    Default Public Property Frequency_and_instructions(ByVal Val As Integer) As String
         Get
             ' Index 0 returns Nothing. An index above No_of_instructions throws
             ' IndexOutOfRangeException.

@@ -35,4 +35,7 @@ Partial Class FormCalculateDropRate
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents ButtonHelp As System.Windows.Forms.Button
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -34,4 +34,7 @@ Partial Class FormCalculateTabletDose
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents Label1 As System.Windows.Forms.Label
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

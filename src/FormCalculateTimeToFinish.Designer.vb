@@ -34,4 +34,7 @@ Partial Class FormCalculateTimeToFinish
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents txtAnswer As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxHelp As System.Windows.Forms.RichTextBox
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

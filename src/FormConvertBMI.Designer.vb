@@ -33,4 +33,7 @@ Partial Class FormConvertBMI
 	Friend WithEvents Label6 As System.Windows.Forms.Label
 	Friend WithEvents txtAnswer As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -34,4 +34,7 @@ Partial Class FormConvertMetric
     Friend WithEvents TextBoxHelp As System.Windows.Forms.RichTextBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents LblConvertBase As System.Windows.Forms.Label
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -141,4 +141,7 @@ Partial Class FormDatabases
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents TextBoxKgDoseFrom As System.Windows.Forms.TextBox
 
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -613,7 +613,7 @@ Public Class FormDatabases
         ReDim DrugInstructionsTemp(DBDrug(x).No_of_instructions)
         Dim y As Integer
         For y = 1 To DBDrug(x).No_of_instructions
-            DrugInstructionsTemp(y) = DBDrug(x).Instructions(y)
+            DrugInstructionsTemp(y) = DBDrug(x)(y)
         Next y
         PopulateDrugInstructionsList()
 
@@ -1232,4 +1232,6 @@ Public Class FormDatabases
 
     End Sub
 
+    Private Sub addDrug(ByVal slot As Integer)
+    End Sub
 End Class

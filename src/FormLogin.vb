@@ -39,7 +39,7 @@ Public Class FormLogin
         LoginAllFieldsCompleted = False
 
         Dim l1font As Font
-        l1font = New Font(New FontFamily(splash.LoginFont), splash.LoginFontSize, splash.LoginFontstyle)
+        l1font = New Font(New FontFamily(splash.LoginFont), splash.LoginFontSize, CType(splash.LoginFontstyle, FontStyle))
         PanelLogin.Font = l1font
         PanelLogin.ForeColor = splash.LoginForeground
         PanelLogin.BackColor = splash.LoginBackground

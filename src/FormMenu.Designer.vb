@@ -100,4 +100,7 @@ Partial Class FormMenu
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -280,7 +280,7 @@ Public Class FormQuestionTemplate1
                             ' NumberOfImages, until one holds a positive picture number. After 10
                             ' misses, -1 selects the default picture.
                             Do
-                                foo = QD(QType).picture(CInt(Int(Rnd(1) * QD(QType).NumberOfImages + 1)))
+                                foo = QD(QType)(CInt(Int(Rnd(1) * QD(QType).NumberOfImages + 1)))
                                 exloop += 1
                             Loop Until foo > 0 Or exloop = 10
                             If exloop = 10 Then foo = -1
@@ -798,4 +798,8 @@ endit:
 
 
 
+    Private Sub checkanswer()
+    End Sub
+    Private Sub ButtonShowMe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
 End Class

@@ -40,4 +40,7 @@ Partial Public Class FormRegistration
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

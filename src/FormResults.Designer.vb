@@ -23,4 +23,7 @@ Partial Public Class FormResults
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -183,16 +183,16 @@ Public Class FormSplash
         Dim maxlabelwidth As Integer  ' width of longest label in panel
         Dim tbleftposn As Integer  ' left position of textbox
         If x.LoginNumberOfPrompts >= 1 Then
-            Me.LabelLogin1.Text = x.LoginPrompt1
+            Me.LabelLogin1.Text = x(1)
             ' The labels are still AutoSize here, so each Width follows its new text.
             maxlabelwidth = LabelLogin1.Width
         End If
         If x.LoginNumberOfPrompts >= 2 Then
-            Me.LabelLogin2.Text = x.LoginPrompt2
+            Me.LabelLogin2.Text = x(2)
             If Me.LabelLogin2.Width > maxlabelwidth Then maxlabelwidth = Me.LabelLogin2.Width
         End If
         If x.LoginNumberOfPrompts >= 3 Then
-            Me.LabelLogin3.Text = x.LoginPrompt3
+            Me.LabelLogin3.Text = x(3)
             If Me.LabelLogin3.Width > maxlabelwidth Then maxlabelwidth = Me.LabelLogin3.Width
         End If
         maxlabelwidth = maxlabelwidth + 10
@@ -268,17 +268,17 @@ Public Class FormSplash
             ' this  code is only reached if the splash screen logs in
 
             If splash.LoginNumberOfPrompts >= 1 Then
-                Score.LoginField1 = Me.splash.LoginPrompt1
+                Score.LoginField1 = Me.splash(1)
                 Score.LoginText1 = TextBoxLogin1.Text
             End If
 
             If splash.LoginNumberOfPrompts >= 2 Then
-                Score.LoginField2 = Me.splash.LoginPrompt2
+                Score.LoginField2 = Me.splash(2)
                 Score.LoginText2 = TextBoxLogin2.Text
             End If
 
             If splash.LoginNumberOfPrompts >= 3 Then
-                Score.LoginField3 = Me.splash.LoginPrompt3
+                Score.LoginField3 = Me.splash(3)
                 Score.LoginText3 = TextBoxLogin3.Text
             End If
 

@@ -283,7 +283,7 @@ Partial Public Class FormTestCreator
                 ' compare random number with the picture id field 1 to QD(qparent).numberOfImages
                 counter = counter + 1
                 selimage = CInt(Int((Rnd() * QD(qparent).numberOfImages)) + 1)
-                loadimage = QD(qparent).Image(selimage)
+                loadimage = QD(qparent)(selimage)
             Catch
                 loadimage = -1
             End Try

@@ -152,7 +152,7 @@ Private pShowSplash As Boolean
             pLoginRequired = Value
         End Set
     End Property
-    Public Property LoginPrompts(ByVal Val As Integer) As String
+    Default Public Property LoginPrompts(ByVal Val As Integer) As String
         Get
             ' Index 0 is never filled by the setter, so reading it returns an empty slot. Indices
             ' above the count are out of range.

@@ -1,0 +1,4 @@
+Public Class FormAbbreviationDatabaseProperties
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Public Class FormAbout
+    Inherits System.Windows.Forms.Form
+
+End Class

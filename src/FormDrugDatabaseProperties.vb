@@ -1,0 +1,4 @@
+Public Class FormDrugDatabaseProperties
+    Inherits System.Windows.Forms.Form
+
+End Class

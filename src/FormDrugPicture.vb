@@ -1,0 +1,4 @@
+Public Class FormDrugPicture
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Public Class FormIVFluidsProperties
+    Inherits System.Windows.Forms.Form
+
+End Class

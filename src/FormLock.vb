@@ -1,0 +1,4 @@
+Public Class FormLock
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Public Class FormTestOptions
+    Inherits System.Windows.Forms.Form
+
+End Class

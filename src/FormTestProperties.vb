@@ -1,0 +1,4 @@
+Public Class FormTestProperties
+    Inherits System.Windows.Forms.Form
+
+End Class

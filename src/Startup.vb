@@ -1,0 +1,7 @@
+Module Startup
+    Sub Main()
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+        Application.Run(myMenu)
+    End Sub
+End Module

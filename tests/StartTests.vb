@@ -1,0 +1,6 @@
+Public Class StartTests
+    <Fact>
+    Public Sub MenuTypesAreFilled()
+        Assert.NotNull(myMenu)
+    End Sub
+End Class
