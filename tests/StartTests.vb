@@ -1,6 +1,16 @@
 Public Class StartTests
     <Fact>
-    Public Sub MenuTypesAreFilled()
-        Assert.NotNull(myMenu)
+    Public Sub StartFillsNineTypesAndMetricTables()
+        InitialiseProgram()
+        For i As Integer = 1 To 9
+            Assert.Equal(i, QD(i).Qtype)
+        Next
+        Assert.Equal(2, QD(7).levels)
+        Assert.Equal("milli", MetricFactor(9))
+        Assert.Equal("mc", MetricFactorShort(10))
+        Assert.Equal("litre", MetricBaseType(2))
+        Dim n As New metricNo(1.5, "", "g", 1)
+        Assert.Equal(1500, n.MetricConvert(MetricFactor(9)), 6)
+        Assert.NotNull(Registered)
     End Sub
 End Class
