@@ -82,17 +82,20 @@ Partial Class FormCalculateFluidDose
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.Button1)
+        Me.GroupBox2.Controls.Add(Me.Label4)
+        Me.GroupBox2.Controls.Add(Me.txtAnswer)
+        Me.GroupBox2.Controls.Add(Me.ButtonShowAnotherMethod)
         Me.GroupBox2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.GroupBox2.Location = New System.Drawing.Point(0, 350)
+        Me.GroupBox2.Location = New System.Drawing.Point(0, 412)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(504, 58)
+        Me.GroupBox2.Size = New System.Drawing.Size(504, 36)
         Me.GroupBox2.TabIndex = 8
         Me.GroupBox2.TabStop = False
         '
         'Button1
         '
         Me.Button1.BackColor = System.Drawing.Color.Bisque
-        Me.Button1.Location = New System.Drawing.Point(184, 16)
+        Me.Button1.Location = New System.Drawing.Point(8, 8)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(136, 24)
         Me.Button1.TabIndex = 7
@@ -103,33 +106,33 @@ Partial Class FormCalculateFluidDose
         Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupBox1.Location = New System.Drawing.Point(0, 0)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(504, 58)
+        Me.GroupBox1.Size = New System.Drawing.Size(504, 96)
         Me.GroupBox1.TabIndex = 8
         Me.GroupBox1.TabStop = False
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(154, 99)
+        Me.Label1.Location = New System.Drawing.Point(108, 55)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(10, 26)
+        Me.Label1.Size = New System.Drawing.Size(48, 18)
         Me.Label1.TabIndex = 9
-        Me.Label1.Text = "="
+        Me.Label1.Text = "grams"
         '
         'Label4
         '
         Me.Label4.AccessibleDescription = ""
         Me.Label4.AllowDrop = True
-        Me.Label4.Location = New System.Drawing.Point(286, 187)
+        Me.Label4.Location = New System.Drawing.Point(152, 12)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(32, 16)
         Me.Label4.TabIndex = 19
-        Me.Label4.Text = "mL"
+        Me.Label4.Text = "Give"
         '
         'txtAnswer
         '
-        Me.txtAnswer.Location = New System.Drawing.Point(178, 192)
+        Me.txtAnswer.Location = New System.Drawing.Point(188, 9)
         Me.txtAnswer.Name = "txtAnswer"
-        Me.txtAnswer.Size = New System.Drawing.Size(80, 20)
+        Me.txtAnswer.Size = New System.Drawing.Size(160, 20)
         Me.txtAnswer.TabIndex = 20
         Me.txtAnswer.Text = ""
         '
@@ -139,7 +142,7 @@ Partial Class FormCalculateFluidDose
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(10, 26)
         Me.Label8.TabIndex = 28
-        Me.Label8.Text = "="
+        Me.Label8.Text = ""
         '
         'Label2
         '
@@ -149,23 +152,23 @@ Partial Class FormCalculateFluidDose
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(20, 22)
         Me.Label2.TabIndex = 26
-        Me.Label2.Text = "of"
+        Me.Label2.Text = ""
         '
         'Label3
         '
         Me.Label3.AccessibleDescription = ""
         Me.Label3.AllowDrop = True
-        Me.Label3.Location = New System.Drawing.Point(284, 38)
+        Me.Label3.Location = New System.Drawing.Point(240, 55)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(52, 18)
         Me.Label3.TabIndex = 27
-        Me.Label3.Text = "contains"
+        Me.Label3.Text = "litres"
         '
         'Label5
         '
         Me.Label5.AccessibleDescription = ""
         Me.Label5.AllowDrop = True
-        Me.Label5.Location = New System.Drawing.Point(410, 38)
+        Me.Label5.Location = New System.Drawing.Point(8, 55)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(26, 18)
         Me.Label5.TabIndex = 29
@@ -179,34 +182,35 @@ Partial Class FormCalculateFluidDose
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(20, 22)
         Me.Label6.TabIndex = 30
-        Me.Label6.Text = "of"
+        Me.Label6.Text = ""
         '
         'Label7
         '
         Me.Label7.AccessibleDescription = ""
         Me.Label7.AllowDrop = True
-        Me.Label7.Location = New System.Drawing.Point(284, 19)
+        Me.Label7.Location = New System.Drawing.Point(240, 27)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(52, 18)
         Me.Label7.TabIndex = 31
-        Me.Label7.Text = "contains"
+        Me.Label7.Text = "grams"
         '
         'ButtonHelp
         '
         Me.ButtonHelp.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ButtonHelp.ImageIndex = 0
         Me.ButtonHelp.ImageList = Me.ImageList1
-        Me.ButtonHelp.Location = New System.Drawing.Point(0, 408)
+        Me.ButtonHelp.Location = New System.Drawing.Point(0, 392)
         Me.ButtonHelp.Name = "ButtonHelp"
-        Me.ButtonHelp.Size = New System.Drawing.Size(504, 40)
+        Me.ButtonHelp.Size = New System.Drawing.Size(504, 20)
         Me.ButtonHelp.TabIndex = 17
         '
         'TextBoxHelp
         '
         Me.TextBoxHelp.AcceptsTab = True
         Me.TextBoxHelp.CausesValidation = False
-        Me.TextBoxHelp.Dock = System.Windows.Forms.DockStyle.Top
-        Me.TextBoxHelp.Location = New System.Drawing.Point(0, 236)
+        Me.TextBoxHelp.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TextBoxHelp.Font = New System.Drawing.Font("Courier New", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBoxHelp.Location = New System.Drawing.Point(0, 96)
         Me.TextBoxHelp.Name = "TextBoxHelp"
         Me.TextBoxHelp.ReadOnly = True
         Me.TextBoxHelp.Size = New System.Drawing.Size(504, 110)
@@ -225,17 +229,16 @@ Partial Class FormCalculateFluidDose
         Me.GroupBox4.Controls.Add(Me.Label8)
         Me.GroupBox4.Controls.Add(Me.Label3)
         Me.GroupBox4.Controls.Add(Me.Label2)
-        Me.GroupBox4.Controls.Add(Me.Label1)
-        Me.GroupBox4.Location = New System.Drawing.Point(40, 8)
+        Me.GroupBox4.Location = New System.Drawing.Point(184, 4)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(448, 128)
+        Me.GroupBox4.Size = New System.Drawing.Size(312, 88)
         Me.GroupBox4.TabIndex = 36
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Dose on Hand"
         '
         'TextBoxDoseOnHand
         '
-        Me.TextBoxDoseOnHand.Location = New System.Drawing.Point(192, 16)
+        Me.TextBoxDoseOnHand.Location = New System.Drawing.Point(36, 24)
         Me.TextBoxDoseOnHand.Name = "TextBoxDoseOnHand"
         Me.TextBoxDoseOnHand.TabIndex = 26
         Me.TextBoxDoseOnHand.Text = ""
@@ -243,8 +246,8 @@ Partial Class FormCalculateFluidDose
         'DoseOnHandUnit
         '
         Me.DoseOnHandUnit.ItemHeight = 13
-        Me.DoseOnHandUnit.Items.AddRange(New Object() {"grams", "milligrams", "microgram", "kilograms"})
-        Me.DoseOnHandUnit.Location = New System.Drawing.Point(336, 16)
+        Me.DoseOnHandUnit.Items.AddRange(New Object() {"kilo", "", "milli", "micro"})
+        Me.DoseOnHandUnit.Location = New System.Drawing.Point(140, 24)
         Me.DoseOnHandUnit.Name = "DoseOnHandUnit"
         Me.DoseOnHandUnit.Size = New System.Drawing.Size(96, 21)
         Me.DoseOnHandUnit.TabIndex = 27
@@ -252,15 +255,15 @@ Partial Class FormCalculateFluidDose
         'DoseOnHandVolumeUnit
         '
         Me.DoseOnHandVolumeUnit.ItemHeight = 13
-        Me.DoseOnHandVolumeUnit.Items.AddRange(New Object() {"litres", "Millilitres"})
-        Me.DoseOnHandVolumeUnit.Location = New System.Drawing.Point(336, 40)
+        Me.DoseOnHandVolumeUnit.Items.AddRange(New Object() {"", "milli"})
+        Me.DoseOnHandVolumeUnit.Location = New System.Drawing.Point(140, 52)
         Me.DoseOnHandVolumeUnit.Name = "DoseOnHandVolumeUnit"
         Me.DoseOnHandVolumeUnit.Size = New System.Drawing.Size(96, 21)
         Me.DoseOnHandVolumeUnit.TabIndex = 29
         '
         'TextBoxVolumeOnHand
         '
-        Me.TextBoxVolumeOnHand.Location = New System.Drawing.Point(192, 40)
+        Me.TextBoxVolumeOnHand.Location = New System.Drawing.Point(36, 52)
         Me.TextBoxVolumeOnHand.Name = "TextBoxVolumeOnHand"
         Me.TextBoxVolumeOnHand.TabIndex = 28
         Me.TextBoxVolumeOnHand.Text = ""
@@ -269,16 +272,17 @@ Partial Class FormCalculateFluidDose
         '
         Me.GroupBox3.Controls.Add(Me.TextBoxDoseRequired)
         Me.GroupBox3.Controls.Add(Me.DoseRequiredUnit)
-        Me.GroupBox3.Location = New System.Drawing.Point(40, 72)
+        Me.GroupBox3.Controls.Add(Me.Label1)
+        Me.GroupBox3.Location = New System.Drawing.Point(8, 4)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(448, 88)
+        Me.GroupBox3.Size = New System.Drawing.Size(168, 88)
         Me.GroupBox3.TabIndex = 36
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Dose Required"
         '
         'TextBoxDoseRequired
         '
-        Me.TextBoxDoseRequired.Location = New System.Drawing.Point(176, 24)
+        Me.TextBoxDoseRequired.Location = New System.Drawing.Point(8, 24)
         Me.TextBoxDoseRequired.Name = "TextBoxDoseRequired"
         Me.TextBoxDoseRequired.TabIndex = 26
         Me.TextBoxDoseRequired.Text = ""
@@ -286,8 +290,8 @@ Partial Class FormCalculateFluidDose
         'DoseRequiredUnit
         '
         Me.DoseRequiredUnit.ItemHeight = 13
-        Me.DoseRequiredUnit.Items.AddRange(New Object() {"grams", "milligrams", "micrograms", "kilograms", "minims", "millimole of potassium chloride (KCl)"})
-        Me.DoseRequiredUnit.Location = New System.Drawing.Point(320, 24)
+        Me.DoseRequiredUnit.Items.AddRange(New Object() {"kilo", "", "milli", "micro"})
+        Me.DoseRequiredUnit.Location = New System.Drawing.Point(8, 52)
         Me.DoseRequiredUnit.Name = "DoseRequiredUnit"
         Me.DoseRequiredUnit.Size = New System.Drawing.Size(96, 21)
         Me.DoseRequiredUnit.TabIndex = 27
@@ -295,23 +299,21 @@ Partial Class FormCalculateFluidDose
         'ButtonShowAnotherMethod
         '
         Me.ButtonShowAnotherMethod.BackColor = System.Drawing.Color.Bisque
-        Me.ButtonShowAnotherMethod.Location = New System.Drawing.Point(168, 160)
+        Me.ButtonShowAnotherMethod.Location = New System.Drawing.Point(360, 8)
         Me.ButtonShowAnotherMethod.Name = "ButtonShowAnotherMethod"
         Me.ButtonShowAnotherMethod.Size = New System.Drawing.Size(136, 24)
         Me.ButtonShowAnotherMethod.TabIndex = 37
         Me.ButtonShowAnotherMethod.Text = "Show Another Method"
+        Me.ButtonShowAnotherMethod.Visible = False
         '
         'FormCalculateFluidDose
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(504, 448)
-        Me.Controls.Add(Me.ButtonShowAnotherMethod)
+        Me.Controls.Add(Me.TextBoxHelp)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.ButtonHelp)
-        Me.Controls.Add(Me.TextBoxHelp)
-        Me.Controls.Add(Me.txtAnswer)
-        Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Name = "FormCalculateFluidDose"
