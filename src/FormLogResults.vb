@@ -220,10 +220,11 @@ Public Class FormLogResults
 ' login labels are rewritten for each session. The labels end up showing the last session.
 RefreshCont:
         Dim userinfo As Boolean = False
+        message = ""
         RichTextBoxTest.SelectionFont = Label3.Font
         RichTextBoxTest.AppendText("Drug Calculations Test Results" + vbCrLf)
         RichTextBoxTest.AppendText("Test Name:" + plog(x).TestName + vbCrLf)
-        RichTextBoxTest.AppendText("Test completed: " + CStr(plog(x).dateandtime.Date.ToLongDateString) + " " + plog(x).dateandtime.Date.ToShortTimeString + vbCrLf)
+        RichTextBoxTest.AppendText("Test completed: " + CStr(plog(x).dateandtime.Date.ToLongDateString) + " " + plog(x).dateandtime.ToShortTimeString + vbCrLf)
         K = 0
         labellog1.Text = plog(x).LoginField1
         labellog2.Text = plog(x).LoginField2

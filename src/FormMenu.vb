@@ -269,6 +269,8 @@ Public Class FormMenu
         Dim ops As New options
         Dim x = QD(QType).FileName
         loadpredefinedtest = LoadTest(x, ops, splash, Nothing, qx)
+        ' A new score for this test; a splash or login screen replaces it with one holding its entries.
+        Score = New scorepad
 
 
 
@@ -594,6 +596,7 @@ Public Class FormMenu
 
         ' Set after LoadTest so slot 0 keeps the path of the file that was opened.
         QD(0).FileName = X.FileName
+        Score = New scorepad
         '==========================
         If splash.ShowSplash = True Then
             k = showsplash(splash)

@@ -555,7 +555,7 @@ Module Input_And_Output
         End Try
         'this finds the menu items in the root folder
         Try
-            files = Directory.GetFiles(FindPath(System.Windows.Forms.Application.ExecutablePath), "*.dct")
+            files = Directory.GetFiles(pathroot(System.Windows.Forms.Application.ExecutablePath), "*.dct")
             For Each testname In files
                 item = New questtypeEx
                 If LoadQType(testname, item) = loadit Then

@@ -1,0 +1,130 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>Drives the program's modal dialogs from inside their own message loop.</summary>
+Friend Module Dialogs
+    ' Once a form of type T is open, runs act on it, then closes it if act left it open. Asserts
+    ' belong after the dialog returns: act only records what it sees.
+    Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
+        Dim tick As New Timer With {.Interval = 50}
+        AddHandler tick.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      If TypeOf f Is T Then
+                                          tick.Stop()
+                                          Try
+                                              act(DirectCast(f, T))
+                                          Catch
+                                          End Try
+                                          If f.Visible Then f.Close()
+                                          Exit Sub
+                                      End If
+                                  Next
+                              End Sub
+        tick.Start()
+    End Sub
+
+    ' Calls a member of the program that is not public.
+    Function Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(o, args)
+    End Function
+End Module
+
+Public Class SavedTestTests
+    Private Function NewSplash() As SplashScreen
+        Dim s As New SplashScreen
+        s.HeadingText = "Ward test" : s.ButtonText = "Start"
+        s.ButtonFont = FontFamily.GenericSansSerif.Name : s.HeadingFont = s.ButtonFont : s.InstructionsFont = s.ButtonFont : s.LoginFont = s.ButtonFont
+        s.ButtonFontSize = 10 : s.HeadingFontSize = 14 : s.InstructionsFontSize = 10 : s.LoginFontSize = 10
+        s(1) = "Name" : s(2) = "Number"
+        Return s
+    End Function
+
+    ' Writes a three-question test with SaveTest, as the creator saves one, and returns its type.
+    Private Function MakeTest(ByVal path As String, ByVal splash As SplashScreen) As questtypeEx
+        Dim qt As New questtypeEx
+        qt.ShortDescription = "Ward test " & IO.Path.GetFileNameWithoutExtension(path)
+        Dim test(3) As question
+        For i As Integer = 1 To 3
+            test(i) = New question
+            test(i).text = "Question " & i
+            test(i).answer = i
+        Next
+        Dim ops As New Options
+        ops.LogFileName = ""
+        SaveTest(path, ops, splash, qt, test)
+        Return qt
+    End Function
+
+    ' Lists a test file the way the menu list does and returns what the menu's loader gives.
+    Private Function LoadFromMenu(ByVal path As String) As Boolean
+        Dim keptType As Integer = QType
+        ReDim Preserve QD(10)
+        QD(10) = New questtypeEx
+        QD(10).FileName = path
+        QType = 10
+        Try
+            Return CBool(Run(myMenu, "loadpredefinedtest"))
+        Finally
+            QType = keptType
+            ReDim Preserve QD(9)
+            File.Delete(path)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub TestInProgramFolderIsListedOnTheMenu()
+        Dim path As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "listed9.dct")
+        MakeTest(path, NewSplash())
+        Try
+            Dim found() As questtypeEx = New questtypeEx(0) {}
+            loadmenuitems(found)
+            Dim item As questtypeEx = Array.Find(found, Function(q) q IsNot Nothing AndAlso q.ShortDescription = "Ward test listed9")
+            Assert.NotNull(item)
+            Assert.Equal(path, item.FileName)
+        Finally
+            File.Delete(path)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LoginFieldsReachTheScore()
+        Dim splash As SplashScreen = NewSplash()
+        splash.LoginRequired = True
+        Dim path As String = IO.Path.GetTempFileName()
+        MakeTest(path, splash)
+        WhenShown(Of FormLogin)(Sub(f)
+                                    f.TextBoxLogin1.Text = "Ann"
+                                    f.TextBoxLogin2.Text = "42"
+                                    f.ButtonLogin.PerformClick()
+                                End Sub)
+        Assert.True(LoadFromMenu(path))
+        Assert.Equal("Name|Ann|Number|42", Score.LoginField1 & "|" & Score.LoginText1 & "|" & Score.LoginField2 & "|" & Score.LoginText2)
+    End Sub
+
+    <Fact>
+    Public Sub RequiredLoginLeftEmptyIsRefused()
+        ' The login is on the splash screen and required; with completion not enforced, the start
+        ' button closes the splash, and the menu then refuses to run the test.
+        Dim splash As SplashScreen = NewSplash()
+        splash.ShowSplash = True : splash.LoginShowOnSplash = True : splash.LoginRequired = True
+        Dim path As String = IO.Path.GetTempFileName()
+        MakeTest(path, splash)
+        WhenShown(Of FormSplash)(Sub(f)
+                                     f.TextBoxLogin1.Text = "Ann"
+                                     f.SplashButton.PerformClick()
+                                 End Sub)
+        Assert.False(LoadFromMenu(path))
+    End Sub
+
+    <Fact>
+    Public Sub TestWithoutSplashOrLoginStartsItsOwnScore()
+        Dim previous As New scorepad
+        previous.Question(1) = "An earlier test's question"
+        Score = previous
+        Dim path As String = IO.Path.GetTempFileName()
+        MakeTest(path, NewSplash())
+        Assert.True(LoadFromMenu(path))
+        Assert.NotSame(previous, Score)
+        Assert.Equal(0, Score.TotalNumberofQuestions)
+    End Sub
+End Class
