@@ -11,6 +11,18 @@ Public Class StartTests
         Assert.Equal("litre", MetricBaseType(2))
         Dim n As New metricNo(1.5, "", "g", 1)
         Assert.Equal(1500, n.MetricConvert(MetricFactor(9)), 6)
-        Assert.NotNull(Registered)
+        Assert.False(Registered.Registered)
+    End Sub
+
+    <Fact>
+    Public Sub ShippedDatabasesLoad()
+        InitialiseProgram()
+        Assert.True(UBound(DrugSolid) >= 2)
+        Assert.True(UBound(DrugFluid) >= 1)
+        Assert.True(UBound(DrugKg) >= 1)
+        Assert.True(UBound(DBIVFluids) >= 3)
+        For topic As Integer = 1 To 3
+            Assert.Contains(DBAbbreviations, Function(a) a IsNot Nothing AndAlso a.topic = topic)
+        Next
     End Sub
 End Class
