@@ -15,6 +15,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub MenuListsTheTypesAndShowsTheSelectedDescription()
+        InitialiseProgram()
+        myMenu.Show()
+        Try
+            Assert.Equal(9, myMenu.ListBox1.Items.Count)
+            myMenu.ListBox1.SelectedIndex = 4
+            Assert.Equal(5, QType)
+            Assert.Equal(QD(5).LongDescription, myMenu.TextBox1.Text)
+            Assert.True(myMenu.ButtonTakeTest.Visible)
+        Finally
+            myMenu.Hide()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ShippedDatabasesLoad()
         InitialiseProgram()
         Assert.True(UBound(DrugSolid) >= 2)
