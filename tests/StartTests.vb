@@ -40,4 +40,13 @@ Public Class StartTests
             Assert.Contains(DBAbbreviations, Function(a) a IsNot Nothing AndAlso a.topic = topic)
         Next
     End Sub
+
+    <Fact>
+    Public Sub ConversionQuestionCarriesBothWorkedMethods()
+        InitialiseProgram()
+        Dim q As question = GenerateConversion()
+        Assert.Equal(2, q.NoOfHelpMethods)
+        Assert.NotEqual("", q.help(1))
+        Assert.NotEqual("", q.help(2))
+    End Sub
 End Class
