@@ -61,7 +61,7 @@ Public Class LogTests
             log(2).LoginField1 = "Name" : log(2).LoginText1 = "Ann"
             File.Delete(path)
             saveallog(path, log)
-            Dim back() As scorepad
+            Dim back() As scorepad = Nothing
             Assert.True(loadlog(path, back))
             Assert.Equal(2, UBound(back))
             Assert.Equal("Tablet Dosages", back(1).TestName)

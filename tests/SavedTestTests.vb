@@ -75,14 +75,16 @@ Public Class SavedTestTests
     Public Sub TestInProgramFolderIsListedOnTheMenu()
         Dim path As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "listed9.dct")
         MakeTest(path, NewSplash())
+        If QD(1) Is Nothing Then InitialiseProgram()
         Try
-            Dim found() As questtypeEx = New questtypeEx(0) {}
-            loadmenuitems(found)
-            Dim item As questtypeEx = Array.Find(found, Function(q) q IsNot Nothing AndAlso q.ShortDescription = "Ward test listed9")
-            Assert.NotNull(item)
+            Run(myMenu, "RefreshList")
+            Assert.Contains("Ward test listed9", myMenu.ListBox1.Items.Cast(Of String)())
+            Dim item As questtypeEx = Array.Find(QD, Function(q) q.ShortDescription = "Ward test listed9")
             Assert.Equal(path, item.FileName)
+            Assert.True(Array.IndexOf(QD, item) > 9)
         Finally
             File.Delete(path)
+            Run(myMenu, "RefreshList")
         End Try
     End Sub
 
