@@ -55,22 +55,32 @@ Public Class LogTests
 
     <Fact>
     Public Sub SavedLogOpensAgain()
-        Dim path As String = System.IO.Path.GetTempFileName()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "saved9.log")
+        File.Delete(path)
+        Dim log() As scorepad = {Nothing, Finished("Tablet Dosages", 2, "Give 2 tablets?", "How many ml?"), Finished("Drop Rates", 0, "Drops per minute?")}
+        log(2).LoginField1 = "Name" : log(2).LoginText1 = "Ann"
+        Dim today As New FormLogResults
+        today.log = log
+        today.Show()
+        ChooseFile(path)
+        Run(today, "MenuItem4_Click", Nothing, EventArgs.Empty)
+        today.Close()
+        ' A later session with no results of its own opens the saved log, then returns to today's.
+        Dim f As New FormLogResults
+        f.log = New scorepad(0) {}
+        f.Show()
         Try
-            Dim log() As scorepad = {Nothing, Finished("Tablet Dosages", 2, "Give 2 tablets?", "How many ml?"), Finished("Drop Rates", 0, "Drops per minute?")}
-            log(2).LoginField1 = "Name" : log(2).LoginText1 = "Ann"
-            File.Delete(path)
-            saveallog(path, log)
-            Dim back() As scorepad = Nothing
-            Assert.True(loadlog(path, back))
-            Assert.Equal(2, UBound(back))
-            Assert.Equal("Tablet Dosages", back(1).TestName)
-            Assert.Equal("How many ml?", back(1).Question(2))
-            Assert.Equal("a2", back(1)(2))
-            Assert.Equal(2, back(1).TotalScore)
-            Assert.Equal("False", back(2).Correct(1))
-            Assert.Equal("Ann", back(2).LoginText1)
+            ChooseFile(path)
+            Run(f, "MenuItem2_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(3, f.ListViewSession.Items.Count)
+            Assert.Equal("Tablet Dosages|2|0", f.ListViewSession.Items(1).SubItems(2).Text & "|" & f.ListViewSession.Items(1).SubItems(3).Text & "|" & f.ListViewSession.Items(1).SubItems(4).Text)
+            Assert.Equal("Drop Rates", f.ListViewSession.Items(2).SubItems(2).Text)
+            Assert.Contains("2. How many ml? - a2 (c2)", f.RichTextBoxTest.Text)
+            Assert.Contains("User details: Name: Ann", f.RichTextBoxTest.Text)
+            Run(f, "MenuItem6_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(0, f.ListViewSession.Items.Count)
         Finally
+            f.Close()
             File.Delete(path)
         End Try
     End Sub

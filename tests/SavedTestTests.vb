@@ -23,6 +23,23 @@ Friend Module Dialogs
         tick.Start()
     End Sub
 
+    ' Answers the next file dialog with path, as a person types it and presses Open or Save (Mono's
+    ' file dialog form: an empty file-name box and those buttons).
+    Sub ChooseFile(ByVal path As String)
+        Dim tick As New Timer With {.Interval = 50}
+        AddHandler tick.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      If f.GetType().Name = "DialogForm" Then
+                                          tick.Stop()
+                                          f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = path
+                                          f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save").PerformClick()
+                                          Exit Sub
+                                      End If
+                                  Next
+                              End Sub
+        tick.Start()
+    End Sub
+
     ' Calls a member of the program that is not public.
     Function Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(o, args)
