@@ -7,6 +7,11 @@ Module Startup
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
         InitialiseProgram()
+        ' An unregistered copy first shows the registration form with its countdown.
+        If Registered.Registered = False Then
+            Dim rf As New FormRegistration
+            rf.ShowDialog()
+        End If
         Application.Run(myMenu)
     End Sub
 
