@@ -106,7 +106,7 @@ Partial Public Class FormRegistration
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(344, 56)
         Me.Label3.TabIndex = 3
-        Me.Label3.Text = "To register, press Register now, enter your registration name, the type of licence, the number of users, the expiry and the key you were given, then press Submit Registration."
+        Me.Label3.Text = "To register, press Register now, enter your registration name, the type of licence, the number of users, the expiry and the key you were given, then press the same button again."
         '
         'Label2
         '
