@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 
 Public Class OptionsTests
     Private ReadOnly OptionsFile As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "DrugCalcsOptions.dat")
@@ -43,6 +44,34 @@ Public Class OptionsTests
             File.Delete(OptionsFile)
             DCoptions = New Options
             optiontab = 1
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GamesAndHideOptionsShowOnTheMenuAfterRefreshList()
+        InitialiseProgram()
+        DCoptions = New Options
+        Dim refresh = GetType(FormMenu).GetMethod("RefreshList", BindingFlags.NonPublic Or BindingFlags.Instance)
+        myMenu.Show()
+        Try
+            refresh.Invoke(myMenu, Nothing)
+            Assert.True(myMenu.CheckBoxHang.Visible)
+            Assert.True(myMenu.LinkLabelOption.Visible)
+            Dim f As New FormTestOptions
+            f.Show()
+            f.CheckBoxGames.Checked = False
+            f.CheckBoxHideOptions.Checked = True
+            f.ButtonOK.PerformClick()
+            refresh.Invoke(myMenu, Nothing)
+            Assert.False(myMenu.CheckBoxHang.Visible)
+            Assert.False(myMenu.CheckBoxMakeAPicture.Visible)
+            Assert.False(myMenu.LinkLabelOption.Visible)
+            Assert.False(myMenu.MenuItem13.Visible)
+        Finally
+            File.Delete(OptionsFile)
+            DCoptions = New Options
+            refresh.Invoke(myMenu, Nothing)
+            myMenu.Hide()
         End Try
     End Sub
 
