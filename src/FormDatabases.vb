@@ -500,6 +500,7 @@ Public Class FormDatabases
         TabControl2.TabPages(1).ImageIndex = -1
         TabControl2.TabPages(0).ImageIndex = -1
         ButtonDrugPicture.Image = Nothing
+        drugpicture = ""
         TextBoxDrugTradeName.Text = ""
         TextBoxDrugGenericName.Text = ""
         ComboBoxDrugTypeOfPreparation.Text = "Tablet"
@@ -768,7 +769,6 @@ Public Class FormDatabases
             Try
                 DBIVFluids(ListBoxIVFluids.SelectedIndex + 1) = New IVFluid(TextBoxIVFluidName.Text, TextBoxIVVolumeFrom.Text, TextBoxIVVolumeTo.Text, TextBoxIVVolumeIncrement.Text, TextBoxIVTimeFrom.Text, TextBoxIVTimeTo.Text, TextBoxIVTimeIncrement.Text, CheckBoxIVPrep1.Checked, CheckBoxIVPrep2.Checked, CheckBoxIVPrep3.Checked, CheckBoxIVPrep4.Checked)
 
-                changedAbb = True
                 changedFluid = True
                 populateIVFluidListBox()
                 IVClearControls()
@@ -1232,6 +1232,52 @@ Public Class FormDatabases
 
     End Sub
 
+    ''' <summary>
+    ''' The reverse of displayDrug: stores a new Drug built from the page's fields in the slot.
+    ''' </summary>
     Private Sub addDrug(ByVal slot As Integer)
+        Dim y As Integer
+        ' Always a new Drug, since its instruction setter only appends.
+        DBDrug(slot) = New Drug
+        DBDrug(slot).GenericName = TextBoxDrugGenericName.Text
+        DBDrug(slot).TradeName = TextBoxDrugTradeName.Text
+        DBDrug(slot).DoseForm = ComboBoxDrugTypeOfPreparation.Text
+        DBDrug(slot).DrugClass = ComboBoxDrugClass.Text
+        DBDrug(slot).Dose = TextBoxDrugDose.Text
+        DBDrug(slot).DosePrefix = ListBoxDrugDoseUnit.Text
+        ' Solid forms keep DoseIn at 0, which is what marks a drug as solid.
+        If Not ISSOLID(ComboBoxDrugTypeOfPreparation.Text) Then
+            DBDrug(slot).DoseIn = TextBoxDrugDoseIn.Text
+            DBDrug(slot).DoseInPrefix = ComboBoxDrugDoseInUnits.Text
+        End If
+        DBDrug(slot).DoseRangeFrom = blankAsZero(TextBoxDrugUsualDoseFrom.Text)
+        DBDrug(slot).DoseRangeFromPrefix = ComboBoxDrugUsualDoseFromUnit.Text
+        DBDrug(slot).DoseRangeTo = blankAsZero(TextBoxDrugUsualDoseTo.Text)
+        DBDrug(slot).DoseRangeToPrefix = ComboBoxDrugUsualDoseToUnit.Text
+        DBDrug(slot).DoseIncrement = blankAsZero(TextBoxDrugDoseIncrement.Text)
+        DBDrug(slot).DoseIncrementPrefix = ComboBoxDrugIncrementUnit.Text
+        DBDrug(slot).PaediatricRangeFrom = blankAsZero(TextBoxKgDoseFrom.Text)
+        DBDrug(slot).PaediatricRangeFromPrefix = ComboBoxKgDoseFromUnit.Text
+        DBDrug(slot).PaediatricRangeTo = blankAsZero(TextBoxKgDoseTo.Text)
+        DBDrug(slot).PaediatricRangeToPrefix = ComboBoxKgDoseToUnit.Text
+        DBDrug(slot).PaediatricIncrement = blankAsZero(TextBoxKgDoseIncrement.Text)
+        DBDrug(slot).PaediatricIncrementPrefix = ComboBoxKgDoseIncrementUnit.Text
+        ' Spare holds the divided doses; any text in Spare1 means paediatric and in Spare2 per m².
+        DBDrug(slot).Spare = TextBoxDividedDoses.Text
+        If RadioButtonPaediatric1.Checked Then DBDrug(slot).Spare1 = RadioButtonPaediatric1.Text Else DBDrug(slot).Spare1 = ""
+        If RadioButton2.Checked Then DBDrug(slot).Spare2 = RadioButton2.Text Else DBDrug(slot).Spare2 = ""
+        DBDrug(slot).Picture = drugpicture
+        For y = 1 To UBound(DrugInstructionsTemp)
+            DBDrug(slot)(y) = DrugInstructionsTemp(y)
+        Next y
+        AddDrugClass(ComboBoxDrugClass.Text)
     End Sub
+
+    ''' <summary>
+    ''' One of the two dose ranges may be left blank, and a blank counts as 0.
+    ''' </summary>
+    Private Function blankAsZero(ByVal text As String) As Double
+        If text = "" Then Return 0
+        Return CDbl(text)
+    End Function
 End Class
