@@ -1472,7 +1472,7 @@ Module Calculation_Functions
                             End If
                             ansn = ansn & CalcFluid.help
 
-                            quest.answer = CalcFluid.value
+                            quest.answer = System.Math.Round(CalcFluid.value, 1)
                             Try
                                 If CStr(quest.answer) = "" Then
                                     ' Any unusable volume (empty, 0, under 0.2 or over 150)
@@ -1594,16 +1594,126 @@ Module Calculation_Functions
         doseperkg
     End Enum
 
+    ''' <summary>
+    ''' Asks the meaning of an abbreviation from DBAbbreviations, of topic level (0 = any topic), as a
+    ''' multiple choice of its definition and up to four others. The last ten abbreviations asked are
+    ''' kept in a ring and not asked again. The numeric answer is the abbreviation's index plus 1, so
+    ''' it is never 0 or 1 and differs from one abbreviation to the next.
+    ''' </summary>
     Public Function GenerateAbbreviation(ByVal level As Integer) As question
-        Return New question
+        Dim q As question = New question
+        Dim i, j, k, n As Integer
+        Dim ok As Boolean
+        Dim choices(0) As String
+        Dim n1 As Integer = UBound(DBAbbreviations)
+        Do
+            i = Int(Rnd() * n1) + 1
+            n += 1
+            ok = level = 0 Or DBAbbreviations(i).topic = level
+            For j = 1 To 10
+                If DBAbbreviations(i).name = lastAnsAbbreviation(j) And DBAbbreviations(i).Definition = lastAnsAbbreviationDescription(j) Then ok = False
+            Next
+        Loop Until ok Or n > 500
+        lastAnsAbbreviationIndex = lastAnsAbbreviationIndex Mod 10 + 1
+        lastAnsAbbreviation(lastAnsAbbreviationIndex) = DBAbbreviations(i).name
+        lastAnsAbbreviationDescription(lastAnsAbbreviationIndex) = DBAbbreviations(i).Definition
+
+        ' The right definition first, then up to four other definitions that differ from it and
+        ' from each other, shuffled into place.
+        choices(0) = DBAbbreviations(i).Definition
+        For n = 1 To 200
+            If UBound(choices) = 4 Then Exit For
+            k = Int(Rnd() * n1) + 1
+            If Array.IndexOf(choices, CStr(DBAbbreviations(k).Definition)) < 0 Then
+                ReDim Preserve choices(UBound(choices) + 1)
+                choices(UBound(choices)) = DBAbbreviations(k).Definition
+            End If
+        Next
+        ReDim Preserve choices(UBound(choices) + 1)
+        choices(UBound(choices)) = choices(0)
+        RandomiseMultiChoice(choices)
+        For j = 1 To UBound(choices)
+            q.MultiChoice(j) = choices(j)
+        Next
+        q.MultiChoiceOnly = True
+        q.text = "What does the abbreviation  " & DBAbbreviations(i).name & "  mean?"
+        q.answers(1) = DBAbbreviations(i).Definition
+        q.help(1) = DBAbbreviations(i).name & " means " & DBAbbreviations(i).Definition & "."
+        q.answer = i + 1
+        Return q
     End Function
 
+    ''' <summary>
+    ''' Level 1 asks a 12 hour time in the 24 hour clock, level 2 a 24 hour time in the 12 hour clock,
+    ''' and level 3 the 24 hour time after an interval; level 0 picks one of them. Every accepted
+    ''' spelling goes into answers, and the numeric answer is the time as HHmm (for example 1430).
+    ''' </summary>
     Public Function GenerateTwentyForHourConversion(ByVal level As Integer) As question
-        Return New question
+        Dim q As question
+        Dim tc As TimeClock
+        Dim spellings() As String
+        Dim dur As DateTime
+        Dim i As Integer
+        If level < 1 Or level > 3 Then level = Int(Rnd() * 3) + 1
+        Do
+            q = New question
+            tc = New TimeClock(New DateTime(2000, 1, 1, Int(Rnd() * 24), Int(Rnd() * 12) * 5, 0))
+            Select Case level
+                Case 1
+                    q.text = "Write " & tc.twelvehour(1) & " in 24 hour time."
+                    spellings = tc.addtimeAnswer(DateTime.MinValue)
+                    q.help(1) = "From 1 pm add 12 to the hours, and from 12 midnight to 12:59 am write 00 for the hours. Use four figures." _
+                        & vbCrLf & vbCrLf & tc.twelvehour(1) & " = " & tc.twentyfourhour & " (" & tc.twentyfourhour1 & " hours)"
+                    q.answer = CDbl(tc.twentyfourhour1)
+                Case 2
+                    q.text = "Write " & tc.twentyfourhour1 & " hours in 12 hour time (am or pm)."
+                    ReDim spellings(11)
+                    For i = 1 To 11
+                        spellings(i) = tc.twelvehour(i)
+                    Next
+                    q.help(1) = "From 13:00 take 12 from the hours and write pm; 12:00 to 12:59 is pm, and 00:00 to 00:59 is 12 am." _
+                        & vbCrLf & vbCrLf & tc.twentyfourhour & " = " & tc.twelvehour(1)
+                    q.answer = CDbl(tc.twentyfourhour1)
+                Case Else
+                    dur = New DateTime(2000, 1, 1, Int(Rnd() * 12), Int(Rnd() * 12) * 5, 0)
+                    If dur.Hour = 0 And dur.Minute = 0 Then dur = dur.AddMinutes(45)
+                    q.text = "It is " & tc.twentyfourhour1 & " hours. What time will it be (24 hour clock) in " & _
+                        Trim(New timeinterval(dur.Hour, dur.Minute).longstring) & "?"
+                    spellings = tc.addtimeAnswer(dur)
+                    q.help(1) = q.text & vbCrLf & vbCrLf & tc.addtimehelp(dur)
+                    q.answer = CDbl(Format(tc.newtime, "HHmm"))
+            End Select
+            For i = 1 To UBound(spellings)
+                If spellings(i) <> "" Then q.answers(i) = spellings(i)
+            Next
+        Loop Until q.answer > 1
+        Return q
     End Function
 
+    ''' <summary>
+    ''' Asks how long a bag of IV fluid takes to finish at a given drop rate and drop factor. The answer
+    ''' is in whole minutes, from CalculateDropRate in its rate mode; a is not used.
+    ''' </summary>
     Public Function GenerateTimeToFinish(ByVal a As Integer) As question
-        Return New question
+        Dim q As question
+        Dim d As metricNo
+        Dim x, rate As Integer
+        Dim sName As String = "IV Fluids"
+        Dim TimeToFinish As CalculateDropRate
+        Do
+            q = New question
+            d = New metricNo(Choose(Int(Rnd() * 4) + 1, 100, 250, 500, 1000), "m", "l", 1)
+            If UBound(DBIVFluids) > 0 Then sName = DBIVFluids(Int(Rnd() * UBound(DBIVFluids)) + 1).name
+            x = dropfactors(Int(Rnd() * 8))
+            rate = Int(Rnd() * 51) + 10
+            TimeToFinish = New CalculateDropRate(d, 0, 0, x, rate, sName, "IV Fluid")
+            q.text = d.longValue & "s of " & sName & " is running at " & rate & " drops / minute. The drop factor is " & x & "." _
+                & vbCrLf & vbCrLf & "How many minutes will the infusion take to finish (to the nearest minute)?"
+            q.help(1) = q.text & vbCrLf & vbCrLf & TimeToFinish.help
+            If TimeToFinish.help1 <> "" Then q.help(2) = q.text & vbCrLf & vbCrLf & TimeToFinish.help1
+            q.answer = TimeToFinish.value
+        Loop Until q.answer > 1 And q.answer <= 1440
+        Return q
     End Function
 
 End Module

@@ -798,8 +798,77 @@ endit:
 
 
 
+    ''' <summary>
+    ''' Scores the answer in txtAnswer. A question with text answers (abbreviations, clock times,
+    ''' saved tests) is right when the answer matches one of them, ignoring case and outer spaces.
+    ''' Otherwise a number is right when it equals the numeric answer at the answer's own
+    ''' precision: both are rounded to as many decimals as the answer has (at most 15), so for
+    ''' 2.35 both 2.35 and 2.350 are right and 2.4 is wrong, and for 42 drops 42 is right.
+    ''' An empty answer counts as passed when passing is allowed; it then goes the same way as a
+    ''' wrong answer, which shows the correct one.
+    ''' </summary>
     Private Sub checkanswer()
+        ' While the celebration runs the question has been scored already.
+        If Timer1.Enabled = True Then Return
+        Dim given As String = Trim(txtAnswer.Text)
+        Dim correct As String = CStr(CurrentQuestion.answer)
+        Dim ok As Boolean = False
+        Dim i As Integer
+        If CurrentQuestion.NoOfAnswers > 0 Then
+            correct = CurrentQuestion.answers(1)
+            For i = 1 To CurrentQuestion.NoOfAnswers
+                If UCase(given) = UCase(Trim(CurrentQuestion.answers(i))) Then ok = True
+            Next
+        ElseIf IsAnswerANumber(given) Then
+            i = 0
+            Do Until i = 15 Or System.Math.Round(CurrentQuestion.answer, i) = CurrentQuestion.answer
+                i += 1
+            Loop
+            ok = System.Math.Round(CDbl(given), i) = System.Math.Round(CurrentQuestion.answer, i)
+        End If
+
+        ' The four score lists each keep their own count, so they are always filled together.
+        Score.Question(0) = CurrentQuestion.text
+        Score.Answer(0) = given
+        Score.CorrectAnswer(0) = correct
+        Score.Correct(0) = CStr(ok)
+        lastanswer = CStr(CurrentQuestion.answer)
+
+        If ok = True Then
+            Score.TotalScore += 1
+            lastquest.LastQuestionNoCorrect += 1
+            ' The sixth frame of a mosaic is the finished picture, which ends the game.
+            If Mosaic = True And Score.TotalScore >= 5 Then
+                Me.PictureBox1.Image = Me.ImageListArt.Images(MosaicBase * 6 + 5)
+                Me.Close()
+                Return
+            End If
+            If DCoptions.Effect_ShowAnimationOnCorrect = True Then Timer1.Enabled = True Else GenerateQuestion()
+            Return
+        End If
+
+        If given = "" And DCoptions.AllowPass = True Then Score.Passed += 1
+        IncorrectQ.yourAnswer = given
+        IncorrectQ.actualAnswer = correct
+        IncorrectQ.ShowHelp = False
+        If DCoptions.PromptForAnswerIfWrong = True Then
+            ' FormIncorrect offers the solution when there is one to show; its Yes sets ShowHelp.
+            IncorrectQ.ShowHelp = DCoptions.AllowShowMe And CurrentQuestion.NoOfHelpMethods > 0
+            Dim fi As New FormIncorrect
+            fi.ShowDialog()
+        End If
+        If (IncorrectQ.ShowHelp = True Or DCoptions.TestShowHelpOnIncorrect = True) And CurrentQuestion.NoOfHelpMethods > 0 Then
+            Me.RichTextBoxHelp.Text = CurrentQuestion.help(1)
+            ShowHelpWindow()
+        Else
+            GenerateQuestion()
+        End If
     End Sub
+
+    ''' <summary>
+    ''' Shows the worked solution; the question is not scored, and Close moves on.
+    ''' </summary>
     Private Sub ButtonShowMe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ShowHelpWindow()
     End Sub
 End Class
