@@ -819,11 +819,13 @@ Module Calculation_Functions
                     passthrough = False
                     iPT = iPT + 1
 
-                    ' After 200 rejected attempts the generator switches to generic questions. a
+                    ' After 200 rejected attempts the generator switches to generic questions and
+                    ' clears the repeat history, whose ten answers can hold every generic answer. a
                     ' is ByVal, so the caller's value is unchanged.
                     If iPT > 200 Then
                         a = 0
                         iPT = 0
+                        IsQuestionRepeat("", "")
                     End If
                     ' lastAnswer is shared with GenerateFluidDose. It is updated here even when a
                     ' later check rejects this attempt.
@@ -1597,8 +1599,9 @@ Module Calculation_Functions
     ''' <summary>
     ''' Asks the meaning of an abbreviation from DBAbbreviations, of topic level (0 = any topic), as a
     ''' multiple choice of its definition and up to four others. The last ten abbreviations asked are
-    ''' kept in a ring and not asked again. The numeric answer is the abbreviation's index plus 1, so
-    ''' it is never 0 or 1 and differs from one abbreviation to the next.
+    ''' kept in a ring and not asked again while others remain. The numeric answer is the
+    ''' abbreviation's index plus 1, so it is never 0 or 1 and differs from one abbreviation to the
+    ''' next.
     ''' </summary>
     Public Function GenerateAbbreviation(ByVal level As Integer) As question
         Dim q As question = New question
@@ -1610,10 +1613,11 @@ Module Calculation_Functions
             i = Int(Rnd() * n1) + 1
             n += 1
             ok = level = 0 Or DBAbbreviations(i).topic = level
+            ' After 200 tries a topic with ten or fewer abbreviations may repeat one.
             For j = 1 To 10
-                If DBAbbreviations(i).name = lastAnsAbbreviation(j) And DBAbbreviations(i).Definition = lastAnsAbbreviationDescription(j) Then ok = False
+                If n < 200 And DBAbbreviations(i).name = lastAnsAbbreviation(j) And DBAbbreviations(i).Definition = lastAnsAbbreviationDescription(j) Then ok = False
             Next
-        Loop Until ok Or n > 500
+        Loop Until ok Or n > 1000
         lastAnsAbbreviationIndex = lastAnsAbbreviationIndex Mod 10 + 1
         lastAnsAbbreviation(lastAnsAbbreviationIndex) = DBAbbreviations(i).name
         lastAnsAbbreviationDescription(lastAnsAbbreviationIndex) = DBAbbreviations(i).Definition

@@ -70,7 +70,7 @@ Public Class FormNag
     Private Sub FormNag_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If pp = "" Then
             Label1.Text = "This is an unregistered trial copy of Drug Calculations." & vbCrLf & vbCrLf & _
-                "You may try it freely. Registering removes this reminder and lets you save and print tests."
+                "You may try it freely. Register to save and print your own tests."
         Else
             Label1.Text = pp
         End If

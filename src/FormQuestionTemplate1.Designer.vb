@@ -260,7 +260,6 @@ Partial Class FormQuestionTemplate1
         '
         'PanelMultichoice
         '
-        Me.PanelMultichoice.AutoScroll = True
         Me.PanelMultichoice.Controls.Add(Me.RadioButton1)
         Me.PanelMultichoice.Controls.Add(Me.RadioButton2)
         Me.PanelMultichoice.Controls.Add(Me.RadioButton3)

@@ -820,11 +820,13 @@ endit:
                 If UCase(given) = UCase(Trim(CurrentQuestion.answers(i))) Then ok = True
             Next
         ElseIf IsAnswerANumber(given) Then
+            ' The tolerance absorbs binary noise such as 0.30000000000000004.
+            Dim tol As Double = 0.000000001 * System.Math.Max(1, System.Math.Abs(CurrentQuestion.answer))
             i = 0
-            Do Until i = 15 Or System.Math.Round(CurrentQuestion.answer, i) = CurrentQuestion.answer
+            Do Until i = 15 Or System.Math.Abs(System.Math.Round(CurrentQuestion.answer, i) - CurrentQuestion.answer) <= tol
                 i += 1
             Loop
-            ok = System.Math.Round(CDbl(given), i) = System.Math.Round(CurrentQuestion.answer, i)
+            ok = System.Math.Abs(System.Math.Round(CDbl(given), i) - System.Math.Round(CurrentQuestion.answer, i)) <= tol
         End If
 
         ' The four score lists each keep their own count, so they are always filled together.

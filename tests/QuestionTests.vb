@@ -1,0 +1,198 @@
+Public Class QuestionTests
+    ' Starts a built-in test of type qt as the menu does, with every dialog of the answer path off.
+    Private Function StartTest(ByVal qt As Integer) As FormQuestionTemplate1
+        InitialiseProgram()
+        IsQuestionRepeat("", "")
+        DCoptions.PromptForAnswerIfWrong = False
+        DCoptions.OnCompletionShowResults = False
+        DCoptions.Effect_ShowAnimationOnCorrect = False
+        QType = qt
+        RandomQuestion = False
+        specificlevel = -1
+        HangMan = False
+        Mosaic = False
+        Dim f As New FormQuestionTemplate1
+        f.Show()
+        Return f
+    End Function
+
+    Private Sub Answer(ByVal f As FormQuestionTemplate1, ByVal text As String)
+        f.txtAnswer.Text = text
+        f.ButtonCheckAnswer.PerformClick()
+    End Sub
+
+    ' Picks the visible multiple-choice button whose text is (or is not) the right answer.
+    Private Function Choice(ByVal f As FormQuestionTemplate1, ByVal right As Boolean) As RadioButton
+        For Each r As RadioButton In New RadioButton() {f.RadioButton1, f.RadioButton2, f.RadioButton3, f.RadioButton4, f.RadioButton5}
+            If r.Visible AndAlso (r.Text = CurrentQuestion.answers(1)) = right Then Return r
+        Next
+        Return Nothing
+    End Function
+
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    <InlineData(3)>
+    <InlineData(4)>
+    <InlineData(5)>
+    <InlineData(6)>
+    <InlineData(7)>
+    <InlineData(8)>
+    <InlineData(9)>
+    Public Sub EachTypeAcceptsItsOwnAnswerAndRefusesAnother(ByVal qt As Integer)
+        Dim f As FormQuestionTemplate1 = StartTest(qt)
+        Try
+            Dim q As question = CurrentQuestion
+            Assert.True(q.answer > 1)
+            Assert.NotEqual("", f.lblQuestion.Text)
+            If q.MultiChoiceOnly Then
+                Assert.True(f.PanelMulti.Visible)
+                Choice(f, True).Checked = True
+            ElseIf q.NoOfAnswers > 0 Then
+                Answer(f, q.answers(1))
+            Else
+                Answer(f, CStr(q.answer))
+            End If
+            Assert.Equal(1, Score.TotalScore)
+            Assert.Equal("True", Score.Correct(1))
+            Assert.Equal(q.text, Score.Question(1))
+            Assert.NotSame(q, CurrentQuestion)
+
+            If CurrentQuestion.MultiChoiceOnly Then Choice(f, False).Checked = True Else Answer(f, "0")
+            Assert.Equal(1, Score.TotalScore)
+            Assert.Equal("False", Score.Correct(2))
+            Assert.Equal(1, Score.NumberWrong)
+            Assert.Equal(1, lastquest.LastQuestionNoCorrect)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NumbersCountAtTheAnswersPrecisionAndTextIgnoresCase()
+        Dim f As FormQuestionTemplate1 = StartTest(4)
+        Try
+            CurrentQuestion = New question
+            CurrentQuestion.answer = 2.35
+            Answer(f, CStr(2.35) & "0")
+            CurrentQuestion = New question
+            CurrentQuestion.answer = 2.35
+            Answer(f, CStr(2.4))
+            CurrentQuestion = New question
+            CurrentQuestion.answer = 1430
+            CurrentQuestion.answers(1) = "2:30 PM"
+            Answer(f, " 2:30 pm ")
+            CurrentQuestion = New question
+            CurrentQuestion.answer = 1430
+            CurrentQuestion.answers(1) = "2:30 PM"
+            Answer(f, "1430")
+            Assert.Equal("True", Score.Correct(1))
+            Assert.Equal("False", Score.Correct(2))
+            Assert.Equal("True", Score.Correct(3))
+            Assert.Equal("False", Score.Correct(4))
+            Assert.Equal("2:30 PM", Score.CorrectAnswer(4))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClockLevelsAskEachWayAndAcceptTheirSpellings()
+        InitialiseProgram()
+        Dim q1 As question = GenerateTwentyForHourConversion(1)
+        Assert.Equal(q1.answer, CDbl(q1.answers(2)))
+        Dim q2 As question = GenerateTwentyForHourConversion(2)
+        Assert.Equal(11, q2.NoOfAnswers)
+        Dim q3 As question = GenerateTwentyForHourConversion(3)
+        Assert.Equal(12, q3.NoOfAnswers)
+        Assert.Equal(q3.answer, CDbl(q3.answers(2)))
+        For Each q As question In New question() {q1, q2, q3}
+            Assert.True(q.answer > 1)
+            Assert.NotEqual("", q.help(1))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AbbreviationLevelKeepsToItsTopicAndOffersFiveChoices()
+        InitialiseProgram()
+        For i As Integer = 1 To 12
+            Dim q As question = GenerateAbbreviation(2)
+            Assert.Equal(2, DBAbbreviations(CInt(q.answer) - 1).topic)
+            Assert.Equal(5, q.NoofMultiChoiceAnswers)
+            Assert.Contains(q.answers(1), New String() {q.MultiChoice(1), q.MultiChoice(2), q.MultiChoice(3), q.MultiChoice(4), q.MultiChoice(5)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EmptyAnswerIsAPassOnlyWhenPassingIsAllowed()
+        Dim f As FormQuestionTemplate1 = StartTest(4)
+        Try
+            DCoptions.AllowPass = True
+            Answer(f, "")
+            Assert.Equal(1, Score.Passed)
+            Assert.Equal(0, Score.NumberWrong)
+            DCoptions.AllowPass = False
+            Answer(f, "")
+            Assert.Equal(0, Score.Passed)
+            Assert.Equal(2, Score.NumberWrong)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ShowMeAndAnotherMethodShowTheWorkedSolutions()
+        Dim f As FormQuestionTemplate1 = StartTest(3)
+        Try
+            Dim q As question = CurrentQuestion
+            f.ButtonShowMe.PerformClick()
+            Assert.True(f.PanelHelp.Visible)
+            Assert.False(f.PanelAnswer.Visible)
+            Assert.Equal(q.help(1), f.RichTextBoxHelp.Text)
+            f.ButtonAnotherMethod.PerformClick()
+            Assert.Equal(q.help(2), f.RichTextBoxHelp.Text)
+            f.ButtonClose.PerformClick()
+            Assert.False(f.PanelHelp.Visible)
+            Assert.NotSame(q, CurrentQuestion)
+            Assert.Equal(0, Score.TotalNumberofQuestions)
+
+            ' A wrong answer opens the solution when the options ask for it.
+            DCoptions.TestShowHelpOnIncorrect = True
+            q = CurrentQuestion
+            Answer(f, "0")
+            Assert.True(f.PanelHelp.Visible)
+            Assert.Equal(q.help(1), f.RichTextBoxHelp.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HangmanEndsTheTestAtTheFifthWrongAnswer()
+        Dim f As FormQuestionTemplate1 = StartTest(4)
+        HangMan = True
+        For i As Integer = 1 To 4
+            Answer(f, "0")
+        Next
+        Assert.True(f.Visible)
+        Answer(f, "0")
+        Assert.True(f.IsDisposed)
+        Assert.Equal(5, CurrentLog(UBound(CurrentLog)).NumberWrong)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAnAnsweredTestAddsItToTheLog()
+        Dim f As FormQuestionTemplate1 = StartTest(4)
+        Dim n As Integer = UBound(CurrentLog)
+        f.Close()
+        Assert.Equal(n, UBound(CurrentLog))
+
+        f = StartTest(4)
+        Answer(f, CStr(CurrentQuestion.answer))
+        f.Close()
+        Assert.Equal(n + 1, UBound(CurrentLog))
+        Assert.Same(Score, CurrentLog(n + 1))
+        Assert.Equal(1, CurrentLog(n + 1).TotalScore)
+        Assert.Equal(QD(4).ShortDescription, CurrentLog(n + 1).TestName)
+    End Sub
+End Class
