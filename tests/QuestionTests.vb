@@ -181,6 +181,45 @@ Public Class QuestionTests
     End Sub
 
     <Fact>
+    Public Sub MakeAPictureEndsWhenThePictureIsComplete()
+        Dim f As FormQuestionTemplate1 = StartTest(4)
+        Mosaic = True
+        Try
+            For i As Integer = 1 To 4
+                Answer(f, CStr(CurrentQuestion.answer))
+            Next
+            Assert.True(f.Visible)
+            Answer(f, CStr(CurrentQuestion.answer))
+            Assert.True(f.IsDisposed)
+        Finally
+            Mosaic = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RightAnswerCelebratesThenAsksTheNextQuestion()
+        Dim f As FormQuestionTemplate1 = StartTest(4)
+        Try
+            DCoptions.Effect_ShowAnimationOnCorrect = True
+            Dim q As question = CurrentQuestion
+            Answer(f, CStr(q.answer))
+            Assert.True(f.Timer1.Enabled)
+            Answer(f, CStr(q.answer))
+            Assert.Equal(1, Score.TotalNumberofQuestions)
+            Dim t As Date = Date.Now.AddSeconds(10)
+            Do While f.Timer1.Enabled And Date.Now < t
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+            Assert.False(f.Timer1.Enabled)
+            Assert.NotSame(q, CurrentQuestion)
+            Assert.Equal(CurrentQuestion.text, f.lblQuestion.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ClosingAnAnsweredTestAddsItToTheLog()
         Dim f As FormQuestionTemplate1 = StartTest(4)
         Dim n As Integer = UBound(CurrentLog)
