@@ -1640,7 +1640,7 @@ Module Calculation_Functions
             q.MultiChoice(j) = choices(j)
         Next
         q.MultiChoiceOnly = True
-        q.text = "What does the abbreviation  " & DBAbbreviations(i).name & "  mean?"
+        q.text = "What does the abbreviation '" & DBAbbreviations(i).name & "' mean?"
         q.answers(1) = DBAbbreviations(i).Definition
         q.help(1) = DBAbbreviations(i).name & " means " & DBAbbreviations(i).Definition & "."
         q.answer = i + 1

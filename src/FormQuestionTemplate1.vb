@@ -501,6 +501,7 @@ picdone:
             Me.PanelMulti.Visible = True
             Me.PanelMulti.Dock = DockStyle.Fill
             Me.PanelMultichoice.Visible = True
+            Me.PanelPrescriptionPad.Visible = False
             populatemultichoice()
             GoTo endit
         End If
@@ -803,7 +804,7 @@ endit:
     ''' saved tests) is right when the answer matches one of them, ignoring case and outer spaces.
     ''' Otherwise a number is right when it equals the numeric answer at the answer's own
     ''' precision: both are rounded to as many decimals as the answer has (at most 15), so for
-    ''' 2.35 both 2.35 and 2.350 are right and 2.4 is wrong, and for 42 drops 42 is right.
+    ''' 2.35 the answers 2.35, 2.350 and 2.349 are right and 2.4 is wrong.
     ''' An empty answer counts as passed when passing is allowed; it then goes the same way as a
     ''' wrong answer, which shows the correct one.
     ''' </summary>
