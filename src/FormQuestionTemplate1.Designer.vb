@@ -205,14 +205,14 @@ Partial Class FormQuestionTemplate1
         'ImageListHang
         '
         Me.ImageListHang.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
-        Me.ImageListHang.ImageSize = New System.Drawing.Size(224, 224)
+        Me.ImageListHang.ImageSize = New System.Drawing.Size(32, 32)
         Me.ImageListHang.ImageStream = CType(resources.GetObject("ImageListHang.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageListHang.TransparentColor = System.Drawing.Color.Transparent
         '
         'ImageListArt
         '
         Me.ImageListArt.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
-        Me.ImageListArt.ImageSize = New System.Drawing.Size(224, 224)
+        Me.ImageListArt.ImageSize = New System.Drawing.Size(32, 32)
         Me.ImageListArt.ImageStream = CType(resources.GetObject("ImageListArt.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageListArt.TransparentColor = System.Drawing.Color.Transparent
         '
