@@ -266,7 +266,7 @@ Public Class FormQuestionTemplate1
             End Select
 
             'Photos
-            If QType < 10 Then
+            If QType > 0 And QType < 10 Then
                 If CurrentQuestion.answer <> lastanswer Then qaflag = True
                 If CurrentQuestion.answer = "1" Then qaflag = False
                 Select Case QD(QType).Qtype

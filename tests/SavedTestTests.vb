@@ -9,7 +9,7 @@ Friend Module Dialogs
         Dim tick As New Timer With {.Interval = 50}
         AddHandler tick.Tick, Sub()
                                   For Each f As Form In Application.OpenForms
-                                      If TypeOf f Is T Then
+                                      If TypeOf f Is T AndAlso f.Visible Then
                                           tick.Stop()
                                           Try
                                               act(DirectCast(f, T))
@@ -66,8 +66,12 @@ Public Class SavedTestTests
             test(i).text = "Question " & i
             test(i).answer = i
         Next
+        ' The test's own options: no celebration, prompt or results window between questions.
         Dim ops As New Options
         ops.LogFileName = ""
+        ops.Effect_ShowAnimationOnCorrect = False
+        ops.PromptForAnswerIfWrong = False
+        ops.OnCompletionShowResults = False
         SaveTest(path, ops, splash, qt, test)
         Return qt
     End Function
@@ -88,36 +92,83 @@ Public Class SavedTestTests
         End Try
     End Function
 
-    <Fact>
-    Public Sub TestInProgramFolderIsListedOnTheMenu()
-        Dim path As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "listed9.dct")
-        MakeTest(path, NewSplash())
-        If QD(1) Is Nothing Then InitialiseProgram()
-        Try
-            Run(myMenu, "RefreshList")
-            Assert.Contains("Ward test listed9", myMenu.ListBox1.Items.Cast(Of String)())
-            Dim item As questtypeEx = Array.Find(QD, Function(q) q.ShortDescription = "Ward test listed9")
-            Assert.Equal(path, item.FileName)
-            Assert.True(Array.IndexOf(QD, item) > 9)
-        Finally
-            File.Delete(path)
-            Run(myMenu, "RefreshList")
-        End Try
+    ' Answers the question form's questions in turn, recording each question it shows.
+    Private Sub AnswerQuestions(ByVal shown As List(Of String), ByVal ParamArray answers() As String)
+        WhenShown(Of FormQuestionTemplate1)(Sub(f)
+                                                For Each a As String In answers
+                                                    shown.Add(f.lblQuestion.Text)
+                                                    f.txtAnswer.Text = a
+                                                    f.ButtonCheckAnswer.PerformClick()
+                                                Next
+                                            End Sub)
     End Sub
 
+    Private Function Questions(ByVal s As scorepad) As String
+        Return s.Question(1) & "|" & s.Question(2) & "|" & s.Question(3)
+    End Function
+
     <Fact>
-    Public Sub LoginFieldsReachTheScore()
+    Public Sub SavedTestRunsFromOpenTestWithItsLogin()
         Dim splash As SplashScreen = NewSplash()
         splash.LoginRequired = True
-        Dim path As String = IO.Path.GetTempFileName()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "open9.dct")
         MakeTest(path, splash)
+        Dim shown As New List(Of String)
+        ChooseFile(path)
         WhenShown(Of FormLogin)(Sub(f)
                                     f.TextBoxLogin1.Text = "Ann"
                                     f.TextBoxLogin2.Text = "42"
                                     f.ButtonLogin.PerformClick()
                                 End Sub)
-        Assert.True(LoadFromMenu(path))
-        Assert.Equal("Name|Ann|Number|42", Score.LoginField1 & "|" & Score.LoginText1 & "|" & Score.LoginField2 & "|" & Score.LoginText2)
+        AnswerQuestions(shown, "1", "5", "3")
+        If QD(1) Is Nothing Then InitialiseProgram()
+        Dim before As Integer = UBound(CurrentLog)
+        myMenu.Show()
+        Try
+            Run(myMenu, "MenuItem49_Click", Nothing, EventArgs.Empty)
+        Finally
+            File.Delete(path)
+            myMenu.Hide()
+        End Try
+        Assert.Equal("Question 1|Question 2|Question 3", String.Join("|", shown))
+        Assert.Equal(before + 1, UBound(CurrentLog))
+        Dim s As scorepad = CurrentLog(UBound(CurrentLog))
+        Assert.Equal("Question 1|Question 2|Question 3", Questions(s))
+        Assert.Equal("Ward test open9|2|False", s.TestName & "|" & s.TotalScore & "|" & s.Correct(2))
+        Assert.Equal("Name|Ann|Number|42", s.LoginField1 & "|" & s.LoginText1 & "|" & s.LoginField2 & "|" & s.LoginText2)
+    End Sub
+
+    <Fact>
+    Public Sub SavedTestInProgramFolderRunsFromTheMenuList()
+        If QD(1) Is Nothing Then InitialiseProgram()
+        ' No splash or login: the test must still start with its own new score.
+        Dim path As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "listed9.dct")
+        MakeTest(path, NewSplash())
+        Dim previous As New scorepad
+        previous.Question(1) = "An earlier test's question"
+        Score = previous
+        Dim shown As New List(Of String)
+        Dim listed As Boolean
+        myMenu.Show()
+        Try
+            Run(myMenu, "RefreshList")
+            listed = myMenu.ListBox1.Items.Contains("Ward test listed9")
+            If listed Then
+                lastMenuItemSelected = -1
+                myMenu.ListBox1.SelectedItem = "Ward test listed9"
+                AnswerQuestions(shown, "1", "2", "3")
+                myMenu.ButtonTakeTest.PerformClick()
+            End If
+        Finally
+            File.Delete(path)
+            Run(myMenu, "RefreshList")
+            myMenu.Hide()
+        End Try
+        Assert.True(listed)
+        Assert.Equal("Question 1|Question 2|Question 3", String.Join("|", shown))
+        Dim s As scorepad = CurrentLog(UBound(CurrentLog))
+        Assert.NotSame(previous, s)
+        Assert.Equal("Question 1|Question 2|Question 3|3|3", Questions(s) & "|" & s.TotalNumberofQuestions & "|" & s.TotalScore)
     End Sub
 
     <Fact>
@@ -133,17 +184,7 @@ Public Class SavedTestTests
                                      f.SplashButton.PerformClick()
                                  End Sub)
         Assert.False(LoadFromMenu(path))
-    End Sub
-
-    <Fact>
-    Public Sub TestWithoutSplashOrLoginStartsItsOwnScore()
-        Dim previous As New scorepad
-        previous.Question(1) = "An earlier test's question"
-        Score = previous
-        Dim path As String = IO.Path.GetTempFileName()
-        MakeTest(path, NewSplash())
-        Assert.True(LoadFromMenu(path))
-        Assert.NotSame(previous, Score)
-        Assert.Equal(0, Score.TotalNumberofQuestions)
+        ' The entries made are still kept with the score.
+        Assert.Equal("Name|Ann", Score.LoginField1 & "|" & Score.LoginText1)
     End Sub
 End Class
