@@ -56,8 +56,8 @@ Public Class SavedTestTests
         Return s
     End Function
 
-    ' Writes a three-question test with SaveTest, as the creator saves one, and returns its type.
-    Private Function MakeTest(ByVal path As String, ByVal splash As SplashScreen) As questtypeEx
+    ' Writes a three-question test with SaveTest, as the creator saves one.
+    Private Sub MakeTest(ByVal path As String, ByVal splash As SplashScreen)
         Dim qt As New questtypeEx
         qt.ShortDescription = "Ward test " & IO.Path.GetFileNameWithoutExtension(path)
         Dim test(3) As question
@@ -73,8 +73,7 @@ Public Class SavedTestTests
         ops.PromptForAnswerIfWrong = False
         ops.OnCompletionShowResults = False
         SaveTest(path, ops, splash, qt, test)
-        Return qt
-    End Function
+    End Sub
 
     ' Lists a test file the way the menu list does and returns what the menu's loader gives.
     Private Function LoadFromMenu(ByVal path As String) As Boolean
