@@ -1,24 +1,12 @@
 ''' <summary>
-''' Shows the IV fluid database's file, authorship and number of entries. OK keeps an edited
-''' description in DBFluidAuthor, which SaveIVFluids writes; the other fields are stamped by the save.
+''' The IV fluid database's properties, shown by the form it inherits.
 ''' </summary>
 Public Class FormIVFluidsProperties
+    Inherits FormAbbreviationDatabaseProperties
 
-    Private Sub FormIVFluidsProperties_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        LabelFile.Text = DCoptions.FileName_IVFluids
-        LabelCount.Text = UBound(DBIVFluids)
-        LabelAuthor.Text = DBFluidAuthor.Author
-        LabelLastSaved.Text = DBFluidAuthor.LastSaved.ToShortDateString
-        LabelSource.Text = DBFluidAuthor.Source
-        TextBoxTypeOfDB.Text = DBFluidAuthor.TypeOfDB
-    End Sub
-
-    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
-        ' A changed description marks the database as changed, so closing the editor offers to save it.
-        If TextBoxTypeOfDB.Text <> DBFluidAuthor.TypeOfDB Then
-            DBFluidAuthor.TypeOfDB = TextBoxTypeOfDB.Text
-            CType(Owner, FormDatabases).changedFluid = True
-        End If
-        Close()
+    Public Sub New()
+        MyBase.New()
+        database = 3
+        Text = "IV Fluids Database Properties"
     End Sub
 End Class
