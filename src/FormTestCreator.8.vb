@@ -310,6 +310,8 @@ Partial Public Class FormTestCreator
             itmDragged = e.Data.GetData("System.Windows.Forms.ListViewItem")
             ' Which item are we going to insert it next to?
             itmDropTarget = DirectCast(sender, ListView).GetItemAt(itemDestX, itemDestY)
+            ' A drop on empty space or on the dragged item itself moves nothing.
+            If itmDropTarget Is Nothing OrElse itmDropTarget Is itmDragged Then seli = False : Exit Sub
             ' The clone is inserted before the original is removed, so itmDropTarget.Index is read
             ' after both shifts.
             lvDropTarget.Items.Insert(itmDropTarget.Index, itmDragged.Clone)

@@ -500,9 +500,9 @@ Partial Public Class FormTestCreator
                 If cqTest(i).MultiChoiceOnly = True Then
                     For j = 1 To cqTest(i).NoofMultiChoiceAnswers
 
-                        ' The correct choice is found by comparing its text with the answer, so
-                        ' every choice whose text equals the answer is listed.
-                        If cqTest(i).MultiChoice(j) = cqTest(i).answer Then
+                        ' The correct choice is found by comparing its text with the first accepted
+                        ' answer, so every choice whose text equals that answer is listed.
+                        If cqTest(i).MultiChoice(j) = cqTest(i).answers(1) Then
                             Dim z22 As String = ListBoxMultichoiceLabel.Text.Trim
                             If z22 = "A." Then s = s & CStr(testcap(j)) & ". "
                             If z22 = "A)" Then s = s & CStr(testcap(j)) & ") "
