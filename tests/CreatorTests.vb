@@ -4,15 +4,9 @@ Imports System.Reflection
 Public Class CreatorTests
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    ' The start fills QD(1..9) in InitialiseProgram, which also loads the databases and shows
-    ' message boxes while they are missing; the creator itself needs only the types' names here.
+    ' The start fills the nine built-in types the creator lists; trials run unregistered.
     Private Shared Function NewCreator() As FormTestCreator
-        For i As Integer = 1 To 9
-            QD(i) = New questtypeEx
-            QD(i).ShortDescription = If(i = 4, "Body Mass Index", "Type " & i)
-            QD(i).levels = 1
-            QD(i).LevelDescription(1) = QD(i).ShortDescription
-        Next
+        InitialiseProgram()
         Registered = New Registration
         Dim f As New FormTestCreator
         f.Show()
