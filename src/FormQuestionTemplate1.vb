@@ -700,6 +700,9 @@ endit:
         End If
     End Sub
     Private Sub SelectMultichoice(ByVal a)
+        ' Under Mono a radio button is checked when the mouse goes down on it (it takes the focus) and
+        ' again by the click; only the click counts, or a wrong answer's prompt opens mid-click.
+        If Control.MouseButtons <> MouseButtons.None Then Return
         txtAnswer.Text = a
         checkanswer()
     End Sub
