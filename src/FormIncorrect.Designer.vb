@@ -70,6 +70,8 @@ Partial Class FormIncorrect
         '
         'PanelYesNo
         '
+        Me.PanelYesNo.Controls.Add(Me.ButtonYes)
+        Me.PanelYesNo.Controls.Add(Me.ButtonNo)
         Me.PanelYesNo.Location = New System.Drawing.Point(40, 112)
         Me.PanelYesNo.Name = "PanelYesNo"
         Me.PanelYesNo.Size = New System.Drawing.Size(192, 24)
@@ -101,8 +103,6 @@ Partial Class FormIncorrect
         Me.Controls.Add(Me.LabelPromt)
         Me.Controls.Add(Me.ButtonOK)
         Me.Controls.Add(Me.CheckBox1)
-        Me.Controls.Add(Me.ButtonYes)
-        Me.Controls.Add(Me.ButtonNo)
         Me.Controls.Add(Me.PanelYesNo)
         Me.Name = "FormIncorrect"
         Me.Text = "Answer Summary"

@@ -141,6 +141,21 @@ Public Class QuestionTests
     End Sub
 
     <Fact>
+    Public Sub WrongAnswerPromptOffersTheSolutionOnlyWhenItMay()
+        IncorrectQ.yourAnswer = "1"
+        IncorrectQ.actualAnswer = "2"
+        For Each offer As Boolean In New Boolean() {False, True}
+            IncorrectQ.ShowHelp = offer
+            Dim fi As New FormIncorrect
+            fi.Show()
+            Assert.Equal(offer, fi.ButtonYes.Visible)
+            Assert.Equal(offer, fi.ButtonNo.Visible)
+            Assert.Equal(Not offer, fi.ButtonOK.Visible)
+            fi.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ShowMeAndAnotherMethodShowTheWorkedSolutions()
         Dim f As FormQuestionTemplate1 = StartTest(3)
         Try
