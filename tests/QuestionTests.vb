@@ -140,6 +140,21 @@ Public Class QuestionTests
         End Try
     End Sub
 
+    ' Under Mono a radio button is checked as the mouse goes down on it, before its click: only the click counts.
+    <Fact>
+    Public Sub ChoiceCountsOnTheClickNotWhileTheMouseIsDown()
+        Dim f As FormQuestionTemplate1 = StartTest(1)
+        Dim state As Reflection.FieldInfo = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("MouseState", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Try
+            state.SetValue(Nothing, MouseButtons.Left)
+            Choice(f, False).Checked = True
+            Assert.Equal(0, Score.TotalNumberofQuestions)
+        Finally
+            state.SetValue(Nothing, MouseButtons.None)
+            f.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub WrongAnswerPromptOffersTheSolutionOnlyWhenItMay()
         IncorrectQ.yourAnswer = "1"
