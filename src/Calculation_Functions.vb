@@ -710,8 +710,8 @@ Module Calculation_Functions
                             myquest.answer = TabletDose.value
                         Case Else
 
-                            ' Picks DrugSolid entries 1 to ii - 1, or entry 1 when ii is 1.
-                            h = DrugSolid(Int(Rnd(1) * (ii - 1)) + 1)
+                            ' Picks DrugSolid entries 1 to ii.
+                            h = DrugSolid(Int(Rnd(1) * ii) + 1)
                             'now generate the options
 
                             sPrefix = DBDrug(CInt(h)).DoseRangeToPrefix

@@ -159,6 +159,7 @@ Public Class FormLogResults
             ' blue bar.
             tScore = Int((plog(x).TotalScore / plog(x).TotalNumberofQuestions) * 400)
             tMark = Int((plog(x).TotalScore / plog(x).TotalNumberofQuestions) * 100)
+            Panel2.Width = tScore
             If tScore > 30 Then
                 Label1.Text = tMark & "%"
                 Label1.Visible = True

@@ -125,6 +125,24 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub EveryTabletAddedCanBeAsked()
+        Dim f = OpenOnTab(2)
+        FillDrug(f, "Testamol", "Tablet", "500", {"500", "2000", "500"})
+        f.ButtonDrugAdd.PerformClick()
+        FillDrug(f, "Testolol", "Tablet", "50", {"50", "200", "50"})
+        f.ButtonDrugAdd.PerformClick()
+        f.ButtonDrugSave.PerformClick()
+        f.Close()
+        Dim asked As String = ""
+        For i As Integer = 1 To 40
+            asked &= GenerateTabletDose(1).text
+        Next
+        ' The last tablet in the database too.
+        Assert.Contains("Testamol", asked)
+        Assert.Contains("Testolol", asked)
+    End Sub
+
+    <Fact>
     Public Sub IVFluidAddEditDeleteSaveAndReload()
         Dim f = OpenOnTab(3)
         Assert.Equal(2, f.TabControl1.SelectedIndex)

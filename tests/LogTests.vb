@@ -34,7 +34,7 @@ Public Class LogTests
                                          text = f.RichTextBoxTest.Text
                                          v.Items(1).Selected = True
                                          oneDetail = f.ListView1.Items.Count & "|" & f.RichTextBoxTest.Text.Contains("Drops")
-                                         oneLogin = f.LabelTextLog1.Text & "|" & f.PanelSummaryResults.Visible
+                                         oneLogin = f.LabelTextLog1.Text & "|" & f.PanelSummaryResults.Visible & "|" & f.Panel2.Width
                                      End Sub)
         Try
             Run(myMenu, "MenuItem28_Click", Nothing, EventArgs.Empty)
@@ -50,7 +50,7 @@ Public Class LogTests
         ' Only the first test had a login, so its details are reported once.
         Assert.Equal(1, text.Split(New String() {"User details"}, StringSplitOptions.None).Length - 1)
         Assert.Equal("2|False", oneDetail)
-        Assert.Equal("Ann|True", oneLogin)
+        Assert.Equal("Ann|True|200", oneLogin)
     End Sub
 
     <Fact>
