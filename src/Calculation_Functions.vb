@@ -384,9 +384,9 @@ Module Calculation_Functions
                 x = dropfactors(Int(Rnd(1) * 7)) 'random drop factor
             Else
                 Do
-                    ' Only indices from 1 to UBound(DBIVFluids) - 1 are accepted.
+                    ' Only indices from 1 to UBound(DBIVFluids) are accepted.
                     nStartVolume = Int(Rnd(1) * UBound(DBIVFluids) + 1)
-                    If nStartVolume > 0 And nStartVolume < UBound(DBIVFluids) Then
+                    If nStartVolume > 0 And nStartVolume <= UBound(DBIVFluids) Then
                         passthrough = True
                     End If
                 Loop Until passthrough = True
@@ -531,8 +531,8 @@ Module Calculation_Functions
 
                     sText = sText & "The infusion has been going for " & c.longstring & ". "
                     Randomize()
-                    ' The remaining-volume fraction is the elapsed fraction moved up or down by 0
-                    ' to 0.04, so the remaining volume does not line up exactly with the elapsed
+                    ' The infused-volume fraction is the elapsed fraction moved up or down by 0
+                    ' to 0.04, so the volume infused does not line up exactly with the elapsed
                     ' time.
                     factordiv = Int(Rnd(1) * 5) / 100
                     g1 = Int(Rnd(1) * 2 + 1)
@@ -544,7 +544,7 @@ Module Calculation_Functions
                     End Select
                     ' For example, with 1 l over 480 minutes, an elapsed fraction of 0.4 (192
                     ' minutes) and an adjusted fraction of 0.37, Int gives 0. The rounded value
-                    ' 0.37 is then used and becomes 370 ml remaining. That leaves 630 ml to run
+                    ' 0.37 is then used and becomes 370 ml infused. That leaves 630 ml to run
                     ' over 288 minutes.
                     y = Int(d.value * factr)
                     If y < 1 Then
@@ -559,7 +559,7 @@ Module Calculation_Functions
                     ' millilitre inputs can be subtracted directly.
                     g2 = New metricNo(d.MetricConvert("m") - f.MetricConvert("m"), "m", "l", 1)
 
-                    sText = sText & f.longValue & " remains. "
+                    sText = sText & f.longValue & " has been infused. "
 
                     sText = sText & "What is the drip rate (drops / minute) required to ensure the infusion finishes on time?"
                     e = New timeinterval(0, b.minutesTotal - c.minutesTotal)
@@ -1474,7 +1474,7 @@ Module Calculation_Functions
                             End If
                             ansn = ansn & CalcFluid.help
 
-                            quest.answer = System.Math.Round(CalcFluid.value, 1)
+                            quest.answer = System.Math.Round(CalcFluid.value, 1, MidpointRounding.AwayFromZero)
                             Try
                                 If CStr(quest.answer) = "" Then
                                     ' Any unusable volume (empty, 0, under 0.2 or over 150)

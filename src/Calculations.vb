@@ -7,7 +7,7 @@ Public Class BMI
     Public Sub New(ByVal mass As metricNo, ByVal height As metricNo, ByVal subject As String)
         Dim kg As Double = mass.MetricConvert("k")
         Dim m As Double = height.MetricConvert("")
-        value = System.Math.Round(kg / (m * m), 1)
+        value = System.Math.Round(kg / (m * m), 1, MidpointRounding.AwayFromZero)
 
         help = "Body mass index = weight (kg) / (height (m) X height (m))" & vbCrLf & vbCrLf
         ' Weights in grams and heights in centimetres are first put into kilograms and metres.
@@ -30,7 +30,7 @@ Public Class CalculateTabletDose
     Public help1 As String = ""
     Public Sub New(ByVal required As metricNo, ByVal onHand As metricNo, ByVal drugName As String, ByVal x As String)
         Dim req As New metricNo(required.MetricConvert(onHand.prefix), onHand.prefix, onHand.suffix, 1)
-        value = System.Math.Round(req.value / onHand.value, 2)
+        value = System.Math.Round(req.value / onHand.value, 2, MidpointRounding.AwayFromZero)
 
         If required.prefixno <> onHand.prefixno Then
             help = "First convert the dose required to the unit of the dose on hand:" & vbCrLf & required.shortValue & " = " & req.shortValue & vbCrLf & vbCrLf
@@ -56,7 +56,7 @@ Public Class CalculateFluidDose
     Public Metricvalue As metricNo
     Public Sub New(ByVal required As metricNo, ByVal onHand As metricNo, ByVal volume As metricNo, ByVal drugName As String, ByVal x As String)
         Dim req As New metricNo(required.MetricConvert(onHand.prefix), onHand.prefix, onHand.suffix, 1)
-        value = System.Math.Round(req.value / onHand.value * volume.value, 2)
+        value = System.Math.Round(req.value / onHand.value * volume.value, 2, MidpointRounding.AwayFromZero)
         Metricvalue = New metricNo(value, volume.prefix, "l", 1)
 
         If required.prefixno <> onHand.prefixno Then
@@ -88,7 +88,7 @@ Public Class CalculateDropRate
         Dim total As Double
         last = 0
         If rate > 0 Then
-            value = System.Math.Round(drops / rate)
+            value = System.Math.Round(drops / rate, MidpointRounding.AwayFromZero)
             answerLong = New timeinterval(0, value).longstring
             help = "Time (minutes) =" & vbCrLf & leadspace("Volume (ml) X Drop factor", "Drops per minute", "", False, False) & vbCrLf
             help = help & leadspace(ml & " X " & dropFactor, CStr(rate), System.Math.Round(drops / rate, 2) & " minutes = " & answerLong, True, False)
@@ -101,7 +101,7 @@ Public Class CalculateDropRate
                 answerLong = "Error"
                 Exit Sub
             End If
-            value = System.Math.Round(drops / total)
+            value = System.Math.Round(drops / total, MidpointRounding.AwayFromZero)
             answerLong = value & " drops per minute"
             help = "Drops per minute =" & vbCrLf & leadspace("Volume (ml) X Drop factor", "Time (minutes)", "", False, False) & vbCrLf
             help = help & leadspace(ml & " X " & dropFactor, CStr(total), System.Math.Round(drops / total, 2) & " = " & answerLong, True, False)

@@ -98,7 +98,7 @@ Partial Class FormIncorrect
         'FormIncorrect
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(280, 176)
+        Me.ClientSize = New System.Drawing.Size(280, 232)
         Me.Controls.Add(Me.CheckBoxDontShowAgain)
         Me.Controls.Add(Me.LabelPromt)
         Me.Controls.Add(Me.ButtonOK)

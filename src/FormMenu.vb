@@ -247,8 +247,10 @@ Public Class FormMenu
         f2.showdialog()
         myMenu.Visible = True
         RandomQuestion = False
-        ' Puts back the selected list type after a shortcut or random test has changed QType.
+        ' Puts back the selected list type after a shortcut or random test has changed QType, and
+        ' unsets the shortcut's level so that a test started from the list asks every level.
         QType = lastMenuItemSelected
+        specificlevel = -1
 
         CheckBoxMakeAPicture.Checked = False
         CheckBoxHang.Checked = False

@@ -200,7 +200,11 @@ Public Class FormQuestionTemplate1
                     lblQuestion.Text = CurrentQuestion.text
 
                 Case questiontype.Clock
-                    If DCoptions.Steps = True And RandomQuestion = False Then
+                    If specificlevel > 0 Then
+                        CurrentQuestion = GenerateTwentyForHourConversion(specificlevel)
+                        lblQuestion.Text = CurrentQuestion.text
+                        name &= "24hr Clock - " & QD(QType).LevelDescription(specificlevel)
+                    ElseIf DCoptions.Steps = True And RandomQuestion = False Then
                         i = steptest()
 
                         CurrentQuestion = GenerateTwentyForHourConversion(i)
@@ -235,7 +239,11 @@ Public Class FormQuestionTemplate1
                     name &= "Fluid Dosages"
 
                 Case questiontype.Droprate
-                    If DCoptions.Steps = True And RandomQuestion = False Then
+                    If specificlevel > 0 Then
+                        CurrentQuestion = GenerateDropRate(specificlevel)
+                        lblQuestion.Text = CurrentQuestion.text
+                        name &= "Drop Rates - " & QD(QType).LevelDescription(specificlevel)
+                    ElseIf DCoptions.Steps = True And RandomQuestion = False Then
                         i = steptest()
                         CurrentQuestion = GenerateDropRate(i)
                         lblQuestion.Text = CurrentQuestion.text
@@ -805,9 +813,8 @@ endit:
     ''' <summary>
     ''' Scores the answer in txtAnswer. A question with text answers (abbreviations, clock times,
     ''' saved tests) is right when the answer matches one of them, ignoring case and outer spaces.
-    ''' Otherwise a number is right when it equals the numeric answer at the answer's own
-    ''' precision: both are rounded to as many decimals as the answer has (at most 15), so for
-    ''' 2.35 the answers 2.35, 2.350 and 2.349 are right and 2.4 is wrong.
+    ''' Otherwise a number is right when it equals the numeric answer, so for 2.35 the answers
+    ''' 2.35 and 2.350 are right and 2.349 and 2.4 are wrong.
     ''' An empty answer counts as passed when passing is allowed; it then goes the same way as a
     ''' wrong answer, which shows the correct one.
     ''' </summary>
@@ -826,11 +833,7 @@ endit:
         ElseIf IsAnswerANumber(given) Then
             ' The tolerance absorbs binary noise such as 0.30000000000000004.
             Dim tol As Double = 0.000000001 * System.Math.Max(1, System.Math.Abs(CurrentQuestion.answer))
-            i = 0
-            Do Until i = 15 Or System.Math.Abs(System.Math.Round(CurrentQuestion.answer, i) - CurrentQuestion.answer) <= tol
-                i += 1
-            Loop
-            ok = System.Math.Abs(System.Math.Round(CDbl(given), i) - System.Math.Round(CurrentQuestion.answer, i)) <= tol
+            ok = System.Math.Abs(CDbl(given) - CurrentQuestion.answer) <= tol
         End If
 
         ' The four score lists each keep their own count, so they are always filled together.

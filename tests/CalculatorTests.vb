@@ -41,13 +41,13 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
-    Public Sub DropRateGivesWholeDropsAndErrorWithoutTime()
+    Public Sub DropRateRoundsHalfADropUpAndErrorWithoutTime()
         Dim f As New FormCalculateDropRate : f.Show()
-        f.VolumeMls.Text = "500" : f.TimeHours.Text = "4" : f.DropFactor.Text = "20"
+        f.VolumeMls.Text = "425" : f.TimeHours.Text = "3" : f.TimeMinutes.Text = "20" : f.DropFactor.Text = "20"
         f.Button1.PerformClick()
-        Assert.Equal("42 drops per minute", f.txtAnswer.Text)
-        Assert.Contains("41.67", f.TextBoxHelp.Text)
-        f.TimeHours.Text = ""
+        Assert.Equal("43 drops per minute", f.txtAnswer.Text)
+        Assert.Contains("42.5", f.TextBoxHelp.Text)
+        f.TimeHours.Text = "" : f.TimeMinutes.Text = ""
         f.Button1.PerformClick()
         Assert.Equal("Error", f.txtAnswer.Text)
         f.TimeHours.Text = "x"

@@ -69,15 +69,15 @@ Public Class QuestionTests
     End Sub
 
     <Fact>
-    Public Sub NumbersCountAtTheAnswersPrecisionAndTextIgnoresCase()
+    Public Sub NumbersMustEqualTheAnswerAndTextIgnoresCase()
         Dim f As FormQuestionTemplate1 = StartTest(4)
         Try
             CurrentQuestion = New question
             CurrentQuestion.answer = 2.35
             Answer(f, CStr(2.35) & "0")
             CurrentQuestion = New question
-            CurrentQuestion.answer = 2.35
-            Answer(f, CStr(2.4))
+            CurrentQuestion.answer = 15
+            Answer(f, CStr(15.4))
             CurrentQuestion = New question
             CurrentQuestion.answer = 1430
             CurrentQuestion.answers(1) = "2:30 PM"
@@ -110,6 +110,71 @@ Public Class QuestionTests
             Assert.True(q.answer > 1)
             Assert.NotEqual("", q.help(1))
         Next
+    End Sub
+
+    ' 24 hour answers may end in h or hours, as the accepted spellings list them.
+    <Fact>
+    Public Sub TwentyFourHourAnswerMayEndInHours()
+        Dim f As FormQuestionTemplate1 = StartTest(2)
+        Try
+            For Each unit As String In New String() {" hours", " h"}
+                CurrentQuestion = GenerateTwentyForHourConversion(3)
+                Answer(f, CurrentQuestion.answers(2) & unit)
+            Next
+            Assert.Equal("True", Score.Correct(1))
+            Assert.Equal("True", Score.Correct(2))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ' A level chosen on the Tests menu is the level asked.
+    <Fact>
+    Public Sub MenuLevelIsAskedForTheClockAndDropRates()
+        InitialiseProgram()
+        DCoptions.OnCompletionShowResults = False
+        Dim asked As New List(Of String)
+        myMenu.Show()
+        Try
+            For Each item As MenuItem In New MenuItem() {myMenu.MenuItem37, myMenu.MenuItem46}
+                WhenShown(Of FormQuestionTemplate1)(Sub(f) asked.Add(f.Text & "|" & f.lblQuestion.Text))
+                item.PerformClick()
+            Next
+        Finally
+            myMenu.Hide()
+        End Try
+        Assert.StartsWith("24hr Clock - " & QD(2).LevelDescription(2) & "|Write ", asked(0))
+        Assert.Contains(" hours in 12 hour time", asked(0))
+        Assert.StartsWith("Drop Rates - " & QD(7).LevelDescription(2) & "|", asked(1))
+        Assert.Contains("The infusion has been going for", asked(1))
+        Assert.Equal(-1, specificlevel)
+    End Sub
+
+    ' With one fluid in the database, which sorts last, drop rates ask that fluid.
+    <Fact>
+    Public Sub DropRatesAskTheLastFluidWhenItIsTheOnlyOne()
+        InitialiseProgram()
+        Dim last As IVFluid = DBIVFluids(UBound(DBIVFluids))
+        ReDim Preserve DBIVFluids(1)
+        DBIVFluids(1) = last
+        Try
+            Dim asking = Threading.Tasks.Task.Run(Function() GenerateDropRate(1))
+            Assert.True(asking.Wait(10000))
+            Assert.Contains(last.name, asking.Result.text)
+        Finally
+            InitialiseProgram()
+        End Try
+    End Sub
+
+    ' The amount named in a remaining-volume question is what has been infused: the solution
+    ' subtracts it from the prescribed volume.
+    <Fact>
+    Public Sub RemainingVolumeQuestionSaysWhatHasBeenInfused()
+        InitialiseProgram()
+        Dim q As question = GenerateDropRate(2)
+        Dim working = Text.RegularExpressions.Regex.Match(q.help(1), "Volume to infuse = (.+) - (.+) = ")
+        Assert.True(working.Success)
+        Assert.Contains(" " & working.Groups(2).Value & " has been infused. ", q.text)
     End Sub
 
     <Fact>
