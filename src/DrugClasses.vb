@@ -506,12 +506,12 @@ End Class
 End Class
 
 ''' <summary>
-''' The browser is created once per instance and reused, so Description and DirectoryPath carry
+''' The browser is created once per instance and reused, so Description and SelectedPath carry
 ''' over between calls.
 ''' </summary>
 Public Class FolderDialog
     Inherits System.Windows.Forms.Design.FolderNameEditor
-    Private fDialog As FolderNameEditor.FolderBrowser = New FolderNameEditor.FolderBrowser()
+    Private fDialog As FolderBrowserDialog = New FolderBrowserDialog()
     ''' <summary>
     ''' Returns the DialogResult boxed as Object, not the chosen folder; read Path after it
     ''' returns OK. The method takes no arguments, so it sits beside the base class's EditValue
@@ -530,7 +530,7 @@ Public Class FolderDialog
     ''' </summary>
     Public ReadOnly Property Path() As Object
         Get
-            Path = fDialog.DirectoryPath
+            Path = fDialog.SelectedPath
         End Get
     End Property
 End Class

@@ -198,12 +198,12 @@ Partial Class FormMenu
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem3, Me.MenuItem11, Me.MenuItem12, Me.MenuItem14})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem3, Me.MenuItem11, Me.MenuItem12, Me.MenuItem13, Me.MenuItem14})
         '
         'MenuItem1
         '
         Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem49, Me.MenuItem48, Me.MenuItem33, Me.MenuItem2, Me.MenuItem22})
+        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem49, Me.MenuItem48, Me.MenuItem33})
         Me.MenuItem1.Text = "&File"
         '
         'MenuItem49
@@ -221,16 +221,6 @@ Partial Class FormMenu
         Me.MenuItem33.Index = 2
         Me.MenuItem33.Text = "Test &properties..."
         Me.MenuItem33.Visible = False
-        '
-        'MenuItem2
-        '
-        Me.MenuItem2.Index = 3
-        Me.MenuItem2.Text = "-"
-        '
-        'MenuItem22
-        '
-        Me.MenuItem22.Index = 4
-        Me.MenuItem22.Text = "&Options..."
         '
         'MenuItem3
         '
@@ -375,24 +365,8 @@ Partial Class FormMenu
         'MenuItem12
         '
         Me.MenuItem12.Index = 3
-        Me.MenuItem12.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem27, Me.MenuItem28, Me.MenuItem13})
-        Me.MenuItem12.Text = "T&ools"
-        '
-        'MenuItem27
-        '
-        Me.MenuItem27.Index = 0
-        Me.MenuItem27.Text = "Test &creator..."
-        '
-        'MenuItem28
-        '
-        Me.MenuItem28.Index = 1
-        Me.MenuItem28.Text = "&Results..."
-        '
-        'MenuItem13
-        '
-        Me.MenuItem13.Index = 2
-        Me.MenuItem13.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem15, Me.MenuItem16, Me.MenuItem18})
-        Me.MenuItem13.Text = "&Databases"
+        Me.MenuItem12.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem15, Me.MenuItem16, Me.MenuItem18})
+        Me.MenuItem12.Text = "&Databases"
         '
         'MenuItem15
         '
@@ -409,9 +383,35 @@ Partial Class FormMenu
         Me.MenuItem18.Index = 2
         Me.MenuItem18.Text = "&IV fluids"
         '
+        'MenuItem13
+        '
+        Me.MenuItem13.Index = 4
+        Me.MenuItem13.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem27, Me.MenuItem28, Me.MenuItem2, Me.MenuItem22})
+        Me.MenuItem13.Text = "T&ools"
+        '
+        'MenuItem27
+        '
+        Me.MenuItem27.Index = 0
+        Me.MenuItem27.Text = "Test &creator..."
+        '
+        'MenuItem28
+        '
+        Me.MenuItem28.Index = 1
+        Me.MenuItem28.Text = "&Results..."
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Index = 2
+        Me.MenuItem2.Text = "-"
+        '
+        'MenuItem22
+        '
+        Me.MenuItem22.Index = 3
+        Me.MenuItem22.Text = "&Options..."
+        '
         'MenuItem14
         '
-        Me.MenuItem14.Index = 4
+        Me.MenuItem14.Index = 5
         Me.MenuItem14.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem30, Me.MenuItem31, Me.MenuItem50, Me.MenuItem29, Me.MenuItem32})
         Me.MenuItem14.Text = "&Help"
         '

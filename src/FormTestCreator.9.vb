@@ -601,14 +601,14 @@ Partial Public Class FormTestCreator
 
     Private Sub ListViewPrompt_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewPrompt.SelectedIndexChanged
         Dim i As Integer
+        ' -1 until the loop finds a selected prompt, so a removed prompt's index is not read.
+        selectedprompt = -1
         For i = 0 To ListViewPrompt.Items.Count - 1
             If ListViewPrompt.Items(i).Selected = True Then
                 selectedprompt = i
                 Exit For
             End If
         Next
-        ' The loop never sets selectedprompt below 0, so the Else branch runs only when it already
-        ' holds -1.
         If selectedprompt > -1 Then
             ButtonDeletePrompt.Enabled = True
             TextBoxPrompt.Text = ListViewPrompt.Items(selectedprompt).Text

@@ -180,6 +180,25 @@ Public Class CreatorTests
     End Sub
 
     <Fact>
+    Public Sub DeletingTheLastLoginPromptKeepsTheOthers()
+        Dim f As FormTestCreator = NewCreator()
+        f.TabControl2.SelectedTab = f.TabPage10
+        Application.DoEvents()
+        For Each prompt As String In New String() {"Name", "Student number", "Ward"}
+            f.TextBoxPrompt.Text = prompt
+            Run(f, "ButtonAddPrompt_Click")
+        Next
+        f.ListViewPrompt.Items(2).Selected = True
+        Assert.Equal("Ward", f.TextBoxPrompt.Text)
+        Run(f, "ButtonDeletePrompt_Click")
+        Dim left As String() = f.ListViewPrompt.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()
+        Dim canDelete As Boolean = f.ButtonDeletePrompt.Enabled
+        f.Dispose()
+        Assert.Equal(New String() {"Name", "Student number"}, left)
+        Assert.False(canDelete)
+    End Sub
+
+    <Fact>
     Public Sub PrintReadyTextHoldsTheQuestionsAndTheAnswerKey()
         Dim f As FormTestCreator = NewCreator()
         AddPadQuestion(f)

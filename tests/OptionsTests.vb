@@ -47,6 +47,15 @@ Public Class OptionsTests
         End Try
     End Sub
 
+    ' A menu item opens when it and every menu above it are visible.
+    Private Shared Function Reachable(ByVal item As MenuItem) As Boolean
+        Do While item IsNot Nothing
+            If Not item.Visible Then Return False
+            item = TryCast(item.Parent, MenuItem)
+        Loop
+        Return True
+    End Function
+
     <Fact>
     Public Sub GamesAndHideOptionsShowOnTheMenuAfterRefreshList()
         InitialiseProgram()
@@ -66,12 +75,55 @@ Public Class OptionsTests
             Assert.False(myMenu.CheckBoxHang.Visible)
             Assert.False(myMenu.CheckBoxMakeAPicture.Visible)
             Assert.False(myMenu.LinkLabelOption.Visible)
-            Assert.False(myMenu.MenuItem13.Visible)
+            ' Options, the test creator and the results leave the menu; the databases stay.
+            For Each item As MenuItem In New MenuItem() {myMenu.MenuItem22, myMenu.MenuItem27, myMenu.MenuItem28}
+                Assert.False(Reachable(item), item.Text)
+            Next
+            Assert.True(Reachable(myMenu.MenuItem15))
+            DCoptions = New Options
+            refresh.Invoke(myMenu, Nothing)
+            For Each item As MenuItem In New MenuItem() {myMenu.MenuItem22, myMenu.MenuItem27, myMenu.MenuItem28}
+                Assert.True(Reachable(item), item.Text)
+            Next
         Finally
             File.Delete(OptionsFile)
             DCoptions = New Options
             refresh.Invoke(myMenu, Nothing)
             myMenu.Hide()
+        End Try
+    End Sub
+
+    ' Browse... on the Files tab opens a folder dialog; the folder chosen fills the box and OK saves it.
+    <Fact>
+    Public Sub BrowseFillsTheFolderThatOkSaves()
+        DCoptions = New Options
+        optiontab = 7
+        Dim tick As New Timer With {.Interval = 50}
+        AddHandler tick.Tick, Sub()
+                                  For Each d As Form In Application.OpenForms
+                                      Dim tree As TreeView = d.Controls.OfType(Of TreeView)().FirstOrDefault()
+                                      If tree IsNot Nothing Then
+                                          tick.Stop()
+                                          tree.SelectedNode = tree.Nodes(0).Nodes(0)
+                                          d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                          Exit Sub
+                                      End If
+                                  Next
+                              End Sub
+        Dim f As New FormTestOptions
+        Try
+            f.Show()
+            tick.Start()
+            f.ButtonBrowse.PerformClick()
+            Dim home As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+            Assert.Equal(home, f.TextBoxAlternativeDirectory.Text)
+            f.ButtonOK.PerformClick()
+            Assert.Equal(home, loadoptions().AlternativeDirectory)
+        Finally
+            tick.Dispose()
+            File.Delete(OptionsFile)
+            DCoptions = New Options
+            optiontab = 1
         End Try
     End Sub
 

@@ -1,12 +1,14 @@
+Imports System.IO
 Imports System.Reflection
 
 Public Class RegistrationTests
-    ' A wrong key must not register the copy. Every path of ButtonRegisterNow_Click past its first click
-    ' ends in a MsgBox (refusal, thanks or a missing field), which would block an unattended run, so
-    ' only the first click goes through the handler; the refusal is checked on what the handler
-    ' compares: the key built from the form's own fields against the three boxes joined with "-".
+    ' Wrong details through the Register button: the refusal box shows, the copy stays
+    ' unregistered and no registration file is written. The first click only shows the
+    ' registration panel.
     <Fact>
     Public Sub WrongKeyIsRefused()
+        Registered = New Registration
+        Dim regfile As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "DrugCalcsRegistration.dat")
         Dim f As New FormRegistration
         f.timeroff = True
         f.Show()
@@ -29,18 +31,28 @@ Public Class RegistrationTests
         f.TextBoxReg2.Text = "5678"
         f.TextBoxReg3.Text = "9012"
         Assert.Equal("never", f.ComboBoxExpires.Text)
-        Dim r As New Registration
-        r.RegistrationName = f.TextBoxRegName.Text
-        r.NumberOfUsers = CInt(f.TextBoxNumberOfUsers.Text)
-        r.RegistrationYear = 0
-        r.RegistrationType = f.ComboBoxTypeOfLicense.SelectedIndex
-        Dim typed As String = f.TextBoxReg1.Text & "-" & f.TextBoxReg2.Text & "-" & f.TextBoxReg3.Text
-        Assert.NotEqual(typed, r.GetRegistrationString())
-
-        ' The licence index is part of the key: the same details under another type give another key.
-        Dim other As String = r.GetRegistrationString()
-        r.RegistrationType = 2
-        Assert.NotEqual(other, r.GetRegistrationString())
+        ' Closes each message box the handler shows, keeping its text.
+        Dim boxes As New List(Of String)
+        Dim tick As New Timer With {.Interval = 50}
+        AddHandler tick.Tick, Sub()
+                                  For Each box As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                      If box.GetType().Name = "MessageBoxForm" Then
+                                          boxes.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                          box.Close()
+                                      End If
+                                  Next
+                              End Sub
+        tick.Start()
+        Try
+            f.ButtonRegisterNow.PerformClick()
+        Finally
+            tick.Dispose()
+        End Try
+        Assert.Single(boxes)
+        Assert.StartsWith("I was unable to register you", boxes(0))
+        Assert.False(Registered.Registered)
+        Assert.False(File.Exists(regfile))
+        Assert.True(f.Visible)
         f.Close()
     End Sub
 
