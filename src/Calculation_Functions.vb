@@ -774,6 +774,8 @@ Module Calculation_Functions
 
                             If DBDrug(CInt(h)).No_of_instructions > 0 Then
                                 PrescriptionInstructions = DBDrug(h)(dQdose)
+                            Else
+                                PrescriptionInstructions = ""
                             End If
 
                             If DCoptions.UnitLength = 1 Then
@@ -1069,6 +1071,8 @@ Module Calculation_Functions
                             dQdose = Int(Rnd(1) * DBDrug(CInt(h)).No_of_instructions) + 1
                             If DBDrug(CInt(h)).No_of_instructions > 0 Then
                                 PrescriptionInstructions = DBDrug(h)(dQdose)
+                            Else
+                                PrescriptionInstructions = ""
                             End If
 
                             If DCoptions.UnitLength = 1 Then
@@ -1139,8 +1143,9 @@ Module Calculation_Functions
 
                     If myquest.answer > 20 Or myquest.answer < 0.1 Then passthrough = False
 
-                    ' The check is skipped when h is beyond the end of DBDrug.
-                    If h <= UBound(DBDrug) Then
+                    ' Only a drug question (the one with a prescription pad) holds a drug index in h;
+                    ' in a generic one h is the stock strength.
+                    If myquest.QuestionEffect_Prescription_Pad = True And h <= UBound(DBDrug) Then
                         If myquest.answer = DBDrug(CInt(h)).Dose Then passthrough = False
                         If myquest.answer = DBDrug(CInt(h)).DoseIn Then passthrough = False
                         myquest.Picture = DBDrug(CInt(h)).Picture
@@ -1275,6 +1280,7 @@ Module Calculation_Functions
 
         Dim sContainer As String
         Dim CalcFluid As CalculateFluidDose
+        Dim CalcTablet As CalculateTabletDose
         Dim sweight As String
         Dim macrounit As String
         Dim svalue As String
@@ -1296,6 +1302,7 @@ Module Calculation_Functions
         IsSolid = False
         Do
             svalue = sweight
+            extr = False
             macrounit = "weight"
             suf = ""
             Select Case i
@@ -1306,6 +1313,9 @@ Module Calculation_Functions
                     dkg = New metricNo(1, "m", "g", 1)
                     du = Int(Rnd() * 3)
                     currentdrugname = "A drug"
+                    ' On hand as in the generic fluid questions: 50 to 400 mg in 1 to 3 ml.
+                    nDose = New metricNo((Int(Rnd(1) * 8) + 1) * 50, "m", "g", 1)
+                    nDoseIn = New metricNo(Int(Rnd(1) * 3) + 1, "m", "l", 1)
                 Case -1
                 Case Else
                     Dim w As Integer
@@ -1378,7 +1388,7 @@ Module Calculation_Functions
                 metricB = bkg
             Else
                 ' For the generic drug, Int(Rnd * 49) * 1 + 1 gives 1 to 49 mg per kg.
-                micro = Int(Rnd() * masstoround2) * dkg.value + bkg.value
+                micro = Int(Rnd() * masstoround2) * dkg.value + bkg.MetricConvert(dkg.prefix)
                 metricB = New metricNo(micro, dkg.prefix, "g", 1)
             End If
 
@@ -1428,9 +1438,12 @@ Module Calculation_Functions
                 Case 2
                     If IsSolid = True Then
 
-                        sContainer = "On hand you have " & nDose.shortValue & " " & sDoseForm & "s."
+                        sContainer = "On hand you have " & nDose.shortValue & " " & sDoseForm & "s. "
                         ansn = ansn & sContainer
                         sps = sps & sContainer & vbCrLf & vbCrLf
+                        newhelp1 = "How many " & LCase(sDoseForm) & "s will you give in a single dose?"
+                        ansn = ansn & newhelp1 & vbCrLf & vbCrLf
+                        sps = sps & newhelp1
                     Else
                         sContainer = "On hand you have " & nDose.shortValue & " in " & nDoseIn.shortValue & " " & sDoseForm & ". "
                         ansn = ansn & sContainer
@@ -1462,7 +1475,12 @@ Module Calculation_Functions
                     End If
                     Select Case IsSolid
                         Case True
-                            Exit Select
+                            ansn = ansn & vbCrLf & vbCrLf
+                            CalcTablet = New CalculateTabletDose(metricD, nDose, currentdrugname, "")
+                            newhelp2 = ansn & CalcTablet.help1
+                            ansn = ansn & CalcTablet.help
+                            quest.answer = CalcTablet.value
+                            Exit Do
                         Case Else
                             ansn = ansn & vbCrLf & vbCrLf
                             ansn = ansn & "Now use the result in the formula to calculate fluid dosages" & vbCrLf & vbCrLf

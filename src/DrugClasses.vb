@@ -176,7 +176,7 @@ Imports System.xml
             ' Uses the same DoseIn > 0 test as IsSolid, so the volume part appears only for
             ' drugs that are not solid.
             If pDoseIn > 0 Then
-                ExtendedName = ExtendedName & " in" & pDoseIn & " " & pDoseInPrefix & "l" & pDoseForm
+                ExtendedName = ExtendedName & " in " & pDoseIn & " " & pDoseInPrefix & "l " & pDoseForm
             Else
                 ExtendedName = ExtendedName & " " & pDoseForm
             End If

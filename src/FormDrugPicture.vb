@@ -28,7 +28,7 @@ Public Class FormDrugPicture
     Private Sub ButtonBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBrowse.Click
         If OpenFileDialog1.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         ' SaveDrug keeps only the file name, so the picture is copied into the working folder, where
-        ' the databases are saved and the questions look for it.
+        ' the questions look for it.
         picture = shortname(OpenFileDialog1.FileName)
         If System.IO.Path.GetFullPath(picture) <> System.IO.Path.GetFullPath(OpenFileDialog1.FileName) Then
             System.IO.File.Copy(OpenFileDialog1.FileName, picture, True)

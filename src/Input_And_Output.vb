@@ -25,13 +25,15 @@ Module Input_And_Output
         pathroot = Input_And_Output.pathroot(Application.ExecutablePath) & "/"
         Dim t
         Dim n As Integer = 0
+        Dim fs As Stream
 
         Try
             'UNDERSTANDING A STREAM. A STREAM IS A DATA BITE This must be treated in a sequential way
             If filename = "" Then filename = DCOPtions.FileName_Drugs
-            Dim fs As Stream = File.OpenRead(pathroot & filename)
+            fs = File.OpenRead(pathroot & filename)
             'Create New BinaryFOrmatter
             Dim formatter As New BinaryFormatter
+            formatter.Binder = New SavedTypesBinder
             DBDrugAuthor = formatter.Deserialize(fs)
             Dim f2 As Object = CInt(formatter.Deserialize(fs))
             If f2 = 0 Then
@@ -80,7 +82,9 @@ Module Input_And_Output
             fs.Close()
         Catch
             MsgBox("Error loading " & filename & Err.Description)
+            If Not fs Is Nothing Then fs.Close()
             ReDim DBDrug(0)
+            ReDim DrugSolid(0) : ReDim DrugFluid(0) : ReDim DrugKg(0)
         End Try
     End Sub
     Function SaveDrug(ByVal fileName As String)
@@ -88,7 +92,7 @@ Module Input_And_Output
         Try
 
             Dim n As Integer = UBound(DBDrug)
-            Dim fsd As Stream = System.IO.File.Create(fileName)
+            Dim fsd As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & fileName)
             Dim formatter As New BinaryFormatter
             Dim f
             DBDrugAuthor.Author = "Drug Calcs User"
@@ -122,6 +126,7 @@ Module Input_And_Output
             Dim fs As Stream = File.OpenRead(pathroot & filename)
             'Create New BinaryFOrmatter
             Dim formatter As New BinaryFormatter
+            formatter.Binder = New SavedTypesBinder
             DBAbbAuthor = formatter.Deserialize(fs)
             Dim h As Object = CInt(formatter.Deserialize(fs))
             If h = 0 Then fs.Close() : Exit Sub
@@ -141,7 +146,7 @@ Module Input_And_Output
         If filename = "" Then filename = DCOPtions.FileName_Abbreviations
         Try
             Dim h As Integer = UBound(DBAbbreviations)
-            Dim fs As Stream = System.IO.File.Create(filename)
+            Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & filename)
             Dim formatter As New BinaryFormatter
             Dim f
             DBAbbAuthor.Author = "Drug Calcs User"
@@ -171,6 +176,7 @@ Module Input_And_Output
             Dim fs As Stream = File.OpenRead(pathroot & filename)
             'Create New BinaryFOrmatter
             Dim formatter As New BinaryFormatter
+            formatter.Binder = New SavedTypesBinder
             DBFluidAuthor = formatter.Deserialize(fs)
             Dim h As Object = CInt(formatter.Deserialize(fs))
             If h = 0 Then fs.Close() : Exit Sub
@@ -189,7 +195,7 @@ Module Input_And_Output
         If fileName = "" Then fileName = DCOPtions.FileName_IVFluids
         Try
             Dim h As Integer = UBound(DBIVFluids)
-            Dim fs As Stream = System.IO.File.Create(fileName)
+            Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & fileName)
             Dim formatter As New BinaryFormatter
             Dim f
 
@@ -265,10 +271,11 @@ Module Input_And_Output
         ' Loads the passed file path containg 
         ' previously serialized data using 
         ' Soap formatting.
+        Dim strm As FileStream
         Try
             ' Create a new stream specifying read access 
             ' to the file at path.
-            Dim strm As New FileStream(path, FileMode.Open)
+            strm = New FileStream(path, FileMode.Open)
             ' Create a new StreamingContext using our
             ' enumerated mode.
             Dim strmContext As New _
@@ -284,6 +291,7 @@ Module Input_And_Output
             ' Clean up resources by closing the stream.
             strm.Close()
         Catch x As Exception
+            If Not strm Is Nothing Then strm.Close()
             ' Provide the user with some feedback.
             MsgBox( _
             Err.Number.ToString() & _
@@ -295,6 +303,7 @@ Module Input_And_Output
         Dim f As Integer
         Dim qText As question
         Dim formatter As New BinaryFormatter
+        formatter.Binder = New SavedTypesBinder
         Dim goon As String
         Dim fs As Stream = File.OpenRead(path)
         Dim n As Integer
@@ -316,6 +325,7 @@ Module Input_And_Output
             fs.Close()
             Return True
         Catch
+            fs.Close()
             MsgBox("Main Compilation: I am sorry I could not load the test (" & path & " " & goon & "): " & Err.Description)
             Return False
         End Try
@@ -324,10 +334,12 @@ Module Input_And_Output
 
         Dim loadit As Boolean = True
         Dim formatter As New BinaryFormatter
+        formatter.Binder = New SavedTypesBinder
 
-        Dim fs As Stream = File.OpenRead(path)
+        Dim fs As Stream
         Dim n As Integer
         Try
+            fs = File.OpenRead(path)
             qtype = formatter.Deserialize(fs)
             qtype.FileName = path
             n = formatter.Deserialize(fs)
@@ -337,7 +349,7 @@ Module Input_And_Output
         Catch
             LoadQType = False
         End Try
-        fs.Close()
+        If Not fs Is Nothing Then fs.Close()
     End Function
     Sub saveoptionstodisk(ByVal options As Options)
         Dim formatter As New BinaryFormatter
@@ -425,11 +437,13 @@ Module Input_And_Output
         Dim r As Integer
         Dim w As scorepad
         Dim formatter As New BinaryFormatter
+        Dim fs As FileStream
+        formatter.Binder = New SavedTypesBinder
         r = 1
         ReDim test1(1)
         test1(1) = New scorepad
         Try
-            Dim fs As FileStream = New FileStream(FileName, FileMode.Open)
+            fs = New FileStream(FileName, FileMode.Open)
 
             Do While fs.Position < fs.Length 'do while more data remains in stream
                 w = formatter.Deserialize(fs)
@@ -441,6 +455,7 @@ Module Input_And_Output
             fs.Close()
             Return True
         Catch
+            If Not fs Is Nothing Then fs.Close()
             MsgBox("That file is not a valid log file")
             Return False
         End Try
@@ -477,6 +492,7 @@ Module Input_And_Output
             Next
             fsd.Close()
         Catch
+            fsd.Close()
             MsgBox("I am sorry I could not save the test (" & goon & "): " & Err.Description)
         End Try
     End Sub
@@ -567,7 +583,7 @@ Module Input_And_Output
         End Try
         If DCOPtions.AlternativeDirectory <> "" Then
             Try
-                files = Directory.GetFiles(DCOPtions.AlternativeDirectory)
+                files = Directory.GetFiles(DCOPtions.AlternativeDirectory, "*.dct")
                 For Each testname In files
                     item = New questtypeEx
                     If LoadQType(testname, item) = loadit Then
@@ -599,3 +615,19 @@ Module Input_And_Output
         End If
     End Function
 End Module
+
+''' <summary>
+''' Lets a BinaryFormatter build only the classes the program saves and the System types they
+''' hold, so a test, log or database from someone else can construct nothing else.
+''' </summary>
+Class SavedTypesBinder
+    Inherits SerializationBinder
+    Shared known() As Type = {GetType(questtypeEx), GetType(Options), GetType(SplashScreen), GetType(question), GetType(scorepad), GetType(Drug), GetType(IVFluid), GetType(Abbreviation), GetType(Authorship), GetType(Integer), GetType(Color), GetType(Bitmap)}
+    Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+        Dim t As Type
+        For Each t In known
+            If t.FullName = typeName And New System.Reflection.AssemblyName(assemblyName).Name = t.Assembly.GetName().Name Then Return t
+        Next
+        Throw New SerializationException(typeName & " is not a type the program saves")
+    End Function
+End Class

@@ -232,7 +232,7 @@ Public Class metricNo
             tempval = metstr & " = " & cvalue * MetricMultiplicationFactor(cfactor) / MetricMultiplicationFactor(loopvar) & " " & (MetricPrefix(DCoptions.UnitLength, loopvar) & MetricSuffix(DCoptions.UnitLength, cbaseno))
         Catch
             ' On any exception the error is shown and Nothing is returned.
-            MsgBox(Err)
+            MsgBox(Err.Description)
         End Try
         Return tempval
     End Function
@@ -254,7 +254,7 @@ Public Class metricNo
             If DCoptions.UnitLength = 1 Then metstr = longValue Else metstr = shortValue
             tempval = cvalue * MetricMultiplicationFactor(cfactor) / MetricMultiplicationFactor(loopvar) & " " & (MetricPrefix(DCoptions.UnitLength, loopvar) & MetricSuffix(DCoptions.UnitLength, cbaseno))
         Catch
-            MsgBox(Err)
+            MsgBox(Err.Description)
         End Try
         Return tempval
     End Function
@@ -305,11 +305,9 @@ Public Class metricNo
             tempval = tempval + (wrap & cvalue & " ") & (MetricPrefix(ptype, cfactor) & MetricSuffix(ptype, cbaseno))
             If cvalue > 1 Then tempval = (tempval & "s")
             tempval = tempval + (" X " & MetricMultiplicationFactor(cfactor))
-            ' MetricConvert takes a String, so 6 becomes "6", which matches no prefix. The lookup
-            ' falls back to index 6 and returns the value in base units, and also sets cerror.
-            ' Example: 2 kg gives 2 * 1000 / 1 = 2000.
-            tempval = tempval + (" = " & MetricConvert(6) & " ") & MetricSuffix(ptype, cbaseno)
-            If MetricConvert(6) > 1 Then tempval = (tempval & "s")
+            ' MetricConvert("") gives the value in base units. Example: 2 kg gives 2 * 1000 / 1 = 2000.
+            tempval = tempval + (" = " & MetricConvert("") & " ") & MetricSuffix(ptype, cbaseno)
+            If MetricConvert("") > 1 Then tempval = (tempval & "s")
             tempval = tempval + ("" & vbCrLf & "Now convert from the base unit to the conversion unit (")
             tempval = (tempval & MetricPrefix(ptype, loopvar)) + (MetricSuffix(ptype, cbaseno) & "s)-") & vbCrLf
 
@@ -317,28 +315,28 @@ Public Class metricNo
             tempval = tempval + (" = " & (1 / MetricMultiplicationFactor(loopvar)) & " ") & MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno)
             If (1 / MetricMultiplicationFactor(loopvar)) > 1 Then tempval = (tempval & "s")
             tempval = (tempval & vbCrLf)
-            tempval = tempval + (MetricConvert(6) & " ")
+            tempval = tempval + (MetricConvert("") & " ")
             tempval = (tempval & MetricSuffix(ptype, cbaseno))
-            If MetricConvert(6) > 1 Then tempval = (tempval & "s")
+            If MetricConvert("") > 1 Then tempval = (tempval & "s")
             tempval = (tempval & (" X " & (1 / MetricMultiplicationFactor(loopvar)) & " = "))
 
-            tempval = tempval + ((1 / MetricMultiplicationFactor(loopvar) * MetricConvert(6)) & " ") & MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno)
-            If (1 / MetricMultiplicationFactor(loopvar) * MetricConvert(6)) > 1 Then tempval = (tempval & "s")
+            tempval = tempval + ((1 / MetricMultiplicationFactor(loopvar) * MetricConvert("")) & " ") & MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno)
+            If (1 / MetricMultiplicationFactor(loopvar) * MetricConvert("")) > 1 Then tempval = (tempval & "s")
             tempval = tempval + (wrap & cvalue & " ") & (MetricPrefix(ptype, cfactor) & MetricSuffix(ptype, cbaseno))
             If cvalue > 1 Then tempval = (tempval & "s")
-            tempval = tempval + (" = " & (1 / MetricMultiplicationFactor(loopvar) * MetricConvert(6)) & " ") & MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno)
-            If (1 / MetricMultiplicationFactor(loopvar) * MetricConvert(6)) > 1 Then tempval = (tempval & "s")
+            tempval = tempval + (" = " & (1 / MetricMultiplicationFactor(loopvar) * MetricConvert("")) & " ") & MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno)
+            If (1 / MetricMultiplicationFactor(loopvar) * MetricConvert("")) > 1 Then tempval = (tempval & "s")
 
             'Outer else
         Else
             ' The source is already in the base unit, so one step is written.
-            tempval = (tempval & ("1 " & MetricPrefix(ptype, 6) & MetricSuffix(ptype, cbaseno)) & (" = " & MetricMultiplicationFactor(loopvar) & " ")) & MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno)
-            If MetricMultiplicationFactor(loopvar) > 1 Then tempval = (tempval & "s")
+            tempval = (tempval & ("1 " & MetricPrefix(ptype, 6) & MetricSuffix(ptype, cbaseno)) & (" = " & (1 / MetricMultiplicationFactor(loopvar)) & " ")) & MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno)
+            If (1 / MetricMultiplicationFactor(loopvar)) > 1 Then tempval = (tempval & "s")
             tempval = (tempval & (wrap & cvalue & " ")) & MetricPrefix(ptype, cfactor) & MetricSuffix(ptype, cbaseno)
             If cvalue > 1 Then tempval = (tempval & "s")
             tempval = tempval + ((" = " & cvalue) + " ") & MetricPrefix(ptype, cfactor) & MetricSuffix(ptype, cbaseno)
             If cvalue > 1 Then tempval = (tempval & "s")
-            tempval = tempval + (" X " & MetricMultiplicationFactor(loopvar))
+            tempval = tempval + (" X " & (1 / MetricMultiplicationFactor(loopvar)))
             tempval = tempval + (" = " & MetricConvert(fprefix) & " ") & (MetricPrefix(ptype, loopvar) & MetricSuffix(ptype, cbaseno))
             If MetricConvert(fprefix) > 1 Then tempval = (tempval & "s")
         End If
@@ -388,12 +386,12 @@ Public Class metricNo
             End If
             tempval = (tempval & (cvalue & " ")) & (MetricPrefix(ptype, cfactor) & MetricSuffix(ptype, cbaseno))
             If cvalue > 1 Then tempval = (tempval & "s")
-            ' Same fallback as above: the value in base units is divided by the target factor.
-            ' Example: 2 kg to mg gives 2000 / 0.001 = 2000000.
-            tempval = tempval + (" = " & (1 / MetricMultiplicationFactor(loopvar) * MetricConvert(6)) & " ")
+            ' The value in base units is divided by the target factor. Example: 2 kg to mg gives
+            ' 2000 / 0.001 = 2000000.
+            tempval = tempval + (" = " & (1 / MetricMultiplicationFactor(loopvar) * MetricConvert("")) & " ")
             tempval = tempval + MetricPrefix(ptype, loopvar)
             tempval = tempval + MetricSuffix(ptype, cbaseno)
-            If 1 / MetricMultiplicationFactor(loopvar) * MetricConvert(6) > 1 Then tempval = (tempval & "s")
+            If 1 / MetricMultiplicationFactor(loopvar) * MetricConvert("") > 1 Then tempval = (tempval & "s")
             Return tempval
         Catch
         End Try

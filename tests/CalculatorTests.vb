@@ -95,6 +95,10 @@ Public Class CalculatorTests
         f.Button1.PerformClick()
         Assert.Equal("1.5 gram = 1500 milligram", f.txtAnswer.Text)
         Assert.True(f.Button2.Visible)
+        ' The step-by-step page multiplies by the milligrams in a gram.
+        f.Button2.PerformClick()
+        Assert.Contains("1 gram = 1000 milligrams", f.TextBoxHelp.Text)
+        Assert.Contains(" X 1000 = 1500 milligrams", f.TextBoxHelp.Text)
         f.TextBoxConvertNumber.Text = ""
         f.Button1.PerformClick()
         Assert.Equal("Error", f.TextBoxHelp.Text)

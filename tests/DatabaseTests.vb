@@ -3,8 +3,8 @@ Imports System.IO
 ''' <summary>
 ''' The database editor: entries added, edited and deleted through FormDatabases' own handlers,
 ''' saved by its Save buttons and loaded back by the reload its closing runs. Each test starts from
-''' empty databases of its own in the exe folder (where the loaders read and, as the current folder,
-''' the savers write) and deletes them afterwards.
+''' empty databases of its own in the exe folder (where the loaders read and the savers write, from
+''' another working folder) and deletes them afterwards.
 ''' </summary>
 Public Class DatabaseTests
     Implements IDisposable
@@ -21,11 +21,12 @@ Public Class DatabaseTests
         DBAbbAuthor = New Authorship : DBDrugAuthor = New Authorship : DBFluidAuthor = New Authorship
         ReDim DBAbbreviations(0) : ReDim DBDrug(0) : ReDim DBIVFluids(0)
         SaveAbbreviations("") : SaveDrug("") : SaveIVFluids("")
+        Directory.SetCurrentDirectory(Path.GetTempPath())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As String In files
-            File.Delete(f)
+            File.Delete(Path.Combine(pathroot(Application.ExecutablePath), f))
         Next
         DCoptions.FileName_Abbreviations = oldNames(0)
         DCoptions.FileName_Drugs = oldNames(1)
@@ -58,6 +59,8 @@ Public Class DatabaseTests
         f.ButtonDeleteAbbreviation.PerformClick()
         f.ButtonAbbreviationSave.PerformClick()
         f.Close()
+        ' As the next start reads it.
+        ReDim DBAbbreviations(0) : loadAbbreviations("")
 
         Assert.Equal(1, UBound(DBAbbreviations))
         Assert.Equal("bd", DBAbbreviations(1).name)
@@ -122,6 +125,11 @@ Public Class DatabaseTests
         Assert.Equal("milli", mixture.DoseInPrefix)
         Assert.Equal(0, mixture.PaediatricRangeFrom)
         Assert.Contains("Test Mixture", drugclass)
+        ' The tablet is the only per-kg drug, so the menu's dose per kg question asks it in tablets.
+        Dim asking = Threading.Tasks.Task.Run(Function() GenerateDosePerKg(1, 0, 2))
+        Assert.True(asking.Wait(10000))
+        Assert.Contains("How many tablets will you give in a single dose?", asking.Result.text)
+        Assert.True(asking.Result.answer > 0)
     End Sub
 
     <Fact>
@@ -162,6 +170,7 @@ Public Class DatabaseTests
         f.ListBoxIVFluids.SelectedIndex = 0
         f.ButtonIVSave.PerformClick()
         f.Close()
+        ReDim DBIVFluids(0) : loadIVFluids("")
 
         Assert.Equal(1, UBound(DBIVFluids))
         Assert.Equal("Test saline", DBIVFluids(1).name)

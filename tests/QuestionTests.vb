@@ -177,6 +177,30 @@ Public Class QuestionTests
         Assert.Contains(" " & working.Groups(2).Value & " has been infused. ", q.text)
     End Sub
 
+    ' A generic fluid question's stock strength (50 to 400) is no drug number: no drug's picture.
+    <Fact>
+    Public Sub GenericFluidQuestionShowsNoDrugsPicture()
+        InitialiseProgram()
+        ReDim Preserve DBDrug(400)
+        For i As Integer = 11 To 400
+            DBDrug(i) = New Drug
+            DBDrug(i).Picture = "bottle.png"
+        Next
+        Try
+            Assert.Equal("", GenerateFluidDose(0).Picture & "")
+        Finally
+            InitialiseProgram()
+        End Try
+    End Sub
+
+    ' The generic drug's dose per kg question has a stock on hand to work from.
+    <Fact>
+    Public Sub GenericDosePerKgQuestionHasAStockOnHand()
+        Dim q As question = GenerateDosePerKg(0, 0, 2)
+        Assert.Contains("On hand you have ", q.text)
+        Assert.True(q.answer > 0)
+    End Sub
+
     <Fact>
     Public Sub AbbreviationLevelKeepsToItsTopicAndOffersFiveChoices()
         InitialiseProgram()

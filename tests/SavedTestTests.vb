@@ -46,6 +46,16 @@ Friend Module Dialogs
     End Function
 End Module
 
+' A class the program does not save; it notes when a formatter builds it.
+<Serializable>
+Public Class Stranger
+    Public Shared Built As Boolean
+    <Runtime.Serialization.OnDeserialized>
+    Private Sub Done(ByVal c As Runtime.Serialization.StreamingContext)
+        Built = True
+    End Sub
+End Class
+
 Public Class SavedTestTests
     Private Function NewSplash() As SplashScreen
         Dim s As New SplashScreen
@@ -168,6 +178,38 @@ Public Class SavedTestTests
         Dim s As scorepad = CurrentLog(UBound(CurrentLog))
         Assert.NotSame(previous, s)
         Assert.Equal("Question 1|Question 2|Question 3|3|3", Questions(s) & "|" & s.TotalNumberofQuestions & "|" & s.TotalScore)
+    End Sub
+
+    ' Open test refuses a file holding an object of another class, without building it.
+    <Fact>
+    Public Sub TestFileHoldingAnotherClassIsRefused()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "stranger9.dct")
+        Using fs As FileStream = File.Create(path)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(fs, New Stranger)
+        End Using
+        Stranger.Built = False
+        Dim boxes As New List(Of String)
+        Dim tick As New Timer With {.Interval = 50}
+        AddHandler tick.Tick, Sub()
+                                  For Each box As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                      If box.GetType().Name = "MessageBoxForm" Then
+                                          boxes.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                          box.Close()
+                                      End If
+                                  Next
+                              End Sub
+        If QD(1) Is Nothing Then InitialiseProgram()
+        ChooseFile(path)
+        tick.Start()
+        Try
+            Run(myMenu, "MenuItem49_Click", Nothing, EventArgs.Empty)
+        Finally
+            tick.Dispose()
+            File.Delete(path)
+        End Try
+        Assert.False(Stranger.Built)
+        Assert.Single(boxes)
+        Assert.StartsWith("Main Compilation: I am sorry I could not load the test", boxes(0))
     End Sub
 
     <Fact>
