@@ -442,13 +442,13 @@ Module Calculation_Functions
                 If diff < 1 Then
                     d = New metricNo(DBIVFluids(nStartVolume).VolumeRangeFrom, "", "l", 1)
                 Else
-                    n = Int(diff / DBIVFluids(nStartVolume).VolumeIncrement)
+                    n = Int(diff * 1000 / DBIVFluids(nStartVolume).VolumeIncrement)
                     If n < 2 Then
                         d = New metricNo(DBIVFluids(nStartVolume).VolumeRangeFrom, "", "l", 1)
                     Else
-                        ' VolumeRangeFrom is scaled by 1000 and the increment is added to it
-                        ' unscaled. Results under 1000 are stated in millilitres, and larger ones
-                        ' are divided back into litres.
+                        ' The range is in litres and the increment in millilitres, so
+                        ' VolumeRangeFrom is scaled by 1000. Results under 1000 are stated in
+                        ' millilitres, and larger ones are divided back into litres.
                         y = Int(Rnd(1) * n) * DBIVFluids(nStartVolume).VolumeIncrement + DBIVFluids(nStartVolume).VolumeRangeFrom * 1000
                         If y < 1000 Then
                             d = New metricNo(y, "m", "l", 1)
@@ -1420,7 +1420,7 @@ Module Calculation_Functions
                     If du = 1 Then
                         ' For example, 10 mg/kg for a 20 kg patient is 200 mg in 24 hours. In 3
                         ' divided doses that is 66.67 mg, which rounds to 67.
-                        quest.answer = System.Math.Round(metricB.value * mpatient.value, 0)
+                        quest.answer = System.Math.Round(metricB.value * mpatient.value, 0, MidpointRounding.AwayFromZero)
                         Exit Do
                     End If
 
@@ -1430,9 +1430,9 @@ Module Calculation_Functions
 
                     ansn = ansn & newhelp
                     ansn = ansn & " = " & (metricB.value * mpatient.value) / du & vbCrLf
-                    quest.answer = System.Math.Round((metricB.value * mpatient.value) / du, 0)
+                    quest.answer = System.Math.Round((metricB.value * mpatient.value) / du, 0, MidpointRounding.AwayFromZero)
                     If (metricB.value * mpatient.value) / du <> System.Math.Round((metricB.value * mpatient.value) / du, 0) Then
-                        ansn = ansn & " = " & System.Math.Round((metricB.value * mpatient.value) / du, 0) & " (rounded)"
+                        ansn = ansn & " = " & System.Math.Round((metricB.value * mpatient.value) / du, 0, MidpointRounding.AwayFromZero) & " (rounded)"
                     End If
                     Exit Do
                 Case 2
@@ -1466,11 +1466,11 @@ Module Calculation_Functions
                         ansn = ansn & newhelp
                         ansn = ansn & " = " & (metricB.value * mpatient.value) / du & vbCrLf
                         If (metricB.value * mpatient.value) / du <> System.Math.Round((metricB.value * mpatient.value) / du, 0) Then
-                            ansn = ansn & " = " & System.Math.Round((metricB.value * mpatient.value) / du, 0) & " (rounded)"
+                            ansn = ansn & " = " & System.Math.Round((metricB.value * mpatient.value) / du, 0, MidpointRounding.AwayFromZero) & " (rounded)"
                         End If
                         ' The single dose is rounded to a whole number before the fluid volume is
                         ' worked out from it.
-                        metricD = New metricNo(System.Math.Round((metricB.value * mpatient.value) / du, 0), metricB.prefix, "g", 1)
+                        metricD = New metricNo(System.Math.Round((metricB.value * mpatient.value) / du, 0, MidpointRounding.AwayFromZero), metricB.prefix, "g", 1)
 
                     End If
                     Select Case IsSolid
