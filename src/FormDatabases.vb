@@ -785,14 +785,15 @@ Public Class FormDatabases
             ' conversion of each text to a number.
             DBIVFluids(ListBoxIVFluids.SelectedIndex + 1) = New IVFluid(TextBoxIVFluidName.Text, TextBoxIVVolumeFrom.Text, TextBoxIVVolumeTo.Text, TextBoxIVVolumeIncrement.Text, TextBoxIVTimeFrom.Text, TextBoxIVTimeTo.Text, TextBoxIVTimeIncrement.Text, CheckBoxIVPrep1.Checked, CheckBoxIVPrep2.Checked, CheckBoxIVPrep3.Checked, CheckBoxIVPrep4.Checked)
 
-            changedFluid = False
-            populateIVFluidListBox()
-            IVClearControls()
         Catch
 
         End Try
-        ' This runs even if the overwrite above throws and the Catch swallows it.
+        ' This runs even if the overwrite above throws and the Catch swallows it, so the flag and
+        ' list are reset after it either way.
         SaveIVFluids("")
+        changedFluid = False
+        populateIVFluidListBox()
+        IVClearControls()
     End Sub
 
     Private Sub ButtonIVDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIVDelete.Click
@@ -801,6 +802,7 @@ Public Class FormDatabases
         ' With a single entry the array goes back to just the unused slot 0.
         If UBound(DBIVFluids) = 1 Then
             ReDim DBIVFluids(0)
+            changedFluid = True
             populateIVFluidListBox()
             IVClearControls()
             Exit Sub
@@ -862,26 +864,26 @@ Public Class FormDatabases
             Dim testmetric2 As New metricNo(0, "m", "g", 1)
             Dim tempstring As String
             temp = ListBoxDrug.SelectedIndex + 1
-            ' The caption is built from the stored entry before addDrug overwrites it, so the row
-            ' is reselected by its text as it was before the edit.
-            tempstring = DBDrug(temp).GenericName & " " & DBDrug(temp).DoseForm & " "
-            testmetric = New metricNo(DBDrug(temp).Dose, DBDrug(temp).DosePrefix, "g", 1)
-
-            tempstring = tempstring & testmetric.shortValue
-
-
-            If DBDrug(temp).DoseIn > 0 Then
-                testmetric2 = New metricNo(DBDrug(temp).DoseIn, DBDrug(temp).DoseInPrefix, "l", 1)
-                tempstring = tempstring & " in " & testmetric2.shortValue
-            End If
-
             Try
                 addDrug(ListBoxDrug.SelectedIndex + 1)
+                ' The caption is built from the edited entry after addDrug, so the row is reselected
+                ' by its new text wherever the sort places it.
+                tempstring = DBDrug(temp).GenericName & " " & DBDrug(temp).DoseForm & " "
+                testmetric = New metricNo(DBDrug(temp).Dose, DBDrug(temp).DosePrefix, "g", 1)
+
+                tempstring = tempstring & testmetric.shortValue
+
+
+                If DBDrug(temp).DoseIn > 0 Then
+                    testmetric2 = New metricNo(DBDrug(temp).DoseIn, DBDrug(temp).DoseInPrefix, "l", 1)
+                    tempstring = tempstring & " in " & testmetric2.shortValue
+                End If
+
                 changedDrug = True
                 populateDrugListBox()
                 ListBoxDrug.SelectedItem = tempstring
-                ' This is the slot number from before the list was re-sorted.
-                displayDrug(temp)
+                ' The slot the edited drug holds after the list was re-sorted.
+                displayDrug(ListBoxDrug.SelectedIndex + 1)
             Catch
 
             End Try
@@ -895,6 +897,7 @@ Public Class FormDatabases
 
         If UBound(DBDrug) = 1 Then
             ReDim DBDrug(0)
+            changedDrug = True
             populateDrugListBox()
             DrugClearControls()
             Exit Sub

@@ -19,18 +19,16 @@ Partial Public Class FormTestCreator
         ' selected.
         If ListViewPrompt.Items.Count > 0 Then
             ListViewPrompt.Items(counter).Remove()
-            ' logmin and logcheck are indexed one above the list position. The removed slot takes
-            ' the next slot's values, and slot 3 has no next slot, so it is reset to 30 and False.
-            If ListViewPrompt.Items.Count > 1 Then
-
-                If counter + 1 = 3 Then
-                    logmin(3) = 30
-                    logcheck(3) = False
-                Else
-                    logmin(counter + 1) = logmin(counter + 2)
-                    logcheck(counter + 1) = logcheck(counter + 2)
-                End If
-            End If
+            ' logmin and logcheck are indexed one above the list position. Each slot from the
+            ' removed one on takes the next slot's values, and slot 3 has no next slot, so it is
+            ' reset to 30 and False.
+            Dim slot As Integer
+            For slot = counter + 1 To 2
+                logmin(slot) = logmin(slot + 1)
+                logcheck(slot) = logcheck(slot + 1)
+            Next slot
+            logmin(3) = 30
+            logcheck(3) = False
         Else
             ButtonDeletePrompt.Enabled = False
         End If
@@ -82,22 +80,24 @@ Partial Public Class FormTestCreator
     End Sub
     Private Sub ToolBar1_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar1.ButtonClick
         Dim Ffonts As New Font(Label1.Font, FontStyle.Bold)
-        Ffonts = New Font(RichTextBoxTest.SelectionFont, FontStyle.Bold)
+        ' A selection spanning several fonts has no SelectionFont; the box's own font stands in.
+        Dim selFont As Font = If(RichTextBoxTest.SelectionFont, RichTextBoxTest.Font)
+        Ffonts = New Font(selFont, FontStyle.Bold)
         ' Actions follow the button's ImageIndex, so reordering the toolbar images changes what
         ' each button does. Each style replaces the whole style of the selection: Italic drops
         ' Bold, and 3 returns to Regular.
         Select Case e.Button.ImageIndex
             Case 0 ' " "Bold"
-                Ffonts = New Font(RichTextBoxTest.SelectionFont, FontStyle.Bold)
+                Ffonts = New Font(selFont, FontStyle.Bold)
                 RichTextBoxTest.SelectionFont = Ffonts
             Case 1 ' " Italics
-                Ffonts = New Font(RichTextBoxTest.SelectionFont, FontStyle.Italic)
+                Ffonts = New Font(selFont, FontStyle.Italic)
                 RichTextBoxTest.SelectionFont = Ffonts
             Case 2 ' " Underline "
-                Ffonts = New Font(RichTextBoxTest.SelectionFont, FontStyle.Underline)
+                Ffonts = New Font(selFont, FontStyle.Underline)
                 RichTextBoxTest.SelectionFont = Ffonts
             Case 3 ' " clear formatting "
-                Ffonts = New Font(RichTextBoxTest.SelectionFont, FontStyle.Regular)
+                Ffonts = New Font(selFont, FontStyle.Regular)
                 RichTextBoxTest.SelectionFont = Ffonts
             Case 4 ' " Color "
                 Dim mycolor As New ColorDialog
@@ -112,7 +112,7 @@ Partial Public Class FormTestCreator
                 RichTextBoxTest.SelectionAlignment = HorizontalAlignment.Right
             Case 8 ' " font dialog box "
                 Dim Myfs As New FontDialog
-                Myfs.Font = RichTextBoxTest.SelectionFont
+                Myfs.Font = selFont
                 Myfs.ShowEffects = True
                 Myfs.ShowDialog()
                 RichTextBoxTest.SelectionFont = Myfs.Font
@@ -120,11 +120,11 @@ Partial Public Class FormTestCreator
     End Sub
     Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         Dim mSaveFileDialog As New SaveFileDialog
-        mSaveFileDialog.InitialDirectory = Application.ExecutablePath
+        mSaveFileDialog.InitialDirectory = Application.StartupPath
         mSaveFileDialog.FileName = TextBoxLogName.Text
         mSaveFileDialog.Title = "Log File"
         mSaveFileDialog.Filter = "Log files (*.log)|*.log|All files (*.*)|*.*"
-        mSaveFileDialog.DefaultExt = "*.*"
+        mSaveFileDialog.DefaultExt = "log"
         mSaveFileDialog.ShowDialog()
         If mSaveFileDialog.FileName <> "" Then
             ' Unchecking first means the text change below never meets a checked box. The dialog
@@ -156,8 +156,8 @@ Partial Public Class FormTestCreator
         End If
     End Sub
     Private Sub FormTestCreator_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Unregistered copies show the notice and close without any save prompt; e.Cancel is never
-        ' set, so closing always goes ahead.
+        ' Unregistered copies show the notice and close without any save prompt; there e.Cancel is
+        ' not set, so closing goes ahead.
         If Registered.Registered = False Then
             Dim nag As New FormNag
             nag.pp = "Saving is only available in the registered version!"
@@ -167,12 +167,13 @@ Partial Public Class FormTestCreator
         If cqFileName <> "" Then
             If MsgBox("Shall I save this test?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Try
-                    ' saveall runs before SaveTest in both branches. Any exception from either is
-                    ' only reported, and the form still closes.
+                    ' saveall runs before SaveTest in both branches. An exception from either is
+                    ' reported and the close is cancelled, so the test is not lost.
                     saveall()
                     SaveTest(cqFileName, cqOptions, cqSplash, cqQuestionType, cqTest)
                 Catch
                     MsgBox("Error saving file :" & Err.Description)
+                    e.Cancel = True
                 End Try
             End If
         Else
@@ -191,6 +192,7 @@ Partial Public Class FormTestCreator
                     refreshall()
                 Catch
                     MsgBox("Error saving file :" & Err.Description)
+                    e.Cancel = True
                 End Try
             End If
         End If
@@ -289,8 +291,8 @@ Partial Public Class FormTestCreator
             End Try
 
         Loop Until loadimage > 0 Or counter = 10
-            ' A positive image found on the tenth draw is still replaced by -1 here.
-            If counter = 10 Then loadimage = -1
+            ' Ten draws without a positive image leave -1.
+            If Not loadimage > 0 Then loadimage = -1
 
             ' Store the picture number for use when calculating dose when the picture
             ' changes.

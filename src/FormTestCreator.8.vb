@@ -319,6 +319,8 @@ Partial Public Class FormTestCreator
             seli = False
             reorderlistview(itmDropTarget.Index)
         End If
+        ' Data that is no list item moves nothing.
+        seli = False
     End Sub
 
     Private Sub reorderlistview(ByVal destIndex As Integer)
@@ -693,8 +695,8 @@ Partial Public Class FormTestCreator
         End If
         Try
             file = fileloc.FileName
-            ' Image.FromFile keeps the file open while the image is in use.
-            SplashPicture.Image = Image.FromFile(file)
+            ' Read from a copy in memory, so the file is not kept open while the image is in use.
+            SplashPicture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(file)))
             TextBoxSplashPicture.Text = file
         Catch
             MsgBox("Can't load picture")

@@ -28,8 +28,8 @@ Partial Public Class FormTestCreator
         If myOpenFileDialog.FileName = "" Then Exit Sub
         Try
             Dim strFileName As String = myOpenFileDialog.FileName
-            ' Bitmap.FromFile keeps the file locked while the image is in use.
-            PictureBoxPreview.Image = System.Drawing.Bitmap.FromFile(strFileName)
+            ' Read from a copy in memory, so the file is not kept locked while the image is in use.
+            PictureBoxPreview.Image = System.Drawing.Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(strFileName)))
             TextBoxPicture.Text = strFileName
         Catch
             MsgBox("Can't load picture")

@@ -125,6 +125,49 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub EditedDrugStaysShownWhereItsNewNameSortsIt()
+        Dim f = OpenOnTab(2)
+        FillDrug(f, "Testamol", "Tablet", "500", {"500", "2000", "500"})
+        f.ButtonDrugAdd.PerformClick()
+        FillDrug(f, "Testolol", "Tablet", "50", {"50", "200", "50"})
+        f.ButtonDrugAdd.PerformClick()
+        f.ListBoxDrug.SelectedIndex = 0
+        f.TextBoxDrugGenericName.Text = "Zzamol"
+        f.ButtonDrugEdit.PerformClick()
+        Dim shown As String = f.TextBoxDrugGenericName.Text
+        Dim row As Integer = f.ListBoxDrug.SelectedIndex
+        f.ButtonDrugSave.PerformClick()
+        f.Close()
+        Assert.Equal("Zzamol", shown)
+        Assert.Equal(1, row)
+    End Sub
+
+    ' Deleting the only entry is a change to save like any other deletion.
+    <Fact>
+    Public Sub TheOnlyDrugAndFluidDeletedStayDeleted()
+        Dim f = OpenOnTab(2)
+        FillDrug(f, "Testamol", "Tablet", "500", {"500", "2000", "500"})
+        f.ButtonDrugAdd.PerformClick()
+        f.ButtonDrugSave.PerformClick()
+        f.ListBoxDrug.SelectedIndex = 0
+        f.ButtonDrugDelete.PerformClick()
+        f.ButtonDrugSave.PerformClick()
+        f.TabControl1.SelectedIndex = 2
+        f.TextBoxIVFluidName.Text = "Test saline"
+        f.TextBoxIVVolumeFrom.Text = "1" : f.TextBoxIVVolumeTo.Text = "3" : f.TextBoxIVVolumeIncrement.Text = "500"
+        f.TextBoxIVTimeFrom.Text = "4" : f.TextBoxIVTimeTo.Text = "8" : f.TextBoxIVTimeIncrement.Text = "60"
+        f.ButtonIVAdd.PerformClick()
+        f.ListBoxIVFluids.SelectedIndex = 0
+        f.ButtonIVSave.PerformClick()
+        f.ListBoxIVFluids.SelectedIndex = 0
+        f.ButtonIVDelete.PerformClick()
+        f.ButtonIVSave.PerformClick()
+        f.Close()
+        Assert.Equal(0, UBound(DBDrug))
+        Assert.Equal(0, UBound(DBIVFluids))
+    End Sub
+
+    <Fact>
     Public Sub EveryTabletAddedCanBeAsked()
         Dim f = OpenOnTab(2)
         FillDrug(f, "Testamol", "Tablet", "500", {"500", "2000", "500"})
