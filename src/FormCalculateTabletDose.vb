@@ -128,8 +128,10 @@ Public Class FormCalculateTabletDose
     ''' Any edit to a value or unit clears the previous result so it cannot sit beside new inputs.
     ''' </summary>
     Private Sub keychange()
+        ButtonShowAnotherMethod.Visible = False
         TextBoxHelp.Text = ""
         txtAnswer.Text = ""
+        showhelpdialog()
     End Sub
 
 

@@ -21,9 +21,10 @@ Public Class FormIncorrect
 
         LabelPromt.Text &= vbCrLf & "The correct answer was " & IncorrectQ.actualAnswer
 
-        ' On entry ShowHelp says whether the solution may be offered; the Yes and No buttons
-        ' overwrite it with the student's choice for the caller to read after closing.
+        ' On entry ShowHelp says whether the solution may be offered; it is then cleared, so only
+        ' the Yes button sets it for the caller to read after closing.
         If IncorrectQ.ShowHelp = yes Then
+            IncorrectQ.ShowHelp = False
             Me.PanelYesNo.Visible = True
             Me.CheckBox1.Visible = True
             Me.ButtonOK.Visible = False

@@ -296,9 +296,8 @@ RefreshCont:
 
         End If
 
-        ' tMark is computed once before the loop, so in All mode every session header shows the
-        ' overall percentage.
-        RichTextBoxTest.AppendText("Total Correct: " & plog(x).TotalScore & " / " & plog(x).TotalNumberofQuestions & " (" & tMark & "%)")
+        ' Each session header shows that session's own percentage, truncated as tMark is.
+        RichTextBoxTest.AppendText("Total Correct: " & plog(x).TotalScore & " / " & plog(x).TotalNumberofQuestions & " (" & Int((plog(x).TotalScore / plog(x).TotalNumberofQuestions) * 100) & "%)")
         If plog(x).Passed > 0 Then
             RichTextBoxTest.AppendText("    Passed: " & plog(x).Passed & vbCrLf)
         Else
@@ -348,7 +347,7 @@ RefreshCont:
 
 
             ' The number is kept even when the question text is hidden.
-            message = Format("##", i) & ". " & total
+            message = Format(i, "##") & ". " & total
 
 
             If plog(x).Correct(i) = results Then
@@ -634,10 +633,9 @@ RefreshCont:
         Savefile.InitialDirectory = Application.ExecutablePath
         Savefile.Filter = "Log files (*.log)|*.log|All files (*.*)|*.*"
         Savefile.DefaultExt = "*.log"
-        Savefile.ShowDialog()
 
-        ' If file name is not empty, save it 
-        If Savefile.FileName <> "" Then
+        ' The file name starts filled in, so only OK saves
+        If Savefile.ShowDialog() = DialogResult.OK Then
             ' Saves whichever log is shown, loaded or today's.
             saveallog(Savefile.FileName, plog)
         End If

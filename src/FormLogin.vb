@@ -88,8 +88,7 @@ Public Class FormLogin
         LabelLogin3.Width = wid
 
         ' With the labels at left 8 and a widest label of 62, wid becomes 72 and the text boxes
-        ' start at 108.
-        lft = lft + LabelLogin1.Left + 10
+        ' start at 90.
         TextBoxLogin1.Left = lft
         TextBoxLogin2.Left = lft
         TextBoxLogin3.Left = lft

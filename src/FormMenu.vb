@@ -142,7 +142,12 @@ Public Class FormMenu
 
         If QD(QType).AllowGames = False Then
             CheckBoxMakeAPicture.Checked = False
+            CheckBoxHang.Checked = False
+            CheckBoxMakeAPicture.Visible = False
             CheckBoxHang.Visible = False
+        Else
+            CheckBoxMakeAPicture.Visible = DCoptions.Games
+            CheckBoxHang.Visible = DCoptions.Games
         End If
 
         ButtonTakeTest.Visible = True
@@ -293,10 +298,10 @@ Public Class FormMenu
     End Function
 
     Private Sub AnimationTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnimationTimer.Tick
-        ' Paused so a slow image change cannot overlap the next tick.
+        ' Paused so a slow image change cannot overlap the next tick; animatetitle restarts it
+        ' only when the image was shown.
         AnimationTimer.Enabled = False
         animatetitle()
-        AnimationTimer.Enabled = True
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
@@ -624,8 +629,11 @@ Public Class FormMenu
         f.showdialog()
         myMenu.Visible = True
         RandomQuestion = False
-        ' Closes the menu before the clean-up below when exit on completion is set.
-        If DCoptions.OnCompletionExit = True Then Me.Close()
+        ' Closes the menu, and skips the clean-up below, when exit on completion is set.
+        If DCoptions.OnCompletionExit = True Then
+            Me.Close()
+            Exit Sub
+        End If
 
         CheckBoxMakeAPicture.Checked = False
         CheckBoxHang.Checked = False

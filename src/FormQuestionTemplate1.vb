@@ -456,13 +456,17 @@ Public Class FormQuestionTemplate1
                 ' them.
                 Try
                     loc = CurrentQuestion.Picture
-                    Me.PictureBox1.Image = Image.FromFile(loc)
+                    Using pic As Image = Image.FromFile(loc)
+                        Me.PictureBox1.Image = New Bitmap(pic)
+                    End Using
                     GoTo picdone
                 Catch
                 End Try
                 Try
                     loc = CurrentQuestion.Picture
-                    Me.PictureBox1.Image = Image.FromFile(shortname(loc))
+                    Using pic As Image = Image.FromFile(shortname(loc))
+                        Me.PictureBox1.Image = New Bitmap(pic)
+                    End Using
                     GoTo picdone
                 Catch
                 End Try

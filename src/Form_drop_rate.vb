@@ -148,8 +148,8 @@ Module Formatting_module
         If last > length1 And lasttrue = True Then
             length1 = last
         End If
-        If last > length2 And lasttrue = True Then
-            length2 = last
+        If last1 > length2 And lasttrue = True Then
+            length2 = last1
 
         End If
 

@@ -13,6 +13,8 @@ Public Class CalculatorTests
         Assert.Contains("450 mg", f.TextBoxHelp.Text)
         Assert.True(f.ButtonShowAnotherMethod.Visible)
         f.TextBoxDoseOnHand.Text = ""
+        ' An edit drops the old calculation's second method along with its answer.
+        Assert.False(f.ButtonShowAnotherMethod.Visible)
         f.Button1.PerformClick()
         Assert.Equal("", f.TextBoxDoseRequired.Text)
         Assert.Equal("", f.txtAnswer.Text)

@@ -46,6 +46,8 @@ Public Class LogTests
         Assert.Equal("3|Drops per minute?|a1", detail)
         Assert.Contains("1. Give 2 tablets? - a1 (c1)", text)
         Assert.Contains("1. Drops per minute? - a1 (c1)", text)
+        ' Each session's header gives its own percentage.
+        Assert.Contains("Total Correct: 1 / 2 (50%)", text)
         Assert.Contains(New Date(2024, 3, 5, 14, 35, 0).ToShortTimeString, text)
         ' Only the first test had a login, so its details are reported once.
         Assert.Equal(1, text.Split(New String() {"User details"}, StringSplitOptions.None).Length - 1)
@@ -82,6 +84,25 @@ Public Class LogTests
         Finally
             f.Close()
             File.Delete(path)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CancelledSaveAsSavesNothing()
+        Dim kept As String = DCoptions.LogFileName
+        DCoptions.LogFileName = IO.Path.Combine(IO.Path.GetTempPath(), "cancel9.log")
+        File.Delete(DCoptions.LogFileName)
+        Dim f As New FormLogResults
+        f.log = New scorepad() {Nothing, Finished("Drop Rates", 1, "Drops per minute?")}
+        f.Show()
+        Try
+            ChooseFile(Nothing)
+            Run(f, "MenuItem4_Click", Nothing, EventArgs.Empty)
+            Assert.False(File.Exists(DCoptions.LogFileName))
+        Finally
+            f.Close()
+            File.Delete(DCoptions.LogFileName)
+            DCoptions.LogFileName = kept
         End Try
     End Sub
 

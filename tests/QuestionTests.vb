@@ -233,6 +233,17 @@ Public Class QuestionTests
             Assert.Equal(Not offer, fi.ButtonOK.Visible)
             fi.Close()
         Next
+        ' Closing the offer with the window's close button is not a Yes.
+        Dim f As FormQuestionTemplate1 = StartTest(3)
+        Try
+            DCoptions.PromptForAnswerIfWrong = True : DCoptions.AllowShowMe = True : DCoptions.TestShowHelpOnIncorrect = False
+            WhenShown(Of FormIncorrect)(Sub(x) x.Close())
+            Answer(f, "0")
+            Assert.False(f.PanelHelp.Visible)
+        Finally
+            DCoptions.PromptForAnswerIfWrong = False
+            f.Close()
+        End Try
     End Sub
 
     <Fact>

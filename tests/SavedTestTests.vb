@@ -24,13 +24,17 @@ Friend Module Dialogs
     End Sub
 
     ' Answers the next file dialog with path, as a person types it and presses Open or Save (Mono's
-    ' file dialog form: an empty file-name box and those buttons).
+    ' file dialog form: an empty file-name box and those buttons); Nothing presses Cancel.
     Sub ChooseFile(ByVal path As String)
         Dim tick As New Timer With {.Interval = 50}
         AddHandler tick.Tick, Sub()
                                   For Each f As Form In Application.OpenForms
                                       If f.GetType().Name = "DialogForm" Then
                                           tick.Stop()
+                                          If path Is Nothing Then
+                                              f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                                              Exit Sub
+                                          End If
                                           f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = path
                                           f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save").PerformClick()
                                           Exit Sub
@@ -57,8 +61,9 @@ Public Class SavedTestTests
     End Function
 
     ' Writes a three-question test with SaveTest, as the creator saves one.
-    Private Sub MakeTest(ByVal path As String, ByVal splash As SplashScreen)
+    Private Sub MakeTest(ByVal path As String, ByVal splash As SplashScreen, Optional ByVal games As Boolean = True)
         Dim qt As New questtypeEx
+        qt.AllowGames = games
         qt.ShortDescription = "Ward test " & IO.Path.GetFileNameWithoutExtension(path)
         Dim test(3) As question
         For i As Integer = 1 To 3
@@ -168,6 +173,31 @@ Public Class SavedTestTests
         Dim s As scorepad = CurrentLog(UBound(CurrentLog))
         Assert.NotSame(previous, s)
         Assert.Equal("Question 1|Question 2|Question 3|3|3", Questions(s) & "|" & s.TotalNumberofQuestions & "|" & s.TotalScore)
+    End Sub
+
+    <Fact>
+    Public Sub TestWithoutGamesHidesAndClearsTheGameChoices()
+        If QD(1) Is Nothing Then InitialiseProgram()
+        DCoptions.Games = True
+        Dim path As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "nogames9.dct")
+        MakeTest(path, NewSplash(), False)
+        myMenu.Show()
+        Try
+            Run(myMenu, "RefreshList")
+            lastMenuItemSelected = -1
+            myMenu.ListBox1.SelectedIndex = 0
+            myMenu.CheckBoxHang.Checked = True
+            myMenu.ListBox1.SelectedItem = "Ward test nogames9"
+            Assert.False(HangMan)
+            Assert.False(myMenu.CheckBoxMakeAPicture.Visible)
+            ' A type that allows games shows the choices again.
+            myMenu.ListBox1.SelectedIndex = 0
+            Assert.True(myMenu.CheckBoxHang.Visible)
+        Finally
+            File.Delete(path)
+            Run(myMenu, "RefreshList")
+            myMenu.Hide()
+        End Try
     End Sub
 
     <Fact>
