@@ -176,6 +176,8 @@ Public Class SavedTestTests
         Finally
             File.Delete(path)
             Run(myMenu, "RefreshList")
+            ' A built-in type again, so the menu's picture timer does not look for the deleted test.
+            myMenu.ListBox1.SelectedIndex = 0
             myMenu.Hide()
         End Try
         Assert.True(listed)
