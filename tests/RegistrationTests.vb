@@ -31,18 +31,8 @@ Public Class RegistrationTests
         f.TextBoxReg2.Text = "5678"
         f.TextBoxReg3.Text = "9012"
         Assert.Equal("never", f.ComboBoxExpires.Text)
-        ' Closes each message box the handler shows, keeping its text.
         Dim boxes As New List(Of String)
-        Dim tick As New Timer With {.Interval = 50}
-        AddHandler tick.Tick, Sub()
-                                  For Each box As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                      If box.GetType().Name = "MessageBoxForm" Then
-                                          boxes.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                                          box.Close()
-                                      End If
-                                  Next
-                              End Sub
-        tick.Start()
+        Dim tick As Timer = CloseMessageBoxes(boxes)
         Try
             f.ButtonRegisterNow.PerformClick()
         Finally

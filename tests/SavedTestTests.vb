@@ -44,6 +44,22 @@ Friend Module Dialogs
         tick.Start()
     End Sub
 
+    ' Closes each message box the program shows, keeping its text in boxes, until the returned
+    ' timer is disposed.
+    Function CloseMessageBoxes(ByVal boxes As List(Of String)) As Timer
+        Dim tick As New Timer With {.Interval = 50}
+        AddHandler tick.Tick, Sub()
+                                  For Each box As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                      If box.GetType().Name = "MessageBoxForm" Then
+                                          boxes.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                          box.Close()
+                                      End If
+                                  Next
+                              End Sub
+        tick.Start()
+        Return tick
+    End Function
+
     ' Calls a member of the program that is not public.
     Function Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(o, args)
@@ -196,18 +212,9 @@ Public Class SavedTestTests
         End Using
         Stranger.Built = False
         Dim boxes As New List(Of String)
-        Dim tick As New Timer With {.Interval = 50}
-        AddHandler tick.Tick, Sub()
-                                  For Each box As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                      If box.GetType().Name = "MessageBoxForm" Then
-                                          boxes.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                                          box.Close()
-                                      End If
-                                  Next
-                              End Sub
         If QD(1) Is Nothing Then InitialiseProgram()
         ChooseFile(path)
-        tick.Start()
+        Dim tick As Timer = CloseMessageBoxes(boxes)
         Try
             Run(myMenu, "MenuItem49_Click", Nothing, EventArgs.Empty)
         Finally
