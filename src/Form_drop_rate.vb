@@ -274,8 +274,7 @@ Public Class FormCalculateDropRate
     ''' The setting is toggled in DCoptions, not on the form.
     ''' </summary>
     Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-        Dim true2 As Boolean = True
-        If DCoptions.ConversionHelpShow = true2 Then
+        If DCoptions.ConversionHelpShow = True Then
             DCoptions.ConversionHelpShow = False
         Else
             DCoptions.ConversionHelpShow = True
@@ -284,9 +283,8 @@ Public Class FormCalculateDropRate
     End Sub
 
     Private Sub showhelpdialog()
-        Dim true2 As Boolean = True
-        If DCoptions.ConversionHelpShow = true2 Then
-            If ButtonShowAnotherMethod.Visible = true2 Then
+        If DCoptions.ConversionHelpShow = True Then
+            If ButtonShowAnotherMethod.Visible = True Then
                 ' 424 fits the help box and the second-method button, 384 fits the help box only,
                 ' and 176 hides the help.
                 Me.Height = 424
@@ -306,7 +304,6 @@ Public Class FormCalculateDropRate
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim true2 As Boolean = True
         Dim minutes As Double = 0
         Dim hours As Double = 0
         Dim inVol As Double = 0
@@ -371,7 +368,7 @@ Public Class FormCalculateDropRate
         End If
 
         ' Recalculated because the button's visibility may have changed.
-        If DCoptions.ConversionHelpShow = true2 Then
+        If DCoptions.ConversionHelpShow = True Then
             If ButtonShowAnotherMethod.Visible = True Then
                 Me.Height = 424
             Else
