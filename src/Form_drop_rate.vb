@@ -20,14 +20,13 @@ Module Formatting_module
         '3 will give the screen output 
         'last must be set outside the function so if will equal 4 okay.
         Dim length As Integer, startc As Integer
-        Dim MyString As String
-        Dim leftline As String, str3 As String = "", str2 As String
+        Dim numerator As String
+        Dim leftline As String, denominator As String = ""
 
 
         'now set rths class
-        str2 = string2
-        MyString = string1
-        str3 = string2
+        numerator = string1
+        denominator = string2
         'set if necessary
 
         'set the length
@@ -41,15 +40,15 @@ Module Formatting_module
         End If
         ' This compares strings, not numbers, so an empty string2 (or "0") takes the single-line
         ' text branch below.
-        If str2 > "0" Then  '
+        If denominator > "0" Then  '
             'rths are numbers just use per RtsClass amount.
 
-            If Len(MyString) > Len(str3) Then
+            If Len(numerator) > Len(denominator) Then
                 ' Two extra characters give one space each side, e.g. "500" over "8" gives a width
                 ' of 5, with the "500" indented 1 and the "8" indented 2.
-                length = Len(MyString) + 2
+                length = Len(numerator) + 2
             Else
-                length = Len(str3) + 2
+                length = Len(denominator) + 2
             End If
 
             'use the longest option of last of new length ie last line length.
@@ -60,10 +59,10 @@ Module Formatting_module
 
             ' Stored even when not widened, so the next call compares against this line.
             last = length
-            'now if str3 is too long it will just be beyond the reset line.
-            startc = Int((length - Len(MyString)) / 2)
+            'now if denominator is too long it will just be beyond the reset line.
+            startc = Int((length - Len(numerator)) / 2)
 
-            leftline &= DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & MyString & ControlChars.NewLine
+            leftline &= DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & numerator & ControlChars.NewLine
             ' " =" takes the place of the first two gutter characters, so the dash line stays
             ' aligned with the rows above and below; padding is added only when the gutter is
             ' longer than two.
@@ -79,8 +78,8 @@ Module Formatting_module
             leftline += StrDup(length, "-") & RtHandEquals
 
             'do the rth line centring the string within the length by fiding its length etc.
-            startc = Int((length - Len(str3)) / 2)
-            leftline &= DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & str3 & ControlChars.NewLine
+            startc = Int((length - Len(denominator)) / 2)
+            leftline &= DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & denominator & ControlChars.NewLine
 
         Else 'just add a new line ending as text item added.
             '28/12/07
@@ -93,7 +92,7 @@ Module Formatting_module
             Else
                 leftline &= DCoptions.FHelpCalculationGutter
             End If
-            leftline = leftline & MyString & ControlChars.NewLine  'don't need an = sign or a paragraph marker for text.
+            leftline = leftline & numerator & ControlChars.NewLine  'don't need an = sign or a paragraph marker for text.
         End If
 
         Return leftline
@@ -109,18 +108,18 @@ Module Formatting_module
         '3 will give the screen output 
         'last must be set outside the function so if will equal 4 okay.
         Dim length1 As Integer, length2 As Integer, length4 As Integer, startc As Integer
-        Dim MyString As String, MyString1 As String, string4length As Integer
-        Dim leftline1 As String, str3 As String, str4 As String
+        Dim numerator1 As String, denominator1 As String, operatorlength As Integer
+        Dim leftline1 As String, numerator2 As String, denominator2 As String
 
 
         'now set rths class
-        MyString = string1
-        MyString1 = string2
-        str3 = string3
-        str4 = string4
+        numerator1 = string1
+        denominator1 = string2
+        numerator2 = string3
+        denominator2 = string4
 
         'get the length
-        string4length = Len(string5)
+        operatorlength = Len(string5)
 
         'always make the rth = " = as"
         If RtHandEquals = "" Then
@@ -132,15 +131,15 @@ Module Formatting_module
 
         'set the length
 
-        If Len(MyString) > Len(MyString1) Then
-            length1 = Len(MyString) + 2
+        If Len(numerator1) > Len(denominator1) Then
+            length1 = Len(numerator1) + 2
         Else
-            length1 = Len(MyString1) + 2
+            length1 = Len(denominator1) + 2
         End If
-        If Len(str3) > Len(str4) Then
-            length2 = Len(str3) + 2
+        If Len(numerator2) > Len(denominator2) Then
+            length2 = Len(numerator2) + 2
         Else
-            length2 = Len(str4) + 2
+            length2 = Len(denominator2) + 2
         End If
 
         'use the longest option of last of new length ie last line length.
@@ -156,26 +155,26 @@ Module Formatting_module
         last = length1
         last1 = length2
 
-        'now if str3 is too long it will just be beyond the reset line.
+        'now if numerator2 is too long it will just be beyond the reset line.
 
 
-        'length goes only to the length +startline space + length of string4
+        'length goes only to the length +startline space + length of string5
         'this centralises everything properly.
-        length4 = Len(DCoptions.FHelpCalculationGutter) + length1 + string4length + 2
+        length4 = Len(DCoptions.FHelpCalculationGutter) + length1 + operatorlength + 2
 
         'the string will start with the leftline and 5 spaces.
         'then pad out the top half line with spaces.
         'space the 1st part.
-        startc = Int((length1 - Len(MyString)) / 2)
-        leftline1 = DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & MyString
+        startc = Int((length1 - Len(numerator1)) / 2)
+        leftline1 = DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & numerator1
         ' Pads the top row out to the column where the second fraction starts: gutter + length1 +
         ' Len(string5) + 2 for the spaces around string5. The count is never negative, because the
         ' centred text fits within length1.
         leftline1 &= StrDup(length4 - Len(leftline1), " ")
         'then space the 2nd part and end it.
-        startc = Int((length2 - Len(str3)) / 2)
+        startc = Int((length2 - Len(numerator2)) / 2)
 
-        leftline1 &= StrDup(startc, " ") & str3 & ControlChars.NewLine
+        leftline1 &= StrDup(startc, " ") & numerator2 & ControlChars.NewLine
 
         If equals = True Then
             leftline1 &= " ="
@@ -192,17 +191,17 @@ Module Formatting_module
 
 
         'do the rth line centring the string within the length by fiding its length etc.
-        startc = Int((length1 - Len(MyString1)) / 2)
-        leftline1 &= DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & MyString1
+        startc = Int((length1 - Len(denominator1)) / 2)
+        leftline1 &= DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & denominator1
 
         ' The bottom row is padded to the same column so the second denominator sits under its
         ' dash line.
-        leftline1 &= StrDup(length4 - Len(DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & MyString1), " ")
+        leftline1 &= StrDup(length4 - Len(DCoptions.FHelpCalculationGutter & StrDup(startc, " ") & denominator1), " ")
 
         'then space the 2nd part and end it.
-        startc = Int((length2 - Len(str4)) / 2)
+        startc = Int((length2 - Len(denominator2)) / 2)
 
-        leftline1 &= StrDup(startc, " ") & str4 & ControlChars.NewLine
+        leftline1 &= StrDup(startc, " ") & denominator2 & ControlChars.NewLine
 
 
         Return leftline1
