@@ -172,21 +172,21 @@ Module Calculation_Functions
 
         Dim sText As String
         Dim qTemp As question = New question
-        Dim sType As String
-        Dim nValue As Double
-        Dim sValue As String
-        Dim nBMI As Double
-        Dim a As metricNo
-        Dim b As metricNo
+        Dim sHeightPrefix As String
+        Dim nWeight As Double
+        Dim sWeightPrefix As String
+        Dim nHeight As Double
+        Dim mHeight As metricNo
+        Dim mWeight As metricNo
         Dim BMIAnswer As BMI
         Dim Isman As Boolean
-        Dim num As Single
+        Dim nPick As Single
 
         Randomize()
         ' Rnd returns a value from 0 up to but not including 1, so this gives 1 or 2 with even
         ' odds.
-        num = Int(Rnd() * 2 + 1)
-        If num = 1 Then
+        nPick = Int(Rnd() * 2 + 1)
+        If nPick = 1 Then
             Isman = True
             sText = "A man weighs "
         Else
@@ -198,46 +198,46 @@ Module Calculation_Functions
         Select Case Isman
             Case True
                 ' Men weigh 45000 to 109999 g and women 35000 to 99999 g, in whole grams.
-                nValue = Int(Rnd() * 65000 + 45000)
+                nWeight = Int(Rnd() * 65000 + 45000)
             Case Else
-                nValue = Int(Rnd() * 65000 + 35000)
+                nWeight = Int(Rnd() * 65000 + 35000)
         End Select
 
         Randomize()
         ' One time in three the weight stays in grams. Otherwise it is restated in kilograms.
-        num = Int(Rnd() * 3 + 1)
-        If num = 1 Then
-            sValue = ""
-            sText = sText & nValue & " grams and "
+        nPick = Int(Rnd() * 3 + 1)
+        If nPick = 1 Then
+            sWeightPrefix = ""
+            sText = sText & nWeight & " grams and "
         Else
-            sValue = "k"
+            sWeightPrefix = "k"
             ' For example, 72345 g becomes 72.3 kg. The unit prefix passed to metricNo must match
             ' this value ("k" here, "" for grams).
-            nValue = System.Math.Round(nValue / 1000, 1)
-            sText = sText & nValue & " kilograms and "
+            nWeight = System.Math.Round(nWeight / 1000, 1)
+            sText = sText & nWeight & " kilograms and "
         End If
 
         Randomize()
         Select Case Isman
             Case True
                 ' Men are 150 to 219 cm tall and women 120 to 184 cm, in whole centimetres.
-                nBMI = Int(Rnd() * 70 + 150)
+                nHeight = Int(Rnd() * 70 + 150)
             Case Else
-                nBMI = Int(Rnd() * 65 + 120)
+                nHeight = Int(Rnd() * 65 + 120)
         End Select
 
         Randomize()
-        num = Int(Rnd() * 2 + 1)
-        If num = 1 Then
+        nPick = Int(Rnd() * 2 + 1)
+        If nPick = 1 Then
             ' Half the time the height is shown in metres to two decimals, for example 172 cm
             ' becomes 1.72 m. The prefix then changes from "c" to "".
-            nBMI = System.Math.Round(nBMI / 100, 2)
-            sType = ""
+            nHeight = System.Math.Round(nHeight / 100, 2)
+            sHeightPrefix = ""
 
-            sText = sText & " is " & nBMI & " metres tall."
+            sText = sText & " is " & nHeight & " metres tall."
         Else
-            sType = "c"
-            sText = sText & " is " & nBMI & " centimetres tall."
+            sHeightPrefix = "c"
+            sText = sText & " is " & nHeight & " centimetres tall."
         End If
         If Isman = True Then
             qTemp.text = sText & vbCrLf & "What is his body mass index?"
@@ -245,9 +245,9 @@ Module Calculation_Functions
             qTemp.text = sText & vbCrLf & "What is her body mass index?"
         End If
 
-        b = New metricNo(nValue, sValue, "g", 1)
-        a = New metricNo(nBMI, sType, "m", 1)
-        BMIAnswer = New BMI(b, a, "person")
+        mWeight = New metricNo(nWeight, sWeightPrefix, "g", 1)
+        mHeight = New metricNo(nHeight, sHeightPrefix, "m", 1)
+        BMIAnswer = New BMI(mWeight, mHeight, "person")
         qTemp.help(1) = BMIAnswer.help
         qTemp.answer = BMIAnswer.value
         Return qTemp
