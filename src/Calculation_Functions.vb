@@ -261,12 +261,12 @@ Module Calculation_Functions
     ''' </summary>
     Public Function GenerateConversion() As question
 
-        Dim sTypeFrom As String
+        Dim sBase As String
         Dim nFactorFrom As Integer
-        Dim sTypeTo As String
+        Dim sPrefixTo As String
         Dim nValue As Double
         Dim nFactorTo As Integer
-        Dim sFactorTo As String
+        Dim sPrefixFrom As String
         Dim i, ii As Object
         Dim b As metricNo
         Dim c As metricNo
@@ -287,7 +287,7 @@ Module Calculation_Functions
                 If ii = 100 Then
                     nFactorTo = 1
                 End If
-                sTypeFrom = MetricBaseType(nFactorTo)
+                sBase = MetricBaseType(nFactorTo)
                 ii = 0
                 Do
                     Randomize()
@@ -296,34 +296,34 @@ Module Calculation_Functions
                     nFactorFrom = Int(Rnd() * 12 + 1)
                     ii = ii + 1
                 Loop Until DCoptions.ConversionUnits(nFactorFrom) = True Or ii = 50
-                sFactorTo = MetricFactor(nFactorFrom)
+                sPrefixFrom = MetricFactor(nFactorFrom)
                 ii = 0
                 Do
                     Randomize()
                     nFactorTo = Int(Rnd() * 12 + 1)
                     ii = ii + 1
                 Loop Until DCoptions.ConversionUnits(nFactorTo) = True And Not nFactorTo = nFactorFrom Or ii >= 50
-                sTypeTo = MetricFactor(nFactorTo)
+                sPrefixTo = MetricFactor(nFactorTo)
                 Randomize()
                 ' The question is built backwards. A whole number from 1 to 10000 in the target
                 ' prefix is converted to the start prefix, and the student converts it back.
                 nValue = Int(Rnd() * 10000) + 1
 
-                b = New metricNo(nValue, sTypeTo, sTypeFrom, DCoptions.UnitLength)
-                nValue = b.MetricConvert(sFactorTo)
+                b = New metricNo(nValue, sPrefixTo, sBase, DCoptions.UnitLength)
+                nValue = b.MetricConvert(sPrefixFrom)
             Loop While (nValue > 1000000 Or nValue < 0.0001) And i < 20
-            ' c holds the value shown to the student, in the sFactorTo prefix. sTypeTo is the
+            ' c holds the value shown to the student, in the sPrefixFrom prefix. sPrefixTo is the
             ' prefix the answer is asked in.
-            c = New metricNo(nValue, sFactorTo, sTypeFrom, DCoptions.UnitLength)
+            c = New metricNo(nValue, sPrefixFrom, sBase, DCoptions.UnitLength)
             If DCoptions.UnitLength = 1 Then
-                d.text = "Convert " & c.longValue & "s to " & sTypeTo & sTypeFrom & "s."
+                d.text = "Convert " & c.longValue & "s to " & sPrefixTo & sBase & "s."
             Else
-                d.text = "Convert " & c.shortValue & "s" & " to " & returnshort(sTypeTo) & returnshortbase(sTypeFrom) & "s."
+                d.text = "Convert " & c.shortValue & "s" & " to " & returnshort(sPrefixTo) & returnshortbase(sBase) & "s."
             End If
 
-            d.help(1) = c.MetricConvertHelp(sTypeTo)
-            d.help(2) = c.MetricConvertHelp1(sTypeTo)
-            d.answer = c.MetricConvert(sTypeTo)
+            d.help(1) = c.MetricConvertHelp(sPrefixTo)
+            d.help(2) = c.MetricConvertHelp1(sPrefixTo)
+            d.answer = c.MetricConvert(sPrefixTo)
         Catch
         End Try
 
