@@ -344,9 +344,9 @@ Module Calculation_Functions
 
 
         Dim nUsualTime As Integer
-        Dim nStartVolume As Double
+        Dim nFluid As Double
 
-        Dim x As Integer
+        Dim nDropFactor As Integer
         Dim cu As Double
         Dim b As timeinterval
         Dim c As timeinterval
@@ -381,34 +381,34 @@ Module Calculation_Functions
                 b = New timeinterval(0, nUsualTime)
                 Randomize()
                 ' The index here is 0 to 6, so dropfactors(7) is never used on this path.
-                x = dropfactors(Int(Rnd(1) * 7)) 'random drop factor
+                nDropFactor = dropfactors(Int(Rnd(1) * 7)) 'random drop factor
             Else
                 Do
                     ' Only indices from 1 to UBound(DBIVFluids) are accepted.
-                    nStartVolume = Int(Rnd(1) * UBound(DBIVFluids) + 1)
-                    If nStartVolume > 0 And nStartVolume <= UBound(DBIVFluids) Then
+                    nFluid = Int(Rnd(1) * UBound(DBIVFluids) + 1)
+                    If nFluid > 0 And nFluid <= UBound(DBIVFluids) Then
                         passthrough = True
                     End If
                 Loop Until passthrough = True
                 passthrough = False
-                sDrugName = DBIVFluids(nStartVolume).name
+                sDrugName = DBIVFluids(nFluid).name
                 ' Collects the enabled bag sizes into slots 1 to inde. Slot 0 is unused.
                 Dim VolumesAv(4)
                 Dim inde = 0
 
-                If DBIVFluids(nStartVolume).Prep100 = True Then
+                If DBIVFluids(nFluid).Prep100 = True Then
                     inde = inde + 1
                     VolumesAv(inde) = 100
                 End If
-                If DBIVFluids(nStartVolume).Prep250 = True Then
+                If DBIVFluids(nFluid).Prep250 = True Then
                     inde = inde + 1
                     VolumesAv(inde) = 250
                 End If
-                If DBIVFluids(nStartVolume).Prep500 = True Then
+                If DBIVFluids(nFluid).Prep500 = True Then
                     inde = inde + 1
                     VolumesAv(inde) = 500
                 End If
-                If DBIVFluids(nStartVolume).Prep1000 = True Then
+                If DBIVFluids(nFluid).Prep1000 = True Then
                     inde = inde + 1
                     VolumesAv(inde) = 1000
                 End If
@@ -437,19 +437,19 @@ Module Calculation_Functions
 
                 ' A range under 1, or fewer than 2 increments, falls back to VolumeRangeFrom
                 ' litres.
-                diff = DBIVFluids(nStartVolume).VolumeRangeTo - DBIVFluids(nStartVolume).VolumeRangeFrom
+                diff = DBIVFluids(nFluid).VolumeRangeTo - DBIVFluids(nFluid).VolumeRangeFrom
 
                 If diff < 1 Then
-                    d = New metricNo(DBIVFluids(nStartVolume).VolumeRangeFrom, "", "l", 1)
+                    d = New metricNo(DBIVFluids(nFluid).VolumeRangeFrom, "", "l", 1)
                 Else
-                    n = Int(diff * 1000 / DBIVFluids(nStartVolume).VolumeIncrement)
+                    n = Int(diff * 1000 / DBIVFluids(nFluid).VolumeIncrement)
                     If n < 2 Then
-                        d = New metricNo(DBIVFluids(nStartVolume).VolumeRangeFrom, "", "l", 1)
+                        d = New metricNo(DBIVFluids(nFluid).VolumeRangeFrom, "", "l", 1)
                     Else
                         ' The range is in litres and the increment in millilitres, so
                         ' VolumeRangeFrom is scaled by 1000. Results under 1000 are stated in
                         ' millilitres, and larger ones are divided back into litres.
-                        y = Int(Rnd(1) * n) * DBIVFluids(nStartVolume).VolumeIncrement + DBIVFluids(nStartVolume).VolumeRangeFrom * 1000
+                        y = Int(Rnd(1) * n) * DBIVFluids(nFluid).VolumeIncrement + DBIVFluids(nFluid).VolumeRangeFrom * 1000
                         If y < 1000 Then
                             d = New metricNo(y, "m", "l", 1)
                         Else
@@ -459,22 +459,22 @@ Module Calculation_Functions
                 End If
 
                 Randomize()
-                diff = DBIVFluids(nStartVolume).UsualTimeTo - DBIVFluids(nStartVolume).UsualTimeFrom
+                diff = DBIVFluids(nFluid).UsualTimeTo - DBIVFluids(nFluid).UsualTimeFrom
 
 
                 If diff < 1 Then
-                    nUsualTime = DBIVFluids(nStartVolume).UsualTimeFrom
+                    nUsualTime = DBIVFluids(nFluid).UsualTimeFrom
                     b = New timeinterval(0, nUsualTime * 60)
                 Else
                     ' UsualTime values are in hours and TimeIncrement is in minutes. For example,
                     ' 4 to 8 hours in 30-minute steps gives n = 8 and a time of 240 to 450
                     ' minutes.
-                    n = Int(diff * 60 / DBIVFluids(nStartVolume).TimeIncrement)
+                    n = Int(diff * 60 / DBIVFluids(nFluid).TimeIncrement)
                     If n < 2 Then
-                        nUsualTime = DBIVFluids(nStartVolume).UsualTimeFrom
+                        nUsualTime = DBIVFluids(nFluid).UsualTimeFrom
                         b = New timeinterval(0, nUsualTime * 60)
                     Else
-                        y = Int(Int(Rnd(1) * n) * DBIVFluids(nStartVolume).TimeIncrement + DBIVFluids(nStartVolume).UsualTimeFrom * 60)
+                        y = Int(Int(Rnd(1) * n) * DBIVFluids(nFluid).TimeIncrement + DBIVFluids(nFluid).UsualTimeFrom * 60)
                         b = New timeinterval(0, CInt(y))
                     End If
                 End If
@@ -488,7 +488,7 @@ Module Calculation_Functions
                 ElseIf y < 1 Then
                     y = 0
                 End If
-                x = dropfactors(y) 'random drop factor
+                nDropFactor = dropfactors(y) 'random drop factor
             End If
             ' A volume under 1 with no prefix is restated in millilitres, for example 0.5 l
             ' becomes 500 ml. This keeps the question text and the calculation in whole units.
@@ -498,7 +498,7 @@ Module Calculation_Functions
             End If
             Select Case a
                 Case 1
-                    DropRate = New CalculateDropRate(d, b.hours, b.minutes, x, 0, sDrugName, "IV Fluid")
+                    DropRate = New CalculateDropRate(d, b.hours, b.minutes, nDropFactor, 0, sDrugName, "IV Fluid")
                     If DropRate.value < 5 Or DropRate.value > 100 Then
                         passthrough = False
                     Else
@@ -508,7 +508,7 @@ Module Calculation_Functions
                     sText = d.longValue
                     If d.value > 1 Then sText = sText & "s"
                     sText = sText & " of " & sDrugName & " is prescribed over "
-                    sText = sText & b.longstring & ". The drop factor is " & x & "." & vbCrLf & vbCrLf & "What is the drip rate (drops / minute) required?"
+                    sText = sText & b.longstring & ". The drop factor is " & nDropFactor & "." & vbCrLf & vbCrLf & "What is the drip rate (drops / minute) required?"
 
                     myquest.text = sText
                     myquest.answer = DropRate.value
@@ -521,7 +521,7 @@ Module Calculation_Functions
                     sText = d.longValue
                     If d.value > 1 Then sText = sText & "s"
                     sText = sText & " of " & sDrugName & " is prescribed over "
-                    sText = sText & b.longstring & ". The drop factor is " & x & "." _
+                    sText = sText & b.longstring & ". The drop factor is " & nDropFactor & "." _
                     & vbCrLf & vbCrLf
 
                     ' The elapsed fraction is 0.2, 0.3, 0.4, 0.5 or 0.6 of the total time.
@@ -565,7 +565,7 @@ Module Calculation_Functions
                     e = New timeinterval(0, b.minutesTotal - c.minutesTotal)
 
 
-                    DropRate = New CalculateDropRate(g2, 0, e.minutesTotal, x, 0, sDrugName, "IV Fluid")
+                    DropRate = New CalculateDropRate(g2, 0, e.minutesTotal, nDropFactor, 0, sDrugName, "IV Fluid")
 
 
                     s = vbCrLf & vbCrLf & "Volume to infuse = " & d.longValue & " - " & f.longValue & " = " & g2.longValue
