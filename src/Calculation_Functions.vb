@@ -874,7 +874,7 @@ Module Calculation_Functions
     ''' drugclass is 1-based and slot 0 is unused. Names that differ only by letter case or trailing
     ''' spaces count as duplicates and are not added.
     ''' </summary>
-    Public Sub AddDrugClass(ByVal a)
+    Public Sub AddDrugClass(ByVal newclass)
 
         Dim i
         Dim remaxindex As Integer
@@ -884,7 +884,7 @@ Module Calculation_Functions
         If remaxindex < 1 Then
             remaxindex = 1
             ReDim Preserve drugclass(remaxindex)
-            drugclass(1) = a
+            drugclass(1) = newclass
             Exit Sub
         End If
 
@@ -894,7 +894,7 @@ Module Calculation_Functions
 
         For i = 1 To remaxindex
 
-            If UCase(RTrim(a)) = UCase(RTrim(drugclass(i))) Then
+            If UCase(RTrim(newclass)) = UCase(RTrim(drugclass(i))) Then
                 Exit Sub
             End If
 
@@ -903,7 +903,7 @@ Module Calculation_Functions
         b = True
         remaxindex = remaxindex + 1
         ReDim Preserve drugclass(remaxindex)
-        drugclass(remaxindex) = a
+        drugclass(remaxindex) = newclass
 
     End Sub
 
@@ -1175,20 +1175,20 @@ Module Calculation_Functions
     ''' Matches the dose form against slots 1 to 11. When nothing matches, or the matched route is
     ''' empty, the route is "PO".
     ''' </summary>
-    Function route(ByVal a As String) As String
+    Function route(ByVal doseform As String) As String
 
 
         Dim c
-        Dim b As String
+        Dim routename As String
 
         For c = 1 To 11
-            If a = DrugPreparationsString(c) Then
-                b = DrugPreparationsRoute(c)
+            If doseform = DrugPreparationsString(c) Then
+                routename = DrugPreparationsRoute(c)
                 Exit For
             End If
         Next
-        If b = "" Then b = "PO"
-        route = b
+        If routename = "" Then routename = "PO"
+        route = routename
 
     End Function
 
@@ -1197,15 +1197,15 @@ Module Calculation_Functions
     ''' drug name alone is enough to count as a repeat. A value that is not a repeat is stored in a
     ''' ring of slots 1 to 10.
     ''' </summary>
-    Function IsQuestionRepeat(ByVal a, ByVal b) As Boolean
+    Function IsQuestionRepeat(ByVal answer, ByVal drugname) As Boolean
         Dim count As Integer
         'This function checks against the last questions asked and compares them with 
         'the latest so that one does not repeat an answer more than a certain time in the test
         Try
-            a = CStr(a)
-            b = CStr(b)
+            answer = CStr(answer)
+            drugname = CStr(drugname)
             ' Passing two empty values clears the history and returns True.
-            If a = "" And b = "" Then
+            If answer = "" And drugname = "" Then
                 ReDim lastanswerstring(10)
                 ReDim lastanswerdrug(10)
                 lastanswerindex = 0
@@ -1218,23 +1218,23 @@ Module Calculation_Functions
         ' The first call after a reset stores its values in slot 1 without checking.
         If lastanswerindex < 1 Then
             lastanswerindex = 1
-            lastanswerstring(1) = a
-            lastanswerdrug(1) = b
+            lastanswerstring(1) = answer
+            lastanswerdrug(1) = drugname
             Return False
         End If
 
         ' Values are compared as strings, so 2.5 and "2.5" match.
-        If Not a = "" Then
+        If Not answer = "" Then
             For count = 1 To 10
-                If a = lastanswerstring(count) Then
+                If answer = lastanswerstring(count) Then
                     Return True
                 End If
             Next
         End If
 
-        If Not b = "" Then
+        If Not drugname = "" Then
             For count = 1 To 10
-                If b = lastanswerdrug(count) Then
+                If drugname = lastanswerdrug(count) Then
                     Return True
                 End If
             Next
@@ -1246,8 +1246,8 @@ Module Calculation_Functions
         If lastanswerindex > 10 Then
             lastanswerindex = 1
         End If
-        lastanswerstring(lastanswerindex) = a
-        lastanswerdrug(lastanswerindex) = b
+        lastanswerstring(lastanswerindex) = answer
+        lastanswerdrug(lastanswerindex) = drugname
         Return False
     End Function
 
