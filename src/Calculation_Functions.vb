@@ -934,7 +934,6 @@ Module Calculation_Functions
         Dim stext3 As String
 
         Dim FluidDose As CalculateFluidDose
-        Dim tfd As question = New question
         Dim myquest As question = New question
         Dim TemporaryValue As Integer
         Dim ndosedrug As metricNo
@@ -1159,7 +1158,6 @@ Module Calculation_Functions
 
                 Loop Until passthrough = True
 
-                tfd = myquest
                 Exit Do
             Catch
 
@@ -1167,7 +1165,7 @@ Module Calculation_Functions
 
         Loop
 
-        Return tfd
+        Return myquest
 
     End Function
 
