@@ -631,7 +631,7 @@ Module Calculation_Functions
 
         Dim PrescriptionInstructions As String
         Dim h As Double
-        Dim nValueHave As Double
+        Dim nValuedose As Double
         Dim nValue As Double
 
 
@@ -734,11 +734,11 @@ Module Calculation_Functions
                                 nValue = nValue / nIncrementprefix.MetricConvert(sPrefix)
 
                                 'find a random number of increments from the minor dose
-                                nValueHave = Int(Rnd(1) * (nValue - 1)) + 1
-                                nValueHave = nValueHave * nIncrementprefix.MetricConvert(sPrefix)
-                                nValueHave = nValueHave + mfrom.MetricConvert(sPrefix)
+                                nValuedose = Int(Rnd(1) * (nValue - 1)) + 1
+                                nValuedose = nValuedose * nIncrementprefix.MetricConvert(sPrefix)
+                                nValuedose = nValuedose + mfrom.MetricConvert(sPrefix)
 
-                                md1 = New metricNo(nValueHave, sPrefix, "g", 1)
+                                md1 = New metricNo(nValuedose, sPrefix, "g", 1)
                             Else
                                 md1 = mfrom
                             End If
