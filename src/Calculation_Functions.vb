@@ -1283,9 +1283,9 @@ Module Calculation_Functions
         Dim macrounit As String
         Dim svalue As String
         Dim suf As Object
-        Dim masstoround As Double
+        Dim rangewidth As Double
         Dim mass As Double
-        Dim micro As Double
+        Dim doseperunit As Double
         Dim quest As question = New question
         Dim newhelp1 As String
         Dim newhelp2 As String
@@ -1376,18 +1376,18 @@ Module Calculation_Functions
 
             ' The range width is measured in the increment's prefix. A width under 1 uses the
             ' bottom of the range.
-            masstoround = mkg.MetricConvert(dkg.prefix) - bkg.MetricConvert(dkg.prefix)
+            rangewidth = mkg.MetricConvert(dkg.prefix) - bkg.MetricConvert(dkg.prefix)
 
 
-            Dim masstoround2 As Object
-            masstoround2 = masstoround / dkg.value
+            Dim rangesteps As Object
+            rangesteps = rangewidth / dkg.value
 
-            If masstoround < 1 Then
+            If rangewidth < 1 Then
                 metricB = bkg
             Else
                 ' For the generic drug, Int(Rnd * 49) * 1 + 1 gives 1 to 49 mg per kg.
-                micro = Int(Rnd() * masstoround2) * dkg.value + bkg.MetricConvert(dkg.prefix)
-                metricB = New metricNo(micro, dkg.prefix, "g", 1)
+                doseperunit = Int(Rnd() * rangesteps) * dkg.value + bkg.MetricConvert(dkg.prefix)
+                metricB = New metricNo(doseperunit, dkg.prefix, "g", 1)
             End If
 
 
