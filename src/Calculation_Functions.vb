@@ -133,7 +133,7 @@ Module Calculation_Functions
     ''' Nothing.
     ''' </summary>
     Public Function returnshort(ByVal x As String)
-        Dim y As Object
+        Dim y As Integer
         For y = 1 To 12
             If x = MetricFactor(y) Then
                 Return MetricFactorShort(y)
@@ -145,7 +145,7 @@ Module Calculation_Functions
     ''' Searches slots 1 to 3 only, the same way as returnshort. With no match it returns Nothing.
     ''' </summary>
     Public Function returnshortbase(ByVal x As String)
-        Dim y As Object
+        Dim y As Integer
         For y = 1 To 3
             If x = MetricBaseType(y) Then
                 Return MetricBaseTypeShort(y)
@@ -267,7 +267,7 @@ Module Calculation_Functions
         Dim nValue As Double
         Dim nFactorTo As Integer
         Dim sPrefixFrom As String
-        Dim i, ii As Object
+        Dim i, ii As Integer
         Dim b As metricNo
         Dim c As metricNo
         Dim d As question = New question
@@ -876,7 +876,7 @@ Module Calculation_Functions
     ''' </summary>
     Public Sub AddDrugClass(ByVal newclass)
 
-        Dim i
+        Dim i As Integer
         Dim remaxindex As Integer
 
         remaxindex = UBound(drugclass)
@@ -1176,7 +1176,7 @@ Module Calculation_Functions
     Function route(ByVal doseform As String) As String
 
 
-        Dim c
+        Dim c As Integer
         Dim routename As String
 
         For c = 1 To 11
