@@ -520,15 +520,15 @@ Public Class timeinterval
     Private pminutes, pminutesTotal, phours As Integer
 
     Sub New(ByVal hours As Integer, ByVal minutes As Integer)
-        Dim a As Integer
+        Dim totalhours As Integer
         ' Minutes of 60 or more are carried into hours, and Int rounds down. For example, hours 1
         ' and minutes 135 give 3 hours and 15 minutes. A negative minutes value borrows an hour,
         ' so hours 2 and minutes -30 give 1 hour and 30 minutes.
-        a = hours + Int(minutes / 60)
+        totalhours = hours + Int(minutes / 60)
         Dim b As Integer
-        b = a * 60 + minutes
-        pminutes = minutes - ((a - hours) * 60)
-        phours = a
+        b = totalhours * 60 + minutes
+        pminutes = minutes - ((totalhours - hours) * 60)
+        phours = totalhours
     End Sub
     ''' <summary>
     ''' Both parts are normalised by the constructor, so minutes stays from 0 to 59.
