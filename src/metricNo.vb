@@ -374,9 +374,9 @@ Public Class metricNo
             ' The difference of the powers of ten gives the number of places to move. Example:
             ' kilo to milli is 3 - (-3) = 6, so 2 kg becomes 2000000 mg.
             tempval = tempval + (MetricFactor(cfactor) & " - " & MetricFactor(loopvar)) + (" = " & (MetricFactor(cfactor) - MetricFactor(loopvar)) & wrap)
-            Dim tempfactor
-            tempfactor = Math.Abs(MetricFactor(cfactor) - MetricFactor(loopvar))
-            tempval = (tempval & "Move the decimal place " & tempfactor & " places to the ")
+            Dim places
+            places = Math.Abs(MetricFactor(cfactor) - MetricFactor(loopvar))
+            tempval = (tempval & "Move the decimal place " & places & " places to the ")
             ' A difference of 0 never gets here, because equal prefixes have already returned "No
             ' conversion necessary".
             If MetricFactor(cfactor) - MetricFactor(loopvar) > 0 Then
