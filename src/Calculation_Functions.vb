@@ -1624,9 +1624,9 @@ Module Calculation_Functions
         Dim i, j, k, n As Integer
         Dim ok As Boolean
         Dim choices(0) As String
-        Dim n1 As Integer = UBound(DBAbbreviations)
+        Dim count As Integer = UBound(DBAbbreviations)
         Do
-            i = Int(Rnd() * n1) + 1
+            i = Int(Rnd() * count) + 1
             n += 1
             ok = level = 0 Or DBAbbreviations(i).topic = level
             ' After 200 tries a topic with ten or fewer abbreviations may repeat one.
@@ -1643,7 +1643,7 @@ Module Calculation_Functions
         choices(0) = DBAbbreviations(i).Definition
         For n = 1 To 200
             If UBound(choices) = 4 Then Exit For
-            k = Int(Rnd() * n1) + 1
+            k = Int(Rnd() * count) + 1
             If Array.IndexOf(choices, CStr(DBAbbreviations(k).Definition)) < 0 Then
                 ReDim Preserve choices(UBound(choices) + 1)
                 choices(UBound(choices)) = DBAbbreviations(k).Definition
