@@ -41,7 +41,7 @@ Partial Public Class FormTestCreator
         PictureBoxPreview.Image = PictureBoxNul.Image
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemNew.Click
+    Private Sub MenuItemNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemNew.Click
         newtest()
     End Sub
     Private Sub newtest()
@@ -172,7 +172,7 @@ Partial Public Class FormTestCreator
     End Sub
 
 
-    Private Sub LinkLabelPreviewSplash_1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelPreviewSplash.LinkClicked
+    Private Sub LinkLabelPreviewSplash_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelPreviewSplash.LinkClicked
         Dim mysplash As New SplashScreen
         ' The preview shows the splash as the controls currently set it, not the saved copy.
         mysplash = SplashReview()

@@ -167,7 +167,7 @@ Partial Public Class FormTestCreator
     End Function
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClearQuestion.Click
+    Private Sub ButtonClearQuestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClearQuestion.Click
         TextBoxQuestion.Text = ""
 
     End Sub
@@ -550,7 +550,7 @@ Partial Public Class FormTestCreator
 
 #End Region
 
-    Private Sub TabControl2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControlHelp.SelectedIndexChanged
+    Private Sub TabControlHelp_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControlHelp.SelectedIndexChanged
 
     End Sub
 

@@ -462,7 +462,7 @@ Partial Public Class FormTestCreator
         TextBoxSplashHeading.BackColor = colordialog.Color
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         Dim colordialog As New ColorDialog
         With colordialog
             .Color = TextBoxSplashInstructions.ForeColor
