@@ -248,23 +248,23 @@ Partial Public Class FormTestCreator
         ' Categories 5, 6, 8 and 9 ignore the child and always use fixed arguments; a qparent
         ' outside 1 to 9 leaves CreateQuestion as a blank new question.
         Select Case qparent
-            Case 1
+            Case questiontype.Abbreviations
                 CreateQuestion = GenerateAbbreviation(iqChild)
-            Case 2
+            Case questiontype.Clock
                 CreateQuestion = GenerateTwentyForHourConversion(iqChild)
-            Case 3
+            Case questiontype.Conversions
                 CreateQuestion = GenerateConversion()
-            Case 4
+            Case questiontype.BMI
                 CreateQuestion = GenerateBMI()
-            Case 5
+            Case questiontype.Dose
                 CreateQuestion = GenerateTabletDose(1)
-            Case 6
+            Case questiontype.FluidDose
                 CreateQuestion = GenerateFluidDose(1)
-            Case 7
+            Case questiontype.Droprate
                 CreateQuestion = GenerateDropRate(iqChild)
-            Case 8
+            Case questiontype.IV
                 CreateQuestion = GenerateTimeToFinish(1)
-            Case 9
+            Case questiontype.doseperkg
                 CreateQuestion = GenerateDosePerKg(1, 0, 2)
         End Select
         ' This section chooses the right image at random and stores its number in
