@@ -362,14 +362,14 @@ Partial Public Class FormTestCreator
 #Region "Answers"
 
     Private Sub ListViewAnswer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewAnswer.SelectedIndexChanged
-        checklist()
+        checkanswerlist()
     End Sub
 
     ''' <summary>
     ''' Returns the index of the first selected answer, or -1, and copies that answer into the edit
     ''' box. loop1 equals itemfound here because of Exit For.
     ''' </summary>
-    Private Function checklist() As Integer
+    Private Function checkanswerlist() As Integer
 
         Dim loop1 As Integer
         Dim itemfound As Integer = -1
@@ -396,7 +396,7 @@ Partial Public Class FormTestCreator
 
     End Function
 
-    Private Function checklist1() As Integer
+    Private Function checkmultilist() As Integer
 
         Dim loop1 As Integer
         Dim itemfound As Integer = -1
@@ -464,7 +464,7 @@ Partial Public Class FormTestCreator
 
     Private Sub ButtonDeleteAnswer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteAnswer.Click
 
-        Dim itemfound As Integer = checklist()
+        Dim itemfound As Integer = checkanswerlist()
         If itemfound < 0 Then Exit Sub
 
         Try
@@ -477,7 +477,7 @@ Partial Public Class FormTestCreator
         checkanswerstatus()
         ' Runs again so that the link text no longer says the selected option is the answer once
         ' that answer is gone.
-        checklist1()
+        checkmultilist()
     End Sub
 
 
@@ -675,7 +675,7 @@ Partial Public Class FormTestCreator
 
     Private Sub ButtonDeleteMulti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteMulti.Click
         Dim itemfound As Integer
-        itemfound = checklist1()
+        itemfound = checkmultilist()
 
         If itemfound < 0 Then Exit Sub
 
@@ -706,20 +706,20 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Sub ListViewMulti_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewMulti.SelectedIndexChanged
-        checklist1()
+        checkmultilist()
     End Sub
 
     Private Sub LinkLabelMakeMultiAnswer_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelMakeMultiAnswer.LinkClicked
         Dim itemnumber As Object
 
-        itemnumber = checklist1()
+        itemnumber = checkmultilist()
 
         If itemnumber > -1 Then
             ListViewAnswer.Clear()
             ' All accepted answers are replaced by this one option.
             ListViewAnswer.Items.Add(ListViewMulti.Items.Item((itemnumber)).Text)
             checkanswerstatus()
-            checklist1()
+            checkmultilist()
             TabControlSolution.SelectedIndex = 0
         Else
             LinkLabelMakeMultiAnswer.Visible = False
