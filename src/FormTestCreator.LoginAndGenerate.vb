@@ -6,11 +6,9 @@ Partial Public Class FormTestCreator
     'When generating a new question this integer keeps the index on what question is next.
     Private Sub ButtonDeletePrompt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeletePrompt.Click
         'This deletes the highlighted prompt from the listview
-        Dim selected As Boolean
-        selected = True
         Dim counter As Integer
         For counter = 0 To ListViewPrompt.Items.Count - 1
-            If ListViewPrompt.Items(counter).Selected = selected Then
+            If ListViewPrompt.Items(counter).Selected = True Then
                 selectedprompt = counter
                 Exit For
             End If
@@ -36,13 +34,11 @@ Partial Public Class FormTestCreator
         TextBoxPrompt.Text = ""
     End Sub
     Private Sub LinkLabelPreviewLogin_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelPreviewLogin.LinkClicked
-        Dim selected As Boolean
-        selected = True
         Dim csplash As New SplashScreen
         csplash = SplashReview()
         ' The preview works on the copy from SplashReview, so forcing LoginRequired here does not
         ' change the settings being edited.
-        If csplash.LoginShowOnSplash = selected Then
+        If csplash.LoginShowOnSplash = True Then
             csplash.LoginRequired = True
             Dim formsp As New FormSplash
             formsp.splash = csplash
@@ -140,9 +136,7 @@ Partial Public Class FormTestCreator
     ''' </summary>
     Private Sub CheckBoxLog_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxLog.CheckedChanged
 
-        Dim selected As Boolean
-        selected = True
-        If CheckBoxLog.Checked = selected Then
+        If CheckBoxLog.Checked = True Then
             TextBoxLogName.Text = ""
         End If
     End Sub

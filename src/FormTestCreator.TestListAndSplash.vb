@@ -7,8 +7,7 @@ Partial Public Class FormTestCreator
 
     Private Sub CheckBoxShowPad_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxShowPad.CheckedChanged
         'Show Pad!
-        Dim test As Boolean = True
-        If CheckBoxShowPad.Checked = test Then
+        If CheckBoxShowPad.Checked = True Then
             GroupBoxPad.Enabled = True
         Else
             GroupBoxPad.Enabled = False
@@ -67,11 +66,10 @@ Partial Public Class FormTestCreator
         selectPictureType()
     End Sub
     Private Sub selectPictureType()
-        Dim test As Boolean = True
         Dim selection As Integer
-        If RadioButton1.Checked = test Then selection = 1
-        If RadioButton2.Checked = test Then selection = 2
-        If RadioButton3.Checked = test Then selection = 3
+        If RadioButton1.Checked = True Then selection = 1
+        If RadioButton2.Checked = True Then selection = 2
+        If RadioButton3.Checked = True Then selection = 3
         ' If no radio button is checked, selection stays 0 and both group boxes keep their current
         ' visibility.
         Select Case selection
@@ -89,10 +87,9 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Sub CheckBoxSystemPic_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSystemPic.CheckedChanged
-        Dim test As Boolean = True
         ' Each toggle resets the preview to the blank image.
         PictureBoxPreview.Image = PictureBoxNul.Image
-        If CheckBoxSystemPic.Checked = test Then
+        If CheckBoxSystemPic.Checked = True Then
             Panel27.Enabled = False
         Else
             Panel27.Enabled = True
@@ -127,9 +124,8 @@ Partial Public Class FormTestCreator
 #Region "Questions and Test"
 
     Private Sub QuestionStatus()
-        Dim flag As Boolean = True
         Dim question As String
-        If CQUnsaved = flag Then
+        If CQUnsaved = True Then
             question = "Unsaved question"
             ButtonAddQuestion.Enabled = True
             ButtonEditQuestion.Enabled = False
@@ -166,7 +162,6 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Function ValidateQuestion(ByVal showhelp As Boolean) As Boolean
-        Dim test As Boolean = True
         Dim flag As Boolean = True
         Dim errmessage As String
         Dim i As Integer
@@ -202,7 +197,7 @@ Partial Public Class FormTestCreator
         End If
         ' With showhelp False, the check is silent and only the result is returned. All failures
         ' are collected into one message.
-        If showhelp = test And Not flag Then
+        If showhelp = True And Not flag Then
             MsgBox(errmessage)
         End If
 
@@ -237,20 +232,19 @@ Partial Public Class FormTestCreator
     Private Sub ListViewTest_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewTest.SelectedIndexChanged
         'find the selected item
         Dim qn As Integer
-        Dim test As Boolean = True
         Dim i As Integer = -1
         Dim cnt As Integer
 
 
         'doesn't like it if it has already found this one
-        If seli = test Then
+        If seli = True Then
             Exit Sub
         End If
 
         ' Find Selected List
         cnt = ListViewTest.Items.Count
         For qn = 0 To cnt - 1
-            If ListViewTest.Items(qn).Selected = test Then
+            If ListViewTest.Items(qn).Selected = True Then
                 i = qn
                 Exit For
             End If
@@ -358,13 +352,12 @@ Partial Public Class FormTestCreator
     ' Delete Test Question
     Private Sub ButtonTestDeleteQuestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTestDeleteQuestion.Click
         Dim qn, i As Object
-        Dim test As Boolean = True
         Dim foundone As Integer = -1
         ' cope with no questions in test
         Try
             'Looks for selected question in the question list
             For qn = 0 To ListViewTest.Items.Count - 1
-                If ListViewTest.Items(CInt(qn)).Selected = test Then
+                If ListViewTest.Items(CInt(qn)).Selected = True Then
                     foundone = qn
                     Exit For
                 End If
@@ -504,9 +497,8 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Sub CheckBoxSplashShowPicture_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSplashShowPicture.CheckedChanged
-        Dim test As Boolean = True
         Try
-            If CheckBoxSplashShowPicture.Checked = test Then
+            If CheckBoxSplashShowPicture.Checked = True Then
                 TextBoxSplashPicture.Visible = True
                 PictureBoxSplashPicture.Visible = True
                 SplashPicture.Visible = True
@@ -524,7 +516,6 @@ Partial Public Class FormTestCreator
 
     ' Subroutine Refresh SplashScreen for Submission
     Private Sub SplashRefresh(ByVal x As SplashScreen)
-        Dim test As Boolean = True
 
         Dim newfont As Font
         Dim myFont As FontFamily
@@ -536,7 +527,7 @@ Partial Public Class FormTestCreator
         Try
             ' Show Image
             CheckBoxSplashShowPicture.Checked = x.ShowImage
-            If x.ShowImage = test Then
+            If x.ShowImage = True Then
                 SplashPicture.Image = x.Image
                 PanelSplashPicture.Visible = True
             Else
