@@ -91,18 +91,18 @@ Partial Public Class FormTestCreator
             mynag.ShowDialog()
             Exit Sub
         End If
-        Dim myOpenFileDialog As New System.Windows.Forms.SaveFileDialog
+        Dim mySaveFileDialog As New System.Windows.Forms.SaveFileDialog
         Try
-            myOpenFileDialog.Filter = "Drug Calculation File|*.dct"
-            myOpenFileDialog.Title = "Save As Drug Calculation Test"
-            myOpenFileDialog.ShowDialog()
+            mySaveFileDialog.Filter = "Drug Calculation File|*.dct"
+            mySaveFileDialog.Title = "Save As Drug Calculation Test"
+            mySaveFileDialog.ShowDialog()
 
             'Check user did not press Cancel button
 
-            If myOpenFileDialog.FileName = "" Then Exit Sub
+            If mySaveFileDialog.FileName = "" Then Exit Sub
             saveall()
-            cqFileName = myOpenFileDialog.FileName
-            SaveTest(myOpenFileDialog.FileName, cqOptions, cqSplash, cqQuestionType, cqTest)
+            cqFileName = mySaveFileDialog.FileName
+            SaveTest(mySaveFileDialog.FileName, cqOptions, cqSplash, cqQuestionType, cqTest)
             refreshall()
         Catch
             MsgBox("Error saving file :" & Err.Description)
@@ -176,10 +176,10 @@ Partial Public Class FormTestCreator
         Dim mysplash As New SplashScreen
         ' The preview shows the splash as the controls currently set it, not the saved copy.
         mysplash = SplashReview()
-        Dim g As New FormSplash
-        g.splash = mysplash
-        g.whatnext = 1
-        g.ShowDialog()
+        Dim splashform As New FormSplash
+        splashform.splash = mysplash
+        splashform.whatnext = 1
+        splashform.ShowDialog()
     End Sub
 
     Private Sub OptionCheckBoxStandAlone_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -266,16 +266,16 @@ Partial Public Class FormTestCreator
                     mynag.ShowDialog()
                     Exit Sub
                 End If
-                Dim myOpenFileDialog As New System.Windows.Forms.SaveFileDialog
+                Dim mySaveFileDialog As New System.Windows.Forms.SaveFileDialog
                 Try
-                    myOpenFileDialog.Filter = "Rich Text Format|*.rtf"
-                    myOpenFileDialog.Title = "Save Print Ready Test"
-                    myOpenFileDialog.ShowDialog()
+                    mySaveFileDialog.Filter = "Rich Text Format|*.rtf"
+                    mySaveFileDialog.Title = "Save Print Ready Test"
+                    mySaveFileDialog.ShowDialog()
 
                     'Check user did not press Cancel button
 
-                    If myOpenFileDialog.FileName = "" Then Exit Select
-                    RichTextBoxTest.SaveFile(myOpenFileDialog.FileName)
+                    If mySaveFileDialog.FileName = "" Then Exit Select
+                    RichTextBoxTest.SaveFile(mySaveFileDialog.FileName)
                 Catch
                     MsgBox("Error saving file :" & Err.Description)
                 End Try
@@ -283,7 +283,7 @@ Partial Public Class FormTestCreator
                 Try
                     ' Opens the saved file in whatever program handles .rtf; an exception, such as
                     ' when no program is set for .rtf, is ignored.
-                    Process.Start(myOpenFileDialog.FileName)
+                    Process.Start(mySaveFileDialog.FileName)
                 Catch
                 End Try
             Case 2
@@ -406,20 +406,20 @@ Partial Public Class FormTestCreator
         Dim s As String
         Dim i, j, k As Integer
         ' get mulichoice string labels
-        Dim test(6), testcap(6) As String
-        test(1) = "a"
-        test(2) = "b"
-        test(3) = "c"
-        test(4) = "d"
-        test(5) = "e"
-        test(6) = "f"
+        Dim letters(6), capitals(6) As String
+        letters(1) = "a"
+        letters(2) = "b"
+        letters(3) = "c"
+        letters(4) = "d"
+        letters(5) = "e"
+        letters(6) = "f"
 
-        testcap(1) = "A"
-        testcap(2) = "B"
-        testcap(3) = "C"
-        testcap(4) = "D"
-        testcap(5) = "E"
-        testcap(6) = "F"
+        capitals(1) = "A"
+        capitals(2) = "B"
+        capitals(3) = "C"
+        capitals(4) = "D"
+        capitals(5) = "E"
+        capitals(6) = "F"
 
         If CheckBoxTitle.Checked = True Then
             ' draw the title here
@@ -456,15 +456,15 @@ Partial Public Class FormTestCreator
                     For j = 1 To cqTest(i).NoofMultiChoiceAnswers
                         ' The label style is matched exactly against eight formats; any other text
                         ' gives the choice no label.
-                        Dim z22 As String = ListBoxMultichoiceLabel.Text.Trim
-                        If z22 = "A." Then s = s & CStr(testcap(j)) & ". "
-                        If z22 = "A)" Then s = s & CStr(testcap(j)) & ") "
-                        If z22 = "a." Then s = s & CStr(test(j)) & ". "
-                        If z22 = "a)" Then s = s & CStr(test(j)) & ") "
-                        If z22 = "1." Then s = s & CStr(j) & ". "
-                        If z22 = "(A)" Then s = s & "(" & testcap(j) & ") "
-                        If z22 = "(a)" Then s = s & "(" & test(j) & ") "
-                        If z22 = "(1)" Then s = s & "(" & CStr(j) & ") "
+                        Dim labelstyle As String = ListBoxMultichoiceLabel.Text.Trim
+                        If labelstyle = "A." Then s = s & CStr(capitals(j)) & ". "
+                        If labelstyle = "A)" Then s = s & CStr(capitals(j)) & ") "
+                        If labelstyle = "a." Then s = s & CStr(letters(j)) & ". "
+                        If labelstyle = "a)" Then s = s & CStr(letters(j)) & ") "
+                        If labelstyle = "1." Then s = s & CStr(j) & ". "
+                        If labelstyle = "(A)" Then s = s & "(" & capitals(j) & ") "
+                        If labelstyle = "(a)" Then s = s & "(" & letters(j) & ") "
+                        If labelstyle = "(1)" Then s = s & "(" & CStr(j) & ") "
                         s = s & cqTest(i).MultiChoice(j) & vbCrLf
                     Next
 
@@ -503,15 +503,15 @@ Partial Public Class FormTestCreator
                         ' The correct choice is found by comparing its text with the first accepted
                         ' answer, so every choice whose text equals that answer is listed.
                         If cqTest(i).MultiChoice(j) = cqTest(i).answers(1) Then
-                            Dim z22 As String = ListBoxMultichoiceLabel.Text.Trim
-                            If z22 = "A." Then s = s & CStr(testcap(j)) & ". "
-                            If z22 = "A)" Then s = s & CStr(testcap(j)) & ") "
-                            If z22 = "a." Then s = s & CStr(test(j)) & ". "
-                            If z22 = "a)" Then s = s & CStr(test(j)) & ") "
-                            If z22 = "1." Then s = s & CStr(j) & ". "
-                            If z22 = "(A)" Then s = s & "(" & testcap(j) & ") "
-                            If z22 = "(a)" Then s = s & "(" & test(j) & ") "
-                            If z22 = "(1)" Then s = s & "(" & CStr(j) & ") "
+                            Dim labelstyle As String = ListBoxMultichoiceLabel.Text.Trim
+                            If labelstyle = "A." Then s = s & CStr(capitals(j)) & ". "
+                            If labelstyle = "A)" Then s = s & CStr(capitals(j)) & ") "
+                            If labelstyle = "a." Then s = s & CStr(letters(j)) & ". "
+                            If labelstyle = "a)" Then s = s & CStr(letters(j)) & ") "
+                            If labelstyle = "1." Then s = s & CStr(j) & ". "
+                            If labelstyle = "(A)" Then s = s & "(" & capitals(j) & ") "
+                            If labelstyle = "(a)" Then s = s & "(" & letters(j) & ") "
+                            If labelstyle = "(1)" Then s = s & "(" & CStr(j) & ") "
                             s = s & cqTest(i).MultiChoice(j) & vbCrLf
                         End If
                     Next
@@ -559,9 +559,9 @@ Partial Public Class FormTestCreator
         End If
     End Sub
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
-        Dim b As New FormChooseFont
-        b.myCaller = Me
-        b.ShowDialog()
+        Dim fontform As New FormChooseFont
+        fontform.myCaller = Me
+        fontform.ShowDialog()
 
     End Sub
 

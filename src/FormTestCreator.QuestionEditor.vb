@@ -400,7 +400,7 @@ Partial Public Class FormTestCreator
 
         Dim loop1 As Integer
         Dim itemfound As Integer = -1
-        Dim w As String = "Make this item the answer"
+        Dim linktext As String = "Make this item the answer"
 
         For loop1 = 0 To (ListViewMulti.Items.Count - 1)
             If ListViewMulti.Items.Item(loop1).Selected = True Then
@@ -420,15 +420,15 @@ Partial Public Class FormTestCreator
             If ListViewAnswer.Items.Count > 0 Then
                 For loop2 As Integer = 0 To (ListViewAnswer.Items.Count - 1)
                     If ListViewAnswer.Items.Item(loop2).Text = TextBoxMulti.Text Then
-                        w = "This is the answer to the question"
+                        linktext = "This is the answer to the question"
                         Exit For
                     End If
                 Next
             Else
-                w = "Make this item the answer"
+                linktext = "Make this item the answer"
             End If
 
-            LinkLabelMakeMultiAnswer.Text = w
+            LinkLabelMakeMultiAnswer.Text = linktext
 
         Else
 

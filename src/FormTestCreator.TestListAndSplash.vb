@@ -124,23 +124,23 @@ Partial Public Class FormTestCreator
 #Region "Questions and Test"
 
     Private Sub QuestionStatus()
-        Dim question As String
+        Dim status As String
         If CQUnsaved = True Then
-            question = "Unsaved question"
+            status = "Unsaved question"
             ButtonAddQuestion.Enabled = True
             ButtonEditQuestion.Enabled = False
         Else
             If CQquestionnumber > 0 Then
                 ' UBound(cqTest) is the question count because slot 0 is unused.
-                question = "This Question is number " & CStr(CQquestionnumber) & " of " & CStr(UBound(cqTest))
+                status = "This Question is number " & CStr(CQquestionnumber) & " of " & CStr(UBound(cqTest))
             End If
             ButtonAddQuestion.Enabled = True
             ButtonEditQuestion.Enabled = True
         End If
 
-        ' When the question is saved and CQquestionnumber is 0 or less, question is never assigned
+        ' When the question is saved and CQquestionnumber is 0 or less, status is never assigned
         ' and the label is cleared.
-        LabelQuestionStatus.Text = question
+        LabelQuestionStatus.Text = status
     End Sub
 
     Private Sub Splitter4_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter4.DragLeave
@@ -162,19 +162,19 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Function ValidateQuestion(ByVal showhelp As Boolean) As Boolean
-        Dim flag As Boolean = True
+        Dim valid As Boolean = True
         Dim errmessage As String
         Dim i As Integer
         'check for a question
         Dim cnt As Integer
         Dim answerselected As Boolean = False
         If TextBoxQuestion.Text = "" Then
-            flag = False
+            valid = False
             errmessage = "Please provide a question" & vbCrLf
         End If
         'check for an answer
         If ListViewAnswer.Items.Count < 1 Then
-            flag = False
+            valid = False
             errmessage = errmessage & "Please provide at least one answer" & vbCrLf
         Else
             ' check correct answer selected
@@ -190,18 +190,18 @@ Partial Public Class FormTestCreator
                     End If
                 Next
                 If Not answerselected Then
-                    flag = False
+                    valid = False
                     errmessage = errmessage & "Please select one of the multichoice distractors as an answer"
                 End If
             End If
         End If
         ' With showhelp False, the check is silent and only the result is returned. All failures
         ' are collected into one message.
-        If showhelp = True And Not flag Then
+        If showhelp = True And Not valid Then
             MsgBox(errmessage)
         End If
 
-        Return flag
+        Return valid
     End Function
 
     Private Sub Refreshtestlist()
@@ -319,26 +319,26 @@ Partial Public Class FormTestCreator
 
     Private Sub reorderlistview(ByVal destIndex As Integer)
         ' This array is sized like cqTest, with slot 0 left unused, so the copy back starts at 1.
-        Dim newtest(UBound(cqTest)) As question  ' Extra work space
+        Dim reordered(UBound(cqTest)) As question  ' Extra work space
         Dim index As Integer
         Dim i As Integer
         Dim j As Integer
-        Dim translage As String
+        Dim itemtext As String
         ' Reorder the array
         For i = 0 To UBound(cqTest) - 1
             ' Each item still shows its label from before the drag, so "Q.n" gives the question's
             ' old position in cqTest; for example, dragging Q.1 below Q.3 leaves the labels Q.2,
             ' Q.3, Q.1.
-            translage = ListViewTest.Items(i).Text
-            translage = translage.Replace("Q.", "")
-            index = CInt(translage)
+            itemtext = ListViewTest.Items(i).Text
+            itemtext = itemtext.Replace("Q.", "")
+            index = CInt(itemtext)
             ' List position i maps to slot i + 1, because cqTest keeps slot 0 unused and questions
             ' fill slots 1 to UBound.
-            newtest(i + 1) = cqTest(index)
+            reordered(i + 1) = cqTest(index)
         Next
 
-        For j = 1 To UBound(newtest)
-            cqTest(j) = newtest(j)
+        For j = 1 To UBound(reordered)
+            cqTest(j) = reordered(j)
         Next
 
         ' The labels are rebuilt as Q.1 to Q.n only after the array has been reordered, so the old
