@@ -173,7 +173,7 @@ Partial Public Class FormTestCreator
 
 
     Private Sub LinkLabelPreviewSplash_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelPreviewSplash.LinkClicked
-        Dim mysplash As New SplashScreen
+        Dim mysplash As SplashScreen
         ' The preview shows the splash as the controls currently set it, not the saved copy.
         mysplash = SplashReview()
         Dim splashform As New FormSplash
@@ -457,10 +457,10 @@ Partial Public Class FormTestCreator
                         ' The label style is matched exactly against eight formats; any other text
                         ' gives the choice no label.
                         Dim labelstyle As String = ListBoxMultichoiceLabel.Text.Trim
-                        If labelstyle = "A." Then s = s & CStr(capitals(j)) & ". "
-                        If labelstyle = "A)" Then s = s & CStr(capitals(j)) & ") "
-                        If labelstyle = "a." Then s = s & CStr(letters(j)) & ". "
-                        If labelstyle = "a)" Then s = s & CStr(letters(j)) & ") "
+                        If labelstyle = "A." Then s = s & capitals(j) & ". "
+                        If labelstyle = "A)" Then s = s & capitals(j) & ") "
+                        If labelstyle = "a." Then s = s & letters(j) & ". "
+                        If labelstyle = "a)" Then s = s & letters(j) & ") "
                         If labelstyle = "1." Then s = s & CStr(j) & ". "
                         If labelstyle = "(A)" Then s = s & "(" & capitals(j) & ") "
                         If labelstyle = "(a)" Then s = s & "(" & letters(j) & ") "
@@ -504,10 +504,10 @@ Partial Public Class FormTestCreator
                         ' answer, so every choice whose text equals that answer is listed.
                         If cqTest(i).MultiChoice(j) = cqTest(i).answers(1) Then
                             Dim labelstyle As String = ListBoxMultichoiceLabel.Text.Trim
-                            If labelstyle = "A." Then s = s & CStr(capitals(j)) & ". "
-                            If labelstyle = "A)" Then s = s & CStr(capitals(j)) & ") "
-                            If labelstyle = "a." Then s = s & CStr(letters(j)) & ". "
-                            If labelstyle = "a)" Then s = s & CStr(letters(j)) & ") "
+                            If labelstyle = "A." Then s = s & capitals(j) & ". "
+                            If labelstyle = "A)" Then s = s & capitals(j) & ") "
+                            If labelstyle = "a." Then s = s & letters(j) & ". "
+                            If labelstyle = "a)" Then s = s & letters(j) & ") "
                             If labelstyle = "1." Then s = s & CStr(j) & ". "
                             If labelstyle = "(A)" Then s = s & "(" & capitals(j) & ") "
                             If labelstyle = "(a)" Then s = s & "(" & letters(j) & ") "

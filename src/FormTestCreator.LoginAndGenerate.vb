@@ -34,7 +34,7 @@ Partial Public Class FormTestCreator
         TextBoxPrompt.Text = ""
     End Sub
     Private Sub LinkLabelPreviewLogin_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelPreviewLogin.LinkClicked
-        Dim csplash As New SplashScreen
+        Dim csplash As SplashScreen
         csplash = SplashReview()
         ' The preview works on the copy from SplashReview, so forcing LoginRequired here does not
         ' change the settings being edited.
@@ -198,7 +198,7 @@ Partial Public Class FormTestCreator
     End Sub
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         'Help
-        Help.ShowHelp(Me, "DrugCalcs.chm", HelpNavigator.KeywordIndex, "Creating a test".ToString)
+        Help.ShowHelp(Me, "DrugCalcs.chm", HelpNavigator.KeywordIndex, "Creating a test")
     End Sub
 
     Private Sub ButtonGenerateQuestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGenerateQuestion.Click

@@ -59,7 +59,6 @@ Partial Public Class FormTestCreator
         cqFileName = ""
         cqFileNameOnly = ""
 
-        Dim cqTest(0) As question
         ' Only entries 1 to 3 are used. Each starts at 30 and unchecked.
         logmin(1) = 30
         logmin(2) = 30
@@ -108,7 +107,6 @@ Partial Public Class FormTestCreator
             If QD(i).levels > 1 Then
                 For j As Integer = 1 To QD(i).levels
                     Dim tn2 As New TreeNode(QD(i).LevelDescription(j))
-                    Dim str1 = tn2.Text
                     TreeViewGenerate.Nodes(tn.Index).Nodes.Add(tn2)
                 Next
             End If
@@ -448,9 +446,8 @@ Partial Public Class FormTestCreator
 
     Private Sub TextBoxAnswer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAnswer.TextChanged
 
-        Dim w As String = TextBoxAnswer.Text
-        If w = "" Then ButtonClear.Enabled = False Else ButtonClear.Enabled = True
-        If w <> "" Then ButtonAddAnswer.Enabled = True Else ButtonAddAnswer.Enabled = False
+        If TextBoxAnswer.Text = "" Then ButtonClear.Enabled = False Else ButtonClear.Enabled = True
+        If TextBoxAnswer.Text <> "" Then ButtonAddAnswer.Enabled = True Else ButtonAddAnswer.Enabled = False
 
     End Sub
 

@@ -583,7 +583,6 @@ Partial Public Class FormTestCreator
 
             ' Button Font
             myFont = New FontFamily(x.ButtonFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.ButtonFontstyle
             ' The size passes through an Integer, so only whole point sizes reach the new Font.
             pointvalue = x.ButtonFontSize
@@ -592,7 +591,6 @@ Partial Public Class FormTestCreator
 
             'Heading Font
             myFont = New FontFamily(x.HeadingFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.HeadingFontstyle
             pointvalue = x.HeadingFontSize
             newfont = New Font(myFont, pointvalue, myFontStyle)
@@ -600,7 +598,6 @@ Partial Public Class FormTestCreator
 
             'Instruction Font
             myFont = New FontFamily(x.InstructionsFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.InstructionsFontstyle
             pointvalue = x.InstructionsFontSize
             newfont = New Font(myFont, pointvalue, myFontStyle)
@@ -608,7 +605,6 @@ Partial Public Class FormTestCreator
 
             'Login Font
             myFont = New FontFamily(x.LoginFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.LoginFontstyle
             pointvalue = x.LoginFontSize
             newfont = New Font(myFont, pointvalue, myFontStyle)
