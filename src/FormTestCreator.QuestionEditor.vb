@@ -10,7 +10,7 @@ Partial Public Class FormTestCreator
     Dim CQUnsaved As Boolean = True
     Dim cqTest(0) As question
     Dim cqquestiontotal As Integer = -1
-    Dim seli As Boolean = False
+    Dim dropping As Boolean = False
     Dim cqTestFileName As String = ""
     Dim selectedtestpic As Integer = -1
     Dim selectedprompt As Integer = 1

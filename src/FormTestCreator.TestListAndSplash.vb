@@ -237,7 +237,7 @@ Partial Public Class FormTestCreator
 
 
         'doesn't like it if it has already found this one
-        If seli = True Then
+        If dropping = True Then
             Exit Sub
         End If
 
@@ -285,10 +285,10 @@ Partial Public Class FormTestCreator
         Dim itmDragged As ListViewItem
         Dim itmDropTarget As ListViewItem
 
-        ' Setting seli stops ListViewTest_SelectedIndexChanged from loading a question while the
+        ' Setting dropping stops ListViewTest_SelectedIndexChanged from loading a question while the
         ' insert and remove below shift the selection; it is cleared just before reorderlistview
         ' so that the final selection does load the moved question.
-        seli = True
+        dropping = True
 
         ' find ListView that this is being dropped into
         ' and find the drop location
@@ -305,16 +305,16 @@ Partial Public Class FormTestCreator
             ' Which item are we going to insert it next to?
             itmDropTarget = DirectCast(sender, ListView).GetItemAt(itemDestX, itemDestY)
             ' A drop on empty space or on the dragged item itself moves nothing.
-            If itmDropTarget Is Nothing OrElse itmDropTarget Is itmDragged Then seli = False : Exit Sub
+            If itmDropTarget Is Nothing OrElse itmDropTarget Is itmDragged Then dropping = False : Exit Sub
             ' The clone is inserted before the original is removed, so itmDropTarget.Index is read
             ' after both shifts.
             lvDropTarget.Items.Insert(itmDropTarget.Index, itmDragged.Clone)
             itmDragged.Remove()
-            seli = False
+            dropping = False
             reorderlistview(itmDropTarget.Index)
         End If
         ' Data that is no list item moves nothing.
-        seli = False
+        dropping = False
     End Sub
 
     Private Sub reorderlistview(ByVal destIndex As Integer)
