@@ -7,8 +7,7 @@ Partial Public Class FormTestCreator
 
     Private Sub CheckBoxShowPad_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxShowPad.CheckedChanged
         'Show Pad!
-        Dim test As Boolean = True
-        If CheckBoxShowPad.Checked = test Then
+        If CheckBoxShowPad.Checked = True Then
             GroupBoxPad.Enabled = True
         Else
             GroupBoxPad.Enabled = False
@@ -67,11 +66,10 @@ Partial Public Class FormTestCreator
         selectPictureType()
     End Sub
     Private Sub selectPictureType()
-        Dim test As Boolean = True
         Dim selection As Integer
-        If RadioButton1.Checked = test Then selection = 1
-        If RadioButton2.Checked = test Then selection = 2
-        If RadioButton3.Checked = test Then selection = 3
+        If RadioButton1.Checked = True Then selection = 1
+        If RadioButton2.Checked = True Then selection = 2
+        If RadioButton3.Checked = True Then selection = 3
         ' If no radio button is checked, selection stays 0 and both group boxes keep their current
         ' visibility.
         Select Case selection
@@ -89,10 +87,9 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Sub CheckBoxSystemPic_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSystemPic.CheckedChanged
-        Dim test As Boolean = True
         ' Each toggle resets the preview to the blank image.
         PictureBoxPreview.Image = PictureBoxNul.Image
-        If CheckBoxSystemPic.Checked = test Then
+        If CheckBoxSystemPic.Checked = True Then
             Panel27.Enabled = False
         Else
             Panel27.Enabled = True
@@ -127,24 +124,23 @@ Partial Public Class FormTestCreator
 #Region "Questions and Test"
 
     Private Sub QuestionStatus()
-        Dim flag As Boolean = True
-        Dim question As String
-        If CQUnsaved = flag Then
-            question = "Unsaved question"
+        Dim status As String
+        If CQUnsaved = True Then
+            status = "Unsaved question"
             ButtonAddQuestion.Enabled = True
             ButtonEditQuestion.Enabled = False
         Else
             If CQquestionnumber > 0 Then
                 ' UBound(cqTest) is the question count because slot 0 is unused.
-                question = "This Question is number " & CStr(CQquestionnumber) & " of " & CStr(UBound(cqTest))
+                status = "This Question is number " & CStr(CQquestionnumber) & " of " & CStr(UBound(cqTest))
             End If
             ButtonAddQuestion.Enabled = True
             ButtonEditQuestion.Enabled = True
         End If
 
-        ' When the question is saved and CQquestionnumber is 0 or less, question is never assigned
+        ' When the question is saved and CQquestionnumber is 0 or less, status is never assigned
         ' and the label is cleared.
-        LabelQuestionStatus.Text = question
+        LabelQuestionStatus.Text = status
     End Sub
 
     Private Sub Splitter4_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter4.DragLeave
@@ -166,20 +162,19 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Function ValidateQuestion(ByVal showhelp As Boolean) As Boolean
-        Dim test As Boolean = True
-        Dim flag As Boolean = True
+        Dim valid As Boolean = True
         Dim errmessage As String
         Dim i As Integer
         'check for a question
         Dim cnt As Integer
         Dim answerselected As Boolean = False
         If TextBoxQuestion.Text = "" Then
-            flag = False
+            valid = False
             errmessage = "Please provide a question" & vbCrLf
         End If
         'check for an answer
         If ListViewAnswer.Items.Count < 1 Then
-            flag = False
+            valid = False
             errmessage = errmessage & "Please provide at least one answer" & vbCrLf
         Else
             ' check correct answer selected
@@ -195,18 +190,18 @@ Partial Public Class FormTestCreator
                     End If
                 Next
                 If Not answerselected Then
-                    flag = False
+                    valid = False
                     errmessage = errmessage & "Please select one of the multichoice distractors as an answer"
                 End If
             End If
         End If
         ' With showhelp False, the check is silent and only the result is returned. All failures
         ' are collected into one message.
-        If showhelp = test And Not flag Then
+        If showhelp = True And Not valid Then
             MsgBox(errmessage)
         End If
 
-        Return flag
+        Return valid
     End Function
 
     Private Sub Refreshtestlist()
@@ -237,20 +232,19 @@ Partial Public Class FormTestCreator
     Private Sub ListViewTest_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewTest.SelectedIndexChanged
         'find the selected item
         Dim qn As Integer
-        Dim test As Boolean = True
         Dim i As Integer = -1
         Dim cnt As Integer
 
 
         'doesn't like it if it has already found this one
-        If seli = test Then
+        If dropping = True Then
             Exit Sub
         End If
 
         ' Find Selected List
         cnt = ListViewTest.Items.Count
         For qn = 0 To cnt - 1
-            If ListViewTest.Items(qn).Selected = test Then
+            If ListViewTest.Items(qn).Selected = True Then
                 i = qn
                 Exit For
             End If
@@ -291,10 +285,10 @@ Partial Public Class FormTestCreator
         Dim itmDragged As ListViewItem
         Dim itmDropTarget As ListViewItem
 
-        ' Setting seli stops ListViewTest_SelectedIndexChanged from loading a question while the
+        ' Setting dropping stops ListViewTest_SelectedIndexChanged from loading a question while the
         ' insert and remove below shift the selection; it is cleared just before reorderlistview
         ' so that the final selection does load the moved question.
-        seli = True
+        dropping = True
 
         ' find ListView that this is being dropped into
         ' and find the drop location
@@ -311,40 +305,40 @@ Partial Public Class FormTestCreator
             ' Which item are we going to insert it next to?
             itmDropTarget = DirectCast(sender, ListView).GetItemAt(itemDestX, itemDestY)
             ' A drop on empty space or on the dragged item itself moves nothing.
-            If itmDropTarget Is Nothing OrElse itmDropTarget Is itmDragged Then seli = False : Exit Sub
+            If itmDropTarget Is Nothing OrElse itmDropTarget Is itmDragged Then dropping = False : Exit Sub
             ' The clone is inserted before the original is removed, so itmDropTarget.Index is read
             ' after both shifts.
             lvDropTarget.Items.Insert(itmDropTarget.Index, itmDragged.Clone)
             itmDragged.Remove()
-            seli = False
+            dropping = False
             reorderlistview(itmDropTarget.Index)
         End If
         ' Data that is no list item moves nothing.
-        seli = False
+        dropping = False
     End Sub
 
     Private Sub reorderlistview(ByVal destIndex As Integer)
         ' This array is sized like cqTest, with slot 0 left unused, so the copy back starts at 1.
-        Dim newtest(UBound(cqTest)) As question  ' Extra work space
+        Dim reordered(UBound(cqTest)) As question  ' Extra work space
         Dim index As Integer
         Dim i As Integer
         Dim j As Integer
-        Dim translage As String
+        Dim itemtext As String
         ' Reorder the array
         For i = 0 To UBound(cqTest) - 1
             ' Each item still shows its label from before the drag, so "Q.n" gives the question's
             ' old position in cqTest; for example, dragging Q.1 below Q.3 leaves the labels Q.2,
             ' Q.3, Q.1.
-            translage = ListViewTest.Items(i).Text
-            translage = translage.Replace("Q.", "")
-            index = CInt(translage)
+            itemtext = ListViewTest.Items(i).Text
+            itemtext = itemtext.Replace("Q.", "")
+            index = CInt(itemtext)
             ' List position i maps to slot i + 1, because cqTest keeps slot 0 unused and questions
             ' fill slots 1 to UBound.
-            newtest(i + 1) = cqTest(index)
+            reordered(i + 1) = cqTest(index)
         Next
 
-        For j = 1 To UBound(newtest)
-            cqTest(j) = newtest(j)
+        For j = 1 To UBound(reordered)
+            cqTest(j) = reordered(j)
         Next
 
         ' The labels are rebuilt as Q.1 to Q.n only after the array has been reordered, so the old
@@ -358,13 +352,12 @@ Partial Public Class FormTestCreator
     ' Delete Test Question
     Private Sub ButtonTestDeleteQuestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTestDeleteQuestion.Click
         Dim qn, i As Object
-        Dim test As Boolean = True
         Dim foundone As Integer = -1
         ' cope with no questions in test
         Try
             'Looks for selected question in the question list
             For qn = 0 To ListViewTest.Items.Count - 1
-                If ListViewTest.Items(CInt(qn)).Selected = test Then
+                If ListViewTest.Items(CInt(qn)).Selected = True Then
                     foundone = qn
                     Exit For
                 End If
@@ -462,7 +455,7 @@ Partial Public Class FormTestCreator
         TextBoxSplashHeading.BackColor = colordialog.Color
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         Dim colordialog As New ColorDialog
         With colordialog
             .Color = TextBoxSplashInstructions.ForeColor
@@ -504,9 +497,8 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Sub CheckBoxSplashShowPicture_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSplashShowPicture.CheckedChanged
-        Dim test As Boolean = True
         Try
-            If CheckBoxSplashShowPicture.Checked = test Then
+            If CheckBoxSplashShowPicture.Checked = True Then
                 TextBoxSplashPicture.Visible = True
                 PictureBoxSplashPicture.Visible = True
                 SplashPicture.Visible = True
@@ -524,7 +516,6 @@ Partial Public Class FormTestCreator
 
     ' Subroutine Refresh SplashScreen for Submission
     Private Sub SplashRefresh(ByVal x As SplashScreen)
-        Dim test As Boolean = True
 
         Dim newfont As Font
         Dim myFont As FontFamily
@@ -536,7 +527,7 @@ Partial Public Class FormTestCreator
         Try
             ' Show Image
             CheckBoxSplashShowPicture.Checked = x.ShowImage
-            If x.ShowImage = test Then
+            If x.ShowImage = True Then
                 SplashPicture.Image = x.Image
                 PanelSplashPicture.Visible = True
             Else
@@ -592,7 +583,6 @@ Partial Public Class FormTestCreator
 
             ' Button Font
             myFont = New FontFamily(x.ButtonFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.ButtonFontstyle
             ' The size passes through an Integer, so only whole point sizes reach the new Font.
             pointvalue = x.ButtonFontSize
@@ -601,7 +591,6 @@ Partial Public Class FormTestCreator
 
             'Heading Font
             myFont = New FontFamily(x.HeadingFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.HeadingFontstyle
             pointvalue = x.HeadingFontSize
             newfont = New Font(myFont, pointvalue, myFontStyle)
@@ -609,7 +598,6 @@ Partial Public Class FormTestCreator
 
             'Instruction Font
             myFont = New FontFamily(x.InstructionsFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.InstructionsFontstyle
             pointvalue = x.InstructionsFontSize
             newfont = New Font(myFont, pointvalue, myFontStyle)
@@ -617,7 +605,6 @@ Partial Public Class FormTestCreator
 
             'Login Font
             myFont = New FontFamily(x.LoginFont)
-            myFontStyle = New FontStyle
             myFontStyle = x.LoginFontstyle
             pointvalue = x.LoginFontSize
             newfont = New Font(myFont, pointvalue, myFontStyle)

@@ -6,11 +6,9 @@ Partial Public Class FormTestCreator
     'When generating a new question this integer keeps the index on what question is next.
     Private Sub ButtonDeletePrompt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeletePrompt.Click
         'This deletes the highlighted prompt from the listview
-        Dim selected As Boolean
-        selected = True
         Dim counter As Integer
         For counter = 0 To ListViewPrompt.Items.Count - 1
-            If ListViewPrompt.Items(counter).Selected = selected Then
+            If ListViewPrompt.Items(counter).Selected = True Then
                 selectedprompt = counter
                 Exit For
             End If
@@ -36,13 +34,11 @@ Partial Public Class FormTestCreator
         TextBoxPrompt.Text = ""
     End Sub
     Private Sub LinkLabelPreviewLogin_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelPreviewLogin.LinkClicked
-        Dim selected As Boolean
-        selected = True
-        Dim csplash As New SplashScreen
+        Dim csplash As SplashScreen
         csplash = SplashReview()
         ' The preview works on the copy from SplashReview, so forcing LoginRequired here does not
         ' change the settings being edited.
-        If csplash.LoginShowOnSplash = selected Then
+        If csplash.LoginShowOnSplash = True Then
             csplash.LoginRequired = True
             Dim formsp As New FormSplash
             formsp.splash = csplash
@@ -140,9 +136,7 @@ Partial Public Class FormTestCreator
     ''' </summary>
     Private Sub CheckBoxLog_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxLog.CheckedChanged
 
-        Dim selected As Boolean
-        selected = True
-        If CheckBoxLog.Checked = selected Then
+        If CheckBoxLog.Checked = True Then
             TextBoxLogName.Text = ""
         End If
     End Sub
@@ -204,7 +198,7 @@ Partial Public Class FormTestCreator
     End Sub
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         'Help
-        Help.ShowHelp(Me, "DrugCalcs.chm", HelpNavigator.KeywordIndex, "Creating a test".ToString)
+        Help.ShowHelp(Me, "DrugCalcs.chm", HelpNavigator.KeywordIndex, "Creating a test")
     End Sub
 
     Private Sub ButtonGenerateQuestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGenerateQuestion.Click
@@ -248,23 +242,23 @@ Partial Public Class FormTestCreator
         ' Categories 5, 6, 8 and 9 ignore the child and always use fixed arguments; a qparent
         ' outside 1 to 9 leaves CreateQuestion as a blank new question.
         Select Case qparent
-            Case 1
+            Case questiontype.Abbreviations
                 CreateQuestion = GenerateAbbreviation(iqChild)
-            Case 2
+            Case questiontype.Clock
                 CreateQuestion = GenerateTwentyForHourConversion(iqChild)
-            Case 3
+            Case questiontype.Conversions
                 CreateQuestion = GenerateConversion()
-            Case 4
+            Case questiontype.BMI
                 CreateQuestion = GenerateBMI()
-            Case 5
+            Case questiontype.Dose
                 CreateQuestion = GenerateTabletDose(1)
-            Case 6
+            Case questiontype.FluidDose
                 CreateQuestion = GenerateFluidDose(1)
-            Case 7
+            Case questiontype.Droprate
                 CreateQuestion = GenerateDropRate(iqChild)
-            Case 8
+            Case questiontype.IV
                 CreateQuestion = GenerateTimeToFinish(1)
-            Case 9
+            Case questiontype.doseperkg
                 CreateQuestion = GenerateDosePerKg(1, 0, 2)
         End Select
         ' This section chooses the right image at random and stores its number in

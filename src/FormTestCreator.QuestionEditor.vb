@@ -10,7 +10,7 @@ Partial Public Class FormTestCreator
     Dim CQUnsaved As Boolean = True
     Dim cqTest(0) As question
     Dim cqquestiontotal As Integer = -1
-    Dim seli As Boolean = False
+    Dim dropping As Boolean = False
     Dim cqTestFileName As String = ""
     Dim selectedtestpic As Integer = -1
     Dim selectedprompt As Integer = 1
@@ -59,7 +59,6 @@ Partial Public Class FormTestCreator
         cqFileName = ""
         cqFileNameOnly = ""
 
-        Dim cqTest(0) As question
         ' Only entries 1 to 3 are used. Each starts at 30 and unchecked.
         logmin(1) = 30
         logmin(2) = 30
@@ -108,7 +107,6 @@ Partial Public Class FormTestCreator
             If QD(i).levels > 1 Then
                 For j As Integer = 1 To QD(i).levels
                     Dim tn2 As New TreeNode(QD(i).LevelDescription(j))
-                    Dim str1 = tn2.Text
                     TreeViewGenerate.Nodes(tn.Index).Nodes.Add(tn2)
                 Next
             End If
@@ -167,7 +165,7 @@ Partial Public Class FormTestCreator
     End Function
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClearQuestion.Click
+    Private Sub ButtonClearQuestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClearQuestion.Click
         TextBoxQuestion.Text = ""
 
     End Sub
@@ -362,14 +360,14 @@ Partial Public Class FormTestCreator
 #Region "Answers"
 
     Private Sub ListViewAnswer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewAnswer.SelectedIndexChanged
-        checklist()
+        checkanswerlist()
     End Sub
 
     ''' <summary>
     ''' Returns the index of the first selected answer, or -1, and copies that answer into the edit
     ''' box. loop1 equals itemfound here because of Exit For.
     ''' </summary>
-    Private Function checklist() As Integer
+    Private Function checkanswerlist() As Integer
 
         Dim loop1 As Integer
         Dim itemfound As Integer = -1
@@ -396,11 +394,11 @@ Partial Public Class FormTestCreator
 
     End Function
 
-    Private Function checklist1() As Integer
+    Private Function checkmultilist() As Integer
 
         Dim loop1 As Integer
         Dim itemfound As Integer = -1
-        Dim w As String = "Make this item the answer"
+        Dim linktext As String = "Make this item the answer"
 
         For loop1 = 0 To (ListViewMulti.Items.Count - 1)
             If ListViewMulti.Items.Item(loop1).Selected = True Then
@@ -420,15 +418,15 @@ Partial Public Class FormTestCreator
             If ListViewAnswer.Items.Count > 0 Then
                 For loop2 As Integer = 0 To (ListViewAnswer.Items.Count - 1)
                     If ListViewAnswer.Items.Item(loop2).Text = TextBoxMulti.Text Then
-                        w = "This is the answer to the question"
+                        linktext = "This is the answer to the question"
                         Exit For
                     End If
                 Next
             Else
-                w = "Make this item the answer"
+                linktext = "Make this item the answer"
             End If
 
-            LinkLabelMakeMultiAnswer.Text = w
+            LinkLabelMakeMultiAnswer.Text = linktext
 
         Else
 
@@ -448,9 +446,8 @@ Partial Public Class FormTestCreator
 
     Private Sub TextBoxAnswer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAnswer.TextChanged
 
-        Dim w As String = TextBoxAnswer.Text
-        If w = "" Then ButtonClear.Enabled = False Else ButtonClear.Enabled = True
-        If w <> "" Then ButtonAddAnswer.Enabled = True Else ButtonAddAnswer.Enabled = False
+        If TextBoxAnswer.Text = "" Then ButtonClear.Enabled = False Else ButtonClear.Enabled = True
+        If TextBoxAnswer.Text <> "" Then ButtonAddAnswer.Enabled = True Else ButtonAddAnswer.Enabled = False
 
     End Sub
 
@@ -464,7 +461,7 @@ Partial Public Class FormTestCreator
 
     Private Sub ButtonDeleteAnswer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteAnswer.Click
 
-        Dim itemfound As Integer = checklist()
+        Dim itemfound As Integer = checkanswerlist()
         If itemfound < 0 Then Exit Sub
 
         Try
@@ -477,7 +474,7 @@ Partial Public Class FormTestCreator
         checkanswerstatus()
         ' Runs again so that the link text no longer says the selected option is the answer once
         ' that answer is gone.
-        checklist1()
+        checkmultilist()
     End Sub
 
 
@@ -550,7 +547,7 @@ Partial Public Class FormTestCreator
 
 #End Region
 
-    Private Sub TabControl2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControlHelp.SelectedIndexChanged
+    Private Sub TabControlHelp_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControlHelp.SelectedIndexChanged
 
     End Sub
 
@@ -675,7 +672,7 @@ Partial Public Class FormTestCreator
 
     Private Sub ButtonDeleteMulti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteMulti.Click
         Dim itemfound As Integer
-        itemfound = checklist1()
+        itemfound = checkmultilist()
 
         If itemfound < 0 Then Exit Sub
 
@@ -706,20 +703,20 @@ Partial Public Class FormTestCreator
     End Sub
 
     Private Sub ListViewMulti_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewMulti.SelectedIndexChanged
-        checklist1()
+        checkmultilist()
     End Sub
 
     Private Sub LinkLabelMakeMultiAnswer_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelMakeMultiAnswer.LinkClicked
         Dim itemnumber As Object
 
-        itemnumber = checklist1()
+        itemnumber = checkmultilist()
 
         If itemnumber > -1 Then
             ListViewAnswer.Clear()
             ' All accepted answers are replaced by this one option.
             ListViewAnswer.Items.Add(ListViewMulti.Items.Item((itemnumber)).Text)
             checkanswerstatus()
-            checklist1()
+            checkmultilist()
             TabControlSolution.SelectedIndex = 0
         Else
             LinkLabelMakeMultiAnswer.Visible = False
