@@ -354,28 +354,28 @@ Public Class FormMenu
     ''' Uses type 1 with random questions and level 0.
     ''' </summary>
     Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 0
         RandomQuestion = True
         Generatetest()
     End Sub
 
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 1
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 2
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 3
         RandomQuestion = False
         Generatetest()
@@ -488,84 +488,84 @@ Public Class FormMenu
 
 
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem36.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 1
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem37.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 2
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem39.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 3
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        QType = 3
+        QType = questiontype.Conversions
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem40.Click
-        QType = 5
+        QType = questiontype.Dose
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem41.Click
-        QType = 6
+        QType = questiontype.FluidDose
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem43.Click
-        QType = 7
+        QType = questiontype.Droprate
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem44.Click
-        QType = 7
+        QType = questiontype.Droprate
         specificlevel = 1
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem46.Click
-        QType = 7
+        QType = questiontype.Droprate
         specificlevel = 2
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem45.Click
-        QType = 8
+        QType = questiontype.IV
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem47.Click
-        QType = 9
+        QType = questiontype.doseperkg
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
