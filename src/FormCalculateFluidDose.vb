@@ -154,7 +154,7 @@ Public Class FormCalculateFluidDose
 
     End Sub
 
-    Private Sub ButtonShowAnotherMethod_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonShowAnotherMethod.Click
+    Private Sub ButtonShowAnotherMethod_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonShowAnotherMethod.Click
         ' Cycles 1, 2, 1, ... so each click swaps between the two methods.
         HelpFlag = HelpFlag + 1
         If HelpFlag > 2 Then HelpFlag = 1

@@ -42,7 +42,7 @@ Public Class FormCalculateTabletDose
 
 
     End Sub
-    Private Sub FormCalculateDose_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormCalculateTabletDose_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Opens with whatever DCoptions.ConversionHelpShow currently holds.
         showhelpdialog()
     End Sub

@@ -41,7 +41,7 @@ Partial Public Class FormCalculateTimeToFinish
 
     End Sub
 
-    Private Sub FormCalculateDropRate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormCalculateTimeToFinish_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Applies the saved help setting so the form opens at the matching size.
         showhelpdialog()
     End Sub

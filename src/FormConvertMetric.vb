@@ -33,7 +33,7 @@ Public Class FormConvertMetric
             Me.ButtonHelp.ImageIndex = 0
         End If
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim boo As Boolean
         boo = True
         ' Reset before parsing so paging state stays 0 if the number is rejected; it becomes 1
@@ -78,7 +78,7 @@ Public Class FormConvertMetric
 
     End Sub
 
-    Private Sub ComboBoxConvertBase_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxConvertBase.SelectedIndexChanged
+    Private Sub ComboBoxConvertBase_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxConvertBase.SelectedIndexChanged
         LblConvertBase.Text = ComboBoxConvertBase.Text
         keychange()
     End Sub
@@ -89,7 +89,7 @@ Public Class FormConvertMetric
 
     End Sub
 
-    Private Sub ButtonHelp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
+    Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
         Dim boo As Boolean
         boo = True
         If DCoptions.ConversionHelpShow = boo Then

@@ -120,7 +120,7 @@ Public Class FormMenu
         End If
     End Sub
 
-    Private Sub FormMenu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListBox1.KeyPress
+    Private Sub ListBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListBox1.KeyPress
         ' 13 is the Enter key.
         If Asc(e.KeyChar) = 13 Then
             If QType > -1 Then
@@ -409,7 +409,7 @@ Public Class FormMenu
 
     End Sub
 
-    Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabelOption.Click, PictureBoxOptions.Click
+    Private Sub LinkLabelOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabelOption.Click, PictureBoxOptions.Click
         showoptions(1)
     End Sub
 
