@@ -224,7 +224,7 @@ Public Class FormMenu
     End Sub
 
     Private Sub ButtonCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculate.Click
-        OpenCalculator((QD(QType).Calculator))
+        OpenCalculator(QD(QType).Calculator)
     End Sub
 
     Private Sub ButtonTakeTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTakeTest.Click
@@ -322,30 +322,30 @@ Public Class FormMenu
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
-        OpenCalculator((1))
+        OpenCalculator(1)
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
 
-        OpenCalculator((3))
+        OpenCalculator(3)
     End Sub
 
 
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
 
-        OpenCalculator((4))
+        OpenCalculator(4)
     End Sub
 
 
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
 
-        OpenCalculator((5))
+        OpenCalculator(5)
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        OpenCalculator((6))
+        OpenCalculator(6)
     End Sub
 
 
