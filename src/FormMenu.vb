@@ -246,10 +246,10 @@ Public Class FormMenu
         End If
 
 
-        Dim f2 As Object = New FormQuestionTemplate1
+        Dim f As Object = New FormQuestionTemplate1
         ' The menu stays hidden while the modal test runs.
         myMenu.Visible = False
-        f2.showdialog()
+        f.showdialog()
         myMenu.Visible = True
         RandomQuestion = False
         ' Puts back the selected list type after a shortcut or random test has changed QType, and
@@ -274,8 +274,8 @@ Public Class FormMenu
         Dim qx(1) As question
 
         Dim ops As New options
-        Dim x = QD(QType).FileName
-        loadpredefinedtest = LoadTest(x, ops, splash, Nothing, qx)
+        Dim filename = QD(QType).FileName
+        loadpredefinedtest = LoadTest(filename, ops, splash, Nothing, qx)
         ' A new score for this test; a splash or login screen replaces it with one holding its entries.
         Score = New scorepad
 
@@ -401,8 +401,8 @@ Public Class FormMenu
     ''' optiontab is set before the dialog opens. The list is refreshed afterwards because the
     ''' options can show or hide games and menu items.
     ''' </summary>
-    Private Sub showoptions(ByVal x)
-        optiontab = x
+    Private Sub showoptions(ByVal tabnumber)
+        optiontab = tabnumber
         Dim myop As Object = New FormTestOptions
         myop.showdialog()
         RefreshList()
@@ -585,12 +585,12 @@ Public Class FormMenu
     End Sub
 
     Private Sub MenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem49.Click
-        Dim X As New OpenFileDialog
-        X.Filter = "Drug Calculation File|*.dct"
-        X.Title = "Load A Drug Calculation Test"
-        X.ShowDialog()
+        Dim opendialog As New OpenFileDialog
+        opendialog.Filter = "Drug Calculation File|*.dct"
+        opendialog.Title = "Load A Drug Calculation Test"
+        opendialog.ShowDialog()
         ' An empty file name means the dialog was cancelled.
-        If X.FileName = "" Then Exit Sub
+        If opendialog.FileName = "" Then Exit Sub
         '=======================begin
         Dim splash As New splashscreen
         Dim qx(1) As question
@@ -599,31 +599,31 @@ Public Class FormMenu
         ' Slot 0 holds the test opened from file, so the list and its entries 1 and up stay as
         ' they were.
         QD(0) = New questtypeEx
-        Dim k = LoadTest(X.FileName, ops, splash, QD(0), qx)
+        Dim proceed = LoadTest(opendialog.FileName, ops, splash, QD(0), qx)
 
         ' Set after LoadTest so slot 0 keeps the path of the file that was opened.
-        QD(0).FileName = X.FileName
+        QD(0).FileName = opendialog.FileName
         Score = New scorepad
         '==========================
         If splash.ShowSplash = True Then
-            k = showsplash(splash)
+            proceed = showsplash(splash)
             If splash.LoginRequired = False Then
-                k = True
+                proceed = True
             End If
         End If
         'show login if required and NOT CASE
         '   lougin is optional and not on splash
         If splash.LoginRequired = True And splash.LoginShowOnSplash = False Then
-            k = showlogin(splash)
+            proceed = showlogin(splash)
         End If
 
-        ' k holds the last result of load, splash and login, in that order.
-        If k = False Then Exit Sub ' login failed so do not run the test
+        ' proceed holds the last result of load, splash and login, in that order.
+        If proceed = False Then Exit Sub ' login failed so do not run the test
 
         '======================end
 
         QType = 0
-        testfilename = X.FileName
+        testfilename = opendialog.FileName
         Dim f As Object = New FormQuestionTemplate1
         myMenu.Visible = False
         f.showdialog()
@@ -649,14 +649,14 @@ Public Class FormMenu
 
     Private Sub MenuItem50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem50.Click
         Try
-            Dim Qstring = "false"
-            If Registered.Registered = True Then Qstring = "true"
+            Dim reg = "false"
+            If Registered.Registered = True Then reg = "true"
             ' Sends the program version and whether it is registered as query values.
-            Dim S = "http://www.vendor-site.example/drugcalc/updatecheck.asp?ver=" & DCVersion & "&reg=" & Qstring
+            Dim url = "http://www.vendor-site.example/drugcalc/updatecheck.asp?ver=" & DCVersion & "&reg=" & reg
 
             ' Opens the address in the default browser; if that fails the user is told to check
             ' the connection.
-            System.Diagnostics.Process.Start(S)
+            System.Diagnostics.Process.Start(url)
         Catch
             MsgBox("I could not open the link to the Drug Calculations Update Page. Please check your internet connection.")
 
