@@ -43,7 +43,6 @@ Public Class FormMenu
         Call LoadMenuItems(newq)
         If UBound(newq) > 0 Then
 
-            Dim x = UBound(QD)
             For i = 1 To UBound(newq)
                 ' Extra tests get indexes 10 and up, and Generatetest uses QType > 9 to load them
                 ' from their file.
