@@ -10,13 +10,8 @@ Public Class FormCalculateFluidDose
     End Sub
     Dim help1, help As String
     Private Sub showhelpdialog()
-        Dim set1 As Boolean
-
-        set1 = True
-
-        ' set1 is always True, so this only tests whether the help panel is open.
-        If DCoptions.ConversionHelpShow = set1 Then
-            If ButtonShowAnotherMethod.Visible = set1 Then
+        If DCoptions.ConversionHelpShow = True Then
+            If ButtonShowAnotherMethod.Visible = True Then
                 ' These three heights must match the ones used in Button1_Click.
                 Me.Height = 448
             Else
@@ -34,11 +29,7 @@ Public Class FormCalculateFluidDose
 
     End Sub
     Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-        Dim set1 As Boolean
-
-        set1 = True
-
-        If DCoptions.ConversionHelpShow = set1 Then
+        If DCoptions.ConversionHelpShow = True Then
             DCoptions.ConversionHelpShow = False
         Else
             DCoptions.ConversionHelpShow = True
@@ -86,8 +77,6 @@ Public Class FormCalculateFluidDose
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim set1 As Boolean
-        set1 = True
         ' HelpFlag is set to 1 only after a result is shown, so the first click on Show Another
         ' Method moves it to 2 and shows the second method.
         HelpFlag = 0
@@ -142,8 +131,8 @@ Public Class FormCalculateFluidDose
         TextBoxHelp.Text = help
         ' The form is only resized while the help panel is open. When it is closed, the height
         ' stays at 192.
-        If DCoptions.ConversionHelpShow = set1 Then
-            If ButtonShowAnotherMethod.Visible = set1 Then
+        If DCoptions.ConversionHelpShow = True Then
+            If ButtonShowAnotherMethod.Visible = True Then
                 Me.Height = 448
             Else
                 Me.Height = 408

@@ -8,10 +8,9 @@ Partial Public Class FormCalculateTimeToFinish
     End Sub
 
     Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-        Dim opt As Boolean = True
         ' Flips the shared help setting, so the choice carries over to other forms that read
         ' DCoptions.
-        If DCoptions.ConversionHelpShow = opt Then
+        If DCoptions.ConversionHelpShow = True Then
             DCoptions.ConversionHelpShow = False
         Else
             DCoptions.ConversionHelpShow = True
@@ -24,10 +23,9 @@ Partial Public Class FormCalculateTimeToFinish
     ''' leaves room for the second-method button.
     ''' </summary>
     Private Sub showhelpdialog()
-        Dim opt As Boolean = True
-        If DCoptions.ConversionHelpShow = opt Then
+        If DCoptions.ConversionHelpShow = True Then
             'help is on so show the help dialog 
-            If ButtonShowAnotherMethod.Visible = opt Then
+            If ButtonShowAnotherMethod.Visible = True Then
                 Me.Height = 424
             Else
                 Me.Height = 384
@@ -49,7 +47,6 @@ Partial Public Class FormCalculateTimeToFinish
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' this is the main calculation being done 
         ' data collection
-        Dim opt As Boolean = True
         ' Clears the last result's explanations; HelpFlag 0 means no result is shown yet.
         HelpFlag = 0
         help = ""
@@ -124,9 +121,9 @@ Partial Public Class FormCalculateTimeToFinish
             ButtonShowAnotherMethod.Visible = False
         End If
         ' This only enlarges the form; the help button's image is left unchanged.
-        If DCoptions.ConversionHelpShow = opt Then
+        If DCoptions.ConversionHelpShow = True Then
             'help is on so show the help dialog 
-            If ButtonShowAnotherMethod.Visible = opt Then
+            If ButtonShowAnotherMethod.Visible = True Then
                 Me.Height = 424
             Else
                 Me.Height = 384

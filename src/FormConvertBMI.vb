@@ -50,8 +50,7 @@ Partial Public Class FormConvertBMI
 
 
 	Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-		Dim x As Boolean = True
-		If DCoptions.ConversionHelpShow = x Then
+		If DCoptions.ConversionHelpShow = True Then
 			DCoptions.ConversionHelpShow = False
 		Else
 			DCoptions.ConversionHelpShow = True
@@ -59,9 +58,8 @@ Partial Public Class FormConvertBMI
 		showhelpdialog()
 	End Sub
 	Private Sub showhelpdialog()
-		Dim x As Boolean = True
 		' The taller height shows the help area below the inputs, and the shorter one hides it.
-		If DCoptions.ConversionHelpShow = x Then
+		If DCoptions.ConversionHelpShow = True Then
 			Me.Height = 376
 			ButtonHelp.ImageIndex = 1
 		Else

@@ -19,11 +19,9 @@ Public Class FormConvertMetric
     ''' </summary>
     Private Sub showhelpdialog()
         'used to show help dialog and change into toggle button
-        Dim boo As Boolean
-        boo = True
-        If DCoptions.ConversionHelpShow = boo Then
+        If DCoptions.ConversionHelpShow = True Then
             ' The taller layout leaves room for the paging button when it is showing.
-            If Button2.Visible = boo Then
+            If Button2.Visible = True Then
                 Me.Height = 424
             Else : Me.Height = 384
             End If
@@ -34,12 +32,10 @@ Public Class FormConvertMetric
         End If
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim boo As Boolean
-        boo = True
         ' Reset before parsing so paging state stays 0 if the number is rejected; it becomes 1
         ' only once both help texts exist.
         HelpFlag = 0
-        Button2.Visible = boo
+        Button2.Visible = True
         Dim Fromunit As String
         Dim tounit As String
         Dim oldPosition As Double
@@ -60,7 +56,7 @@ Public Class FormConvertMetric
         Catch
             TextBoxHelp.Text = "Error"
             Button2.Visible = False
-            If DCoptions.ConversionHelpShow = boo Then
+            If DCoptions.ConversionHelpShow = True Then
                 Me.Height = 480
             End If
             Exit Sub
@@ -72,7 +68,7 @@ Public Class FormConvertMetric
         help2 = mynumber.MetricConvertHelp1(tounit)
         TextBoxHelp.Text = help1
         HelpFlag = 1
-        If DCoptions.ConversionHelpShow = boo Then
+        If DCoptions.ConversionHelpShow = True Then
             Me.Height = 520
         End If
 
@@ -90,9 +86,7 @@ Public Class FormConvertMetric
     End Sub
 
     Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-        Dim boo As Boolean
-        boo = True
-        If DCoptions.ConversionHelpShow = boo Then
+        If DCoptions.ConversionHelpShow = True Then
             DCoptions.ConversionHelpShow = False
         Else : DCoptions.ConversionHelpShow = True
         End If
