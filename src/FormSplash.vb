@@ -58,10 +58,9 @@ Public Class FormSplash
 
     Private Sub SplashRefresh(ByVal x As SplashScreen)
         ' this subroutine loads the data from the splash screen object
-        Dim MustLogin As Boolean = True
         ' splash screen object should be Me.splash
         Dim stotalheight = 0
-        If x.LoginShowOnSplash = MustLogin Then
+        If x.LoginShowOnSplash = True Then
             ' showlog must run first, because PanelLogin.Height is only final once it has laid out
             ' the rows.
             Call showlog(x)
@@ -71,7 +70,7 @@ Public Class FormSplash
             Me.PanelLogin.Visible = False
         End If
 
-        If x.ShowImage = MustLogin Then
+        If x.ShowImage = True Then
             PanelSplashPicture.Visible = True
             SplashPicture.Image = x.Image
         Else ' no Image
@@ -133,11 +132,10 @@ Public Class FormSplash
     End Sub
 
     Private Sub SplashButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SplashButton.Click
-        Dim MustLogin As Boolean = True
         Dim proceed = True
         ' The fields are only checked when login is both shown and required. In a preview, proceed
         ' stays True.
-        If splash.LoginShowOnSplash = MustLogin And splash.LoginRequired = MustLogin Then
+        If splash.LoginShowOnSplash = True And splash.LoginRequired = True Then
             If Not Me.whatnext = 1 Then
                 If splash.LoginNumberOfPrompts > 0 Then
                     If TextBoxLogin1.Text = "" Then proceed = False
@@ -153,7 +151,7 @@ Public Class FormSplash
             ' filled login from a full one.
             LoginAllFieldsCompleted = proceed
             ' When completion is optional, empty fields are recorded but the form still closes.
-            If Not proceed And splash.RequireAllFieldsToBeCompleted = MustLogin Then
+            If Not proceed And splash.RequireAllFieldsToBeCompleted = True Then
                 MsgBox("Please complete all login fields!")
                 Exit Sub
             End If
@@ -260,11 +258,10 @@ Public Class FormSplash
     End Sub
 
     Private Sub FormSplash_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Dim MustLogin As Boolean = True
         ' Closing fires however the form is closed, so the entries are recorded even when the
         ' start button's checks were never passed.
         Score = New scorepad
-        If splash.LoginShowOnSplash = MustLogin Then
+        If splash.LoginShowOnSplash = True Then
             ' this  code is only reached if the splash screen logs in
 
             If splash.LoginNumberOfPrompts >= 1 Then
