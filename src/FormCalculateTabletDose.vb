@@ -52,16 +52,16 @@ Public Class FormCalculateTabletDose
         help = ""
         help1 = ""
 
-        Dim myunit2 As String
-        Dim myunit1 As String
+        Dim requiredUnit As String
+        Dim onHandUnit As String
 
-        Dim x As Double
-        Dim x1 As Double
+        Dim onHandAmount As Double
+        Dim requiredAmount As Double
         Try
-            myunit2 = DoseRequiredUnit.Text
-            myunit1 = DoseOnHandUnit.Text
-            x1 = CDbl(TextBoxDoseRequired.Text)
-            x = CDbl(TextBoxDoseOnHand.Text)
+            requiredUnit = DoseRequiredUnit.Text
+            onHandUnit = DoseOnHandUnit.Text
+            requiredAmount = CDbl(TextBoxDoseRequired.Text)
+            onHandAmount = CDbl(TextBoxDoseOnHand.Text)
         Catch
             ' CDbl throws on empty or non-numeric text. Clearing both boxes fires their
             ' TextChanged handlers, which also blank the answer and help.
@@ -72,8 +72,8 @@ Public Class FormCalculateTabletDose
 
 
         Dim dose_required As metricNo
-        dose_required = New metricNo(x1, myunit2, "g", 1)
-        Dim dose_on_hand As New metricNo(x, myunit1, "g", 1)
+        dose_required = New metricNo(requiredAmount, requiredUnit, "g", 1)
+        Dim dose_on_hand As New metricNo(onHandAmount, onHandUnit, "g", 1)
 
         Dim c As CalculateTabletDose
         c = New CalculateTabletDose(dose_required, dose_on_hand, "", "")

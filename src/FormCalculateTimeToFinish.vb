@@ -55,7 +55,7 @@ Partial Public Class FormCalculateTimeToFinish
         Dim calc As CalculateDropRate
         Dim Dose As Double
         Dim DoseReady As Double
-        Dim ml As Double
+        Dim totalVolume As Double
         Dim rate As Double
         Dim dropFactorValue As Double
         Dim volume, volumeMlsValue As Double
@@ -89,14 +89,14 @@ Partial Public Class FormCalculateTimeToFinish
             ' calculations of the time 
             If volume > 0 Then
                 ' a volume has been entered in volume
-                ml = volume + (volumeMlsValue / 1000)
+                totalVolume = volume + (volumeMlsValue / 1000)
                 ' Millilitres are folded into litres, e.g. 1 l and 500 ml gives 1.5 l.
-                supplied = New metricNo(ml, "", "l", 1)
+                supplied = New metricNo(totalVolume, "", "l", 1)
             Else
                 ' just volumeMls was entered 
-                ml = (volume * 1000) + volumeMlsValue
+                totalVolume = (volume * 1000) + volumeMlsValue
                 ' With no litres entered, the total stays in millilitres, e.g. 250 ml.
-                supplied = New metricNo(ml, "m", "l", 1)
+                supplied = New metricNo(totalVolume, "m", "l", 1)
             End If
 
         Catch

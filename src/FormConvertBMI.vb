@@ -36,12 +36,12 @@ Partial Public Class FormConvertBMI
 
 		Dim mass As New metricNo(myWeight, myWeightUnit, "g", 1)
 		Dim length As metricNo
-		Dim x As BMI
+		Dim calc As BMI
 		length = New metricNo(myHeight, myHeightUnit, "m", 1)
 
-		x = New BMI(mass, length, "person")
-		txtAnswer.Text = x.value
-		TextBoxHelp.Text = x.help
+		calc = New BMI(mass, length, "person")
+		txtAnswer.Text = calc.value
+		TextBoxHelp.Text = calc.help
 	End Sub
 
 	Private Sub WeightUnit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeightUnit.SelectedIndexChanged

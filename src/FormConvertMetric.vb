@@ -38,7 +38,7 @@ Public Class FormConvertMetric
         Button2.Visible = True
         Dim Fromunit As String
         Dim tounit As String
-        Dim oldPosition As Double
+        Dim amount As Double
         Fromunit = ComboBoxConvertUnit.Text
         tounit = ComboBoxConvertTo.Text
 
@@ -52,7 +52,7 @@ Public Class FormConvertMetric
         Try
             ' CDbl throws on empty or non-numeric text, which shows "Error", hides paging and
             ' stops before any conversion.
-            oldPosition = CDbl(TextBoxConvertNumber.Text)
+            amount = CDbl(TextBoxConvertNumber.Text)
         Catch
             TextBoxHelp.Text = "Error"
             Button2.Visible = False
@@ -61,7 +61,7 @@ Public Class FormConvertMetric
             End If
             Exit Sub
         End Try
-        Dim mynumber As New metricNo(oldPosition, Fromunit, ComboBoxConvertBase.Text, DCoptions.UnitLength)
+        Dim mynumber As New metricNo(amount, Fromunit, ComboBoxConvertBase.Text, DCoptions.UnitLength)
         txtAnswer.Text = mynumber.MetricConvertToString(tounit)
 
         help1 = mynumber.MetricConvertHelp(tounit)
