@@ -10,9 +10,7 @@ Public Class FormLogin
     Dim pwhatnext As Integer
     Public Property whatnext() As Integer
         Get
-            Dim val As Integer
-            val = pwhatnext
-            Return (val)
+            Return pwhatnext
         End Get
         Set(ByVal Value As Integer)
             pwhatnext = Value
@@ -21,9 +19,7 @@ Public Class FormLogin
     Dim psplash As SplashScreen
     Public Property splash() As SplashScreen
         Get
-            Dim val As SplashScreen
-            val = psplash
-            Return (val)
+            Return psplash
         End Get
         Set(ByVal Value As SplashScreen)
             psplash = Value
