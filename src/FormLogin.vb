@@ -140,7 +140,6 @@ Public Class FormLogin
     End Sub
 
     Private Sub ButtonLogin_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonLogin.Click
-        Dim ok As Boolean = True
         Dim fok As Boolean = True
 
         If splash.RequireAllFieldsToBeCompleted = True Then
