@@ -34,15 +34,15 @@ Public Class FormLogin
         ' leaves it False.
         LoginAllFieldsCompleted = False
 
-        Dim l1font As Font
-        l1font = New Font(New FontFamily(splash.LoginFont), splash.LoginFontSize, CType(splash.LoginFontstyle, FontStyle))
-        PanelLogin.Font = l1font
+        Dim logfont As Font
+        logfont = New Font(New FontFamily(splash.LoginFont), splash.LoginFontSize, CType(splash.LoginFontstyle, FontStyle))
+        PanelLogin.Font = logfont
         PanelLogin.ForeColor = splash.LoginForeground
         PanelLogin.BackColor = splash.LoginBackground
-        LabelLogin1.Font = l1font
-        LabelLogin2.Font = l1font
-        LabelLogin3.Font = l1font
-        LabelLoginInstructions.Font = l1font
+        LabelLogin1.Font = logfont
+        LabelLogin2.Font = logfont
+        LabelLogin3.Font = logfont
+        LabelLoginInstructions.Font = logfont
         LabelLoginInstructions.Text = splash.LoginAdditionalInstructions
         If LabelLoginInstructions.Text = "" Then
             ' Shrinking the top-docked instructions label pulls the entry panel up when there is
@@ -98,7 +98,7 @@ Public Class FormLogin
         End If
 
         ButtonLogin.ForeColor = splash.LoginForeground
-        ButtonLogin.Font = l1font
+        ButtonLogin.Font = logfont
 
         Select Case splash.LoginNumberOfPrompts
             Case 1
@@ -140,33 +140,33 @@ Public Class FormLogin
     End Sub
 
     Private Sub ButtonLogin_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonLogin.Click
-        Dim fok As Boolean = True
+        Dim proceed As Boolean = True
 
         If splash.RequireAllFieldsToBeCompleted = True Then
             ' When whatnext is 1, no field is required, even if the setting asks for all fields.
             If whatnext <> 1 Then
                 If splash.LoginNumberOfPrompts > 0 Then
                     If TextBoxLogin1.Text = "" Then
-                        fok = False
+                        proceed = False
                     End If
                 End If
                 If splash.LoginNumberOfPrompts > 1 Then
                     If TextBoxLogin2.Text = "" Then
-                        fok = False
+                        proceed = False
                     End If
                 End If
                 If splash.LoginNumberOfPrompts > 2 Then
                     If TextBoxLogin3.Text = "" Then
-                        fok = False
+                        proceed = False
                     End If
                 End If
             End If
 
         End If
         ' This is True whenever completion is not required, even if fields are blank.
-        LoginAllFieldsCompleted = fok
+        LoginAllFieldsCompleted = proceed
 
-        If fok = False And splash.RequireAllFieldsToBeCompleted = True Then
+        If proceed = False And splash.RequireAllFieldsToBeCompleted = True Then
             MsgBox("Please complete all login fields!")
             Exit Sub
         End If
