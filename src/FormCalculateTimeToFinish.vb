@@ -8,10 +8,9 @@ Partial Public Class FormCalculateTimeToFinish
     End Sub
 
     Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-        Dim opt As Boolean = True
         ' Flips the shared help setting, so the choice carries over to other forms that read
         ' DCoptions.
-        If DCoptions.ConversionHelpShow = opt Then
+        If DCoptions.ConversionHelpShow = True Then
             DCoptions.ConversionHelpShow = False
         Else
             DCoptions.ConversionHelpShow = True
@@ -24,10 +23,9 @@ Partial Public Class FormCalculateTimeToFinish
     ''' leaves room for the second-method button.
     ''' </summary>
     Private Sub showhelpdialog()
-        Dim opt As Boolean = True
-        If DCoptions.ConversionHelpShow = opt Then
+        If DCoptions.ConversionHelpShow = True Then
             'help is on so show the help dialog 
-            If ButtonShowAnotherMethod.Visible = opt Then
+            If ButtonShowAnotherMethod.Visible = True Then
                 Me.Height = 424
             Else
                 Me.Height = 384
@@ -41,7 +39,7 @@ Partial Public Class FormCalculateTimeToFinish
 
     End Sub
 
-    Private Sub FormCalculateDropRate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormCalculateTimeToFinish_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Applies the saved help setting so the form opens at the matching size.
         showhelpdialog()
     End Sub
@@ -49,7 +47,6 @@ Partial Public Class FormCalculateTimeToFinish
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' this is the main calculation being done 
         ' data collection
-        Dim opt As Boolean = True
         ' Clears the last result's explanations; HelpFlag 0 means no result is shown yet.
         HelpFlag = 0
         help = ""
@@ -58,7 +55,7 @@ Partial Public Class FormCalculateTimeToFinish
         Dim calc As CalculateDropRate
         Dim Dose As Double
         Dim DoseReady As Double
-        Dim ml As Double
+        Dim totalVolume As Double
         Dim rate As Double
         Dim dropFactorValue As Double
         Dim volume, volumeMlsValue As Double
@@ -92,14 +89,14 @@ Partial Public Class FormCalculateTimeToFinish
             ' calculations of the time 
             If volume > 0 Then
                 ' a volume has been entered in volume
-                ml = volume + (volumeMlsValue / 1000)
+                totalVolume = volume + (volumeMlsValue / 1000)
                 ' Millilitres are folded into litres, e.g. 1 l and 500 ml gives 1.5 l.
-                supplied = New metricNo(ml, "", "l", 1)
+                supplied = New metricNo(totalVolume, "", "l", 1)
             Else
                 ' just volumeMls was entered 
-                ml = (volume * 1000) + volumeMlsValue
+                totalVolume = (volume * 1000) + volumeMlsValue
                 ' With no litres entered, the total stays in millilitres, e.g. 250 ml.
-                supplied = New metricNo(ml, "m", "l", 1)
+                supplied = New metricNo(totalVolume, "m", "l", 1)
             End If
 
         Catch
@@ -124,9 +121,9 @@ Partial Public Class FormCalculateTimeToFinish
             ButtonShowAnotherMethod.Visible = False
         End If
         ' This only enlarges the form; the help button's image is left unchanged.
-        If DCoptions.ConversionHelpShow = opt Then
+        If DCoptions.ConversionHelpShow = True Then
             'help is on so show the help dialog 
-            If ButtonShowAnotherMethod.Visible = opt Then
+            If ButtonShowAnotherMethod.Visible = True Then
                 Me.Height = 424
             Else
                 Me.Height = 384

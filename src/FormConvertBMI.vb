@@ -36,12 +36,12 @@ Partial Public Class FormConvertBMI
 
 		Dim mass As New metricNo(myWeight, myWeightUnit, "g", 1)
 		Dim length As metricNo
-		Dim x As BMI
+		Dim calc As BMI
 		length = New metricNo(myHeight, myHeightUnit, "m", 1)
 
-		x = New BMI(mass, length, "person")
-		txtAnswer.Text = x.value
-		TextBoxHelp.Text = x.help
+		calc = New BMI(mass, length, "person")
+		txtAnswer.Text = calc.value
+		TextBoxHelp.Text = calc.help
 	End Sub
 
 	Private Sub WeightUnit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeightUnit.SelectedIndexChanged
@@ -50,8 +50,7 @@ Partial Public Class FormConvertBMI
 
 
 	Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-		Dim x As Boolean = True
-		If DCoptions.ConversionHelpShow = x Then
+		If DCoptions.ConversionHelpShow = True Then
 			DCoptions.ConversionHelpShow = False
 		Else
 			DCoptions.ConversionHelpShow = True
@@ -59,9 +58,8 @@ Partial Public Class FormConvertBMI
 		showhelpdialog()
 	End Sub
 	Private Sub showhelpdialog()
-		Dim x As Boolean = True
 		' The taller height shows the help area below the inputs, and the shorter one hides it.
-		If DCoptions.ConversionHelpShow = x Then
+		If DCoptions.ConversionHelpShow = True Then
 			Me.Height = 376
 			ButtonHelp.ImageIndex = 1
 		Else

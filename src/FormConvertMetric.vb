@@ -19,11 +19,9 @@ Public Class FormConvertMetric
     ''' </summary>
     Private Sub showhelpdialog()
         'used to show help dialog and change into toggle button
-        Dim boo As Boolean
-        boo = True
-        If DCoptions.ConversionHelpShow = boo Then
+        If DCoptions.ConversionHelpShow = True Then
             ' The taller layout leaves room for the paging button when it is showing.
-            If Button2.Visible = boo Then
+            If Button2.Visible = True Then
                 Me.Height = 424
             Else : Me.Height = 384
             End If
@@ -33,16 +31,14 @@ Public Class FormConvertMetric
             Me.ButtonHelp.ImageIndex = 0
         End If
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim boo As Boolean
-        boo = True
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Reset before parsing so paging state stays 0 if the number is rejected; it becomes 1
         ' only once both help texts exist.
         HelpFlag = 0
-        Button2.Visible = boo
+        Button2.Visible = True
         Dim Fromunit As String
         Dim tounit As String
-        Dim oldPosition As Double
+        Dim amount As Double
         Fromunit = ComboBoxConvertUnit.Text
         tounit = ComboBoxConvertTo.Text
 
@@ -56,29 +52,29 @@ Public Class FormConvertMetric
         Try
             ' CDbl throws on empty or non-numeric text, which shows "Error", hides paging and
             ' stops before any conversion.
-            oldPosition = CDbl(TextBoxConvertNumber.Text)
+            amount = CDbl(TextBoxConvertNumber.Text)
         Catch
             TextBoxHelp.Text = "Error"
             Button2.Visible = False
-            If DCoptions.ConversionHelpShow = boo Then
+            If DCoptions.ConversionHelpShow = True Then
                 Me.Height = 480
             End If
             Exit Sub
         End Try
-        Dim mynumber As New metricNo(oldPosition, Fromunit, ComboBoxConvertBase.Text, DCoptions.UnitLength)
+        Dim mynumber As New metricNo(amount, Fromunit, ComboBoxConvertBase.Text, DCoptions.UnitLength)
         txtAnswer.Text = mynumber.MetricConvertToString(tounit)
 
         help1 = mynumber.MetricConvertHelp(tounit)
         help2 = mynumber.MetricConvertHelp1(tounit)
         TextBoxHelp.Text = help1
         HelpFlag = 1
-        If DCoptions.ConversionHelpShow = boo Then
+        If DCoptions.ConversionHelpShow = True Then
             Me.Height = 520
         End If
 
     End Sub
 
-    Private Sub ComboBoxConvertBase_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxConvertBase.SelectedIndexChanged
+    Private Sub ComboBoxConvertBase_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxConvertBase.SelectedIndexChanged
         LblConvertBase.Text = ComboBoxConvertBase.Text
         keychange()
     End Sub
@@ -89,10 +85,8 @@ Public Class FormConvertMetric
 
     End Sub
 
-    Private Sub ButtonHelp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
-        Dim boo As Boolean
-        boo = True
-        If DCoptions.ConversionHelpShow = boo Then
+    Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
+        If DCoptions.ConversionHelpShow = True Then
             DCoptions.ConversionHelpShow = False
         Else : DCoptions.ConversionHelpShow = True
         End If

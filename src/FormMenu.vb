@@ -43,7 +43,6 @@ Public Class FormMenu
         Call LoadMenuItems(newq)
         If UBound(newq) > 0 Then
 
-            Dim x = UBound(QD)
             For i = 1 To UBound(newq)
                 ' Extra tests get indexes 10 and up, and Generatetest uses QType > 9 to load them
                 ' from their file.
@@ -120,7 +119,7 @@ Public Class FormMenu
         End If
     End Sub
 
-    Private Sub FormMenu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListBox1.KeyPress
+    Private Sub ListBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListBox1.KeyPress
         ' 13 is the Enter key.
         If Asc(e.KeyChar) = 13 Then
             If QType > -1 Then
@@ -224,7 +223,7 @@ Public Class FormMenu
     End Sub
 
     Private Sub ButtonCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculate.Click
-        OpenCalculator((QD(QType).Calculator))
+        OpenCalculator(QD(QType).Calculator)
     End Sub
 
     Private Sub ButtonTakeTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTakeTest.Click
@@ -246,10 +245,10 @@ Public Class FormMenu
         End If
 
 
-        Dim f2 As Object = New FormQuestionTemplate1
+        Dim f As Object = New FormQuestionTemplate1
         ' The menu stays hidden while the modal test runs.
         myMenu.Visible = False
-        f2.showdialog()
+        f.showdialog()
         myMenu.Visible = True
         RandomQuestion = False
         ' Puts back the selected list type after a shortcut or random test has changed QType, and
@@ -274,8 +273,8 @@ Public Class FormMenu
         Dim qx(1) As question
 
         Dim ops As New options
-        Dim x = QD(QType).FileName
-        loadpredefinedtest = LoadTest(x, ops, splash, Nothing, qx)
+        Dim filename = QD(QType).FileName
+        loadpredefinedtest = LoadTest(filename, ops, splash, Nothing, qx)
         ' A new score for this test; a splash or login screen replaces it with one holding its entries.
         Score = New scorepad
 
@@ -322,30 +321,30 @@ Public Class FormMenu
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
-        OpenCalculator((1))
+        OpenCalculator(1)
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
 
-        OpenCalculator((3))
+        OpenCalculator(3)
     End Sub
 
 
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
 
-        OpenCalculator((4))
+        OpenCalculator(4)
     End Sub
 
 
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
 
-        OpenCalculator((5))
+        OpenCalculator(5)
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        OpenCalculator((6))
+        OpenCalculator(6)
     End Sub
 
 
@@ -354,28 +353,28 @@ Public Class FormMenu
     ''' Uses type 1 with random questions and level 0.
     ''' </summary>
     Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 0
         RandomQuestion = True
         Generatetest()
     End Sub
 
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 1
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 2
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
-        QType = 1
+        QType = questiontype.Abbreviations
         specificlevel = 3
         RandomQuestion = False
         Generatetest()
@@ -401,15 +400,15 @@ Public Class FormMenu
     ''' optiontab is set before the dialog opens. The list is refreshed afterwards because the
     ''' options can show or hide games and menu items.
     ''' </summary>
-    Private Sub showoptions(ByVal x)
-        optiontab = x
+    Private Sub showoptions(ByVal tabnumber)
+        optiontab = tabnumber
         Dim myop As Object = New FormTestOptions
         myop.showdialog()
         RefreshList()
 
     End Sub
 
-    Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabelOption.Click, PictureBoxOptions.Click
+    Private Sub LinkLabelOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabelOption.Click, PictureBoxOptions.Click
         showoptions(1)
     End Sub
 
@@ -488,84 +487,84 @@ Public Class FormMenu
 
 
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem36.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 1
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem37.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 2
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem39.Click
-        QType = 2
+        QType = questiontype.Clock
         specificlevel = 3
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        QType = 3
+        QType = questiontype.Conversions
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem40.Click
-        QType = 5
+        QType = questiontype.Dose
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem41.Click
-        QType = 6
+        QType = questiontype.FluidDose
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem43.Click
-        QType = 7
+        QType = questiontype.Droprate
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem44.Click
-        QType = 7
+        QType = questiontype.Droprate
         specificlevel = 1
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem46.Click
-        QType = 7
+        QType = questiontype.Droprate
         specificlevel = 2
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem45.Click
-        QType = 8
+        QType = questiontype.IV
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
     End Sub
 
     Private Sub MenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem47.Click
-        QType = 9
+        QType = questiontype.doseperkg
         specificlevel = 0
         RandomQuestion = False
         Generatetest()
@@ -585,12 +584,12 @@ Public Class FormMenu
     End Sub
 
     Private Sub MenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem49.Click
-        Dim X As New OpenFileDialog
-        X.Filter = "Drug Calculation File|*.dct"
-        X.Title = "Load A Drug Calculation Test"
-        X.ShowDialog()
+        Dim opendialog As New OpenFileDialog
+        opendialog.Filter = "Drug Calculation File|*.dct"
+        opendialog.Title = "Load A Drug Calculation Test"
+        opendialog.ShowDialog()
         ' An empty file name means the dialog was cancelled.
-        If X.FileName = "" Then Exit Sub
+        If opendialog.FileName = "" Then Exit Sub
         '=======================begin
         Dim splash As New splashscreen
         Dim qx(1) As question
@@ -599,31 +598,31 @@ Public Class FormMenu
         ' Slot 0 holds the test opened from file, so the list and its entries 1 and up stay as
         ' they were.
         QD(0) = New questtypeEx
-        Dim k = LoadTest(X.FileName, ops, splash, QD(0), qx)
+        Dim proceed = LoadTest(opendialog.FileName, ops, splash, QD(0), qx)
 
         ' Set after LoadTest so slot 0 keeps the path of the file that was opened.
-        QD(0).FileName = X.FileName
+        QD(0).FileName = opendialog.FileName
         Score = New scorepad
         '==========================
         If splash.ShowSplash = True Then
-            k = showsplash(splash)
+            proceed = showsplash(splash)
             If splash.LoginRequired = False Then
-                k = True
+                proceed = True
             End If
         End If
         'show login if required and NOT CASE
         '   lougin is optional and not on splash
         If splash.LoginRequired = True And splash.LoginShowOnSplash = False Then
-            k = showlogin(splash)
+            proceed = showlogin(splash)
         End If
 
-        ' k holds the last result of load, splash and login, in that order.
-        If k = False Then Exit Sub ' login failed so do not run the test
+        ' proceed holds the last result of load, splash and login, in that order.
+        If proceed = False Then Exit Sub ' login failed so do not run the test
 
         '======================end
 
         QType = 0
-        testfilename = X.FileName
+        testfilename = opendialog.FileName
         Dim f As Object = New FormQuestionTemplate1
         myMenu.Visible = False
         f.showdialog()
@@ -649,14 +648,14 @@ Public Class FormMenu
 
     Private Sub MenuItem50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem50.Click
         Try
-            Dim Qstring = "false"
-            If Registered.Registered = True Then Qstring = "true"
+            Dim reg = "false"
+            If Registered.Registered = True Then reg = "true"
             ' Sends the program version and whether it is registered as query values.
-            Dim S = "http://www.vendor-site.example/drugcalc/updatecheck.asp?ver=" & DCVersion & "&reg=" & Qstring
+            Dim url = "http://www.vendor-site.example/drugcalc/updatecheck.asp?ver=" & DCVersion & "&reg=" & reg
 
             ' Opens the address in the default browser; if that fails the user is told to check
             ' the connection.
-            System.Diagnostics.Process.Start(S)
+            System.Diagnostics.Process.Start(url)
         Catch
             MsgBox("I could not open the link to the Drug Calculations Update Page. Please check your internet connection.")
 
