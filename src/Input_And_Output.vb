@@ -13,18 +13,18 @@ Imports System.Windows.Forms
 Module Input_And_Output
     Sub loadDrug(ByVal filename As String)
         Dim pathroot As String
-        Dim f As Integer
-        Dim b As Integer
+        Dim fluidcount As Integer
+        Dim kgcount As Integer
         Dim l As Boolean = True
         Dim e As Boolean = False
         ReDim DrugSolid(0)
         ReDim DrugFluid(0)
         ReDim DrugKg(0)
-        f = 0
-        b = 0
+        fluidcount = 0
+        kgcount = 0
         pathroot = Input_And_Output.pathroot(Application.ExecutablePath) & "/"
         Dim t
-        Dim n As Integer = 0
+        Dim solidcount As Integer = 0
         Dim fs As Stream
 
         Try
@@ -35,8 +35,8 @@ Module Input_And_Output
             Dim formatter As New BinaryFormatter
             formatter.Binder = New SavedTypesBinder
             DBDrugAuthor = formatter.Deserialize(fs)
-            Dim f2 As Object = CInt(formatter.Deserialize(fs))
-            If f2 = 0 Then
+            Dim drugcount As Object = CInt(formatter.Deserialize(fs))
+            If drugcount = 0 Then
                 fs.Close()
                 Exit Sub
             End If
@@ -48,37 +48,37 @@ Module Input_And_Output
                 AddDrugClass(DBDrug(t).DrugClass)
                 If isDrugRange(DBDrug(t)) = l Then
                     If DBDrug(t).IsSolid = l Then
-                        n = UBound(DrugSolid)
-                        If n < 1 Then
-                            n = 1
+                        solidcount = UBound(DrugSolid)
+                        If solidcount < 1 Then
+                            solidcount = 1
                         Else
-                            n = n + 1
+                            solidcount = solidcount + 1
                         End If
-                        ReDim Preserve DrugSolid(n)
-                        DrugSolid(n) = t
+                        ReDim Preserve DrugSolid(solidcount)
+                        DrugSolid(solidcount) = t
                     Else
-                        f = UBound(DrugFluid)
-                        If f < 1 Then
-                            f = 1
+                        fluidcount = UBound(DrugFluid)
+                        If fluidcount < 1 Then
+                            fluidcount = 1
                         Else
-                            f = f + 1
+                            fluidcount = fluidcount + 1
                         End If
-                        ReDim Preserve DrugFluid(f)
-                        DrugFluid(f) = t
+                        ReDim Preserve DrugFluid(fluidcount)
+                        DrugFluid(fluidcount) = t
                     End If
                 End If
                 If iskg(DBDrug(t)) = l Then
-                    b = UBound(DrugKg)
-                    If b < 1 Then
-                        b = 1
+                    kgcount = UBound(DrugKg)
+                    If kgcount < 1 Then
+                        kgcount = 1
                     Else
-                        b = b + 1
+                        kgcount = kgcount + 1
                     End If
-                    ReDim Preserve DrugKg(b)
-                    DrugKg(b) = t
+                    ReDim Preserve DrugKg(kgcount)
+                    DrugKg(kgcount) = t
                 End If
 
-            Loop Until t = f2
+            Loop Until t = drugcount
             fs.Close()
         Catch
             MsgBox("Error loading " & filename & Err.Description)
