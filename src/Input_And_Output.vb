@@ -15,8 +15,6 @@ Module Input_And_Output
         Dim pathroot As String
         Dim fluidcount As Integer
         Dim kgcount As Integer
-        Dim l As Boolean = True
-        Dim e As Boolean = False
         ReDim DrugSolid(0)
         ReDim DrugFluid(0)
         ReDim DrugKg(0)
@@ -46,8 +44,8 @@ Module Input_And_Output
                 ReDim Preserve DBDrug(t)
                 DBDrug(t) = formatter.Deserialize(fs)
                 AddDrugClass(DBDrug(t).DrugClass)
-                If isDrugRange(DBDrug(t)) = l Then
-                    If DBDrug(t).IsSolid = l Then
+                If isDrugRange(DBDrug(t)) Then
+                    If DBDrug(t).IsSolid Then
                         solidcount = UBound(DrugSolid)
                         If solidcount < 1 Then
                             solidcount = 1
@@ -67,7 +65,7 @@ Module Input_And_Output
                         DrugFluid(fluidcount) = t
                     End If
                 End If
-                If iskg(DBDrug(t)) = l Then
+                If iskg(DBDrug(t)) Then
                     kgcount = UBound(DrugKg)
                     If kgcount < 1 Then
                         kgcount = 1
@@ -332,7 +330,6 @@ Module Input_And_Output
     End Function
     Function LoadQType(ByRef path As String, ByRef qtype As questtypeEx) As Boolean
 
-        Dim loadit As Boolean = True
         Dim formatter As New BinaryFormatter
         formatter.Binder = New SavedTypesBinder
 
@@ -343,7 +340,7 @@ Module Input_And_Output
             qtype = formatter.Deserialize(fs)
             qtype.FileName = path
             n = formatter.Deserialize(fs)
-            If n > 0 And qtype.ShowOnMainMenu = loadit Then
+            If n > 0 And qtype.ShowOnMainMenu Then
                 LoadQType = True
             End If
         Catch
@@ -553,7 +550,6 @@ Module Input_And_Output
         Next f
     End Sub
     Sub loadmenuitems(ByRef menuitems() As questtypeEx)
-        Dim loadit As Boolean = True
         Dim testname As String
         Dim item As questtypeEx
         Dim files() As String
@@ -562,7 +558,7 @@ Module Input_And_Output
             files = Directory.GetFiles(System.Windows.Forms.Application.CommonAppDataPath, "*.dct")
             For Each testname In files
                 item = New questtypeEx
-                If LoadQType(testname, item) = loadit Then
+                If LoadQType(testname, item) Then
                     ReDim Preserve menuitems(UBound(menuitems) + 1)
                     menuitems(UBound(menuitems)) = item
                 End If
@@ -574,7 +570,7 @@ Module Input_And_Output
             files = Directory.GetFiles(pathroot(System.Windows.Forms.Application.ExecutablePath), "*.dct")
             For Each testname In files
                 item = New questtypeEx
-                If LoadQType(testname, item) = loadit Then
+                If LoadQType(testname, item) Then
                     ReDim Preserve menuitems(UBound(menuitems) + 1)
                     menuitems(UBound(menuitems)) = item
                 End If
@@ -586,7 +582,7 @@ Module Input_And_Output
                 files = Directory.GetFiles(DCOPtions.AlternativeDirectory, "*.dct")
                 For Each testname In files
                     item = New questtypeEx
-                    If LoadQType(testname, item) = loadit Then
+                    If LoadQType(testname, item) Then
                         ReDim Preserve menuitems(UBound(menuitems) + 1)
                         menuitems(UBound(menuitems)) = item
                     End If
