@@ -126,14 +126,14 @@ Module Input_And_Output
             Dim formatter As New BinaryFormatter
             formatter.Binder = New SavedTypesBinder
             DBAbbAuthor = formatter.Deserialize(fs)
-            Dim h As Object = CInt(formatter.Deserialize(fs))
-            If h = 0 Then fs.Close() : Exit Sub
+            Dim count As Object = CInt(formatter.Deserialize(fs))
+            If count = 0 Then fs.Close() : Exit Sub
             f = 0
             Do
                 f = f + 1
                 ReDim Preserve DBAbbreviations(f)
                 DBAbbreviations(f) = formatter.Deserialize(fs)
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I can't find or open the abbreviation database " & filename & " " & Err.Description)
@@ -143,7 +143,7 @@ Module Input_And_Output
     Sub SaveAbbreviations(ByVal filename As String)
         If filename = "" Then filename = DCOPtions.FileName_Abbreviations
         Try
-            Dim h As Integer = UBound(DBAbbreviations)
+            Dim count As Integer = UBound(DBAbbreviations)
             Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & filename)
             Dim formatter As New BinaryFormatter
             Dim f
@@ -151,13 +151,13 @@ Module Input_And_Output
             DBAbbAuthor.LastSaved = System.DateTime.Today
             DBAbbAuthor.Source = "User Defined"
             formatter.Serialize(fs, DBAbbAuthor)
-            formatter.Serialize(fs, h)
+            formatter.Serialize(fs, count)
             f = 0
-            If h = 0 Then fs.Close() : Exit Sub
+            If count = 0 Then fs.Close() : Exit Sub
             Do
                 f = f + 1
                 formatter.Serialize(fs, DBAbbreviations(f))
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I couldn't save the abbreviations database " & filename)
@@ -176,14 +176,14 @@ Module Input_And_Output
             Dim formatter As New BinaryFormatter
             formatter.Binder = New SavedTypesBinder
             DBFluidAuthor = formatter.Deserialize(fs)
-            Dim h As Object = CInt(formatter.Deserialize(fs))
-            If h = 0 Then fs.Close() : Exit Sub
+            Dim count As Object = CInt(formatter.Deserialize(fs))
+            If count = 0 Then fs.Close() : Exit Sub
             f = 0
             Do
                 f = f + 1
                 ReDim Preserve DBIVFluids(f)
                 DBIVFluids(f) = formatter.Deserialize(fs)
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I can't find or open the IV fluids database " & filename & " " & Err.Description)
@@ -192,7 +192,7 @@ Module Input_And_Output
     Function SaveIVFluids(ByVal fileName As String)
         If fileName = "" Then fileName = DCOPtions.FileName_IVFluids
         Try
-            Dim h As Integer = UBound(DBIVFluids)
+            Dim count As Integer = UBound(DBIVFluids)
             Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & fileName)
             Dim formatter As New BinaryFormatter
             Dim f
@@ -201,13 +201,13 @@ Module Input_And_Output
             DBFluidAuthor.LastSaved = System.DateTime.Today
             DBFluidAuthor.Source = "User Defined"
             formatter.Serialize(fs, DBFluidAuthor)
-            formatter.Serialize(fs, h)
+            formatter.Serialize(fs, count)
             f = 0
-            If h = 0 Then fs.Close() : Exit Function
+            If count = 0 Then fs.Close() : Exit Function
             Do
                 f = f + 1
                 formatter.Serialize(fs, DBIVFluids(f))
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I couldn't save the IV fluid database " & fileName)
