@@ -302,19 +302,19 @@ Module Input_And_Output
         Dim qText As question
         Dim formatter As New BinaryFormatter
         formatter.Binder = New SavedTypesBinder
-        Dim goon As String
+        Dim part As String
         Dim fs As Stream = File.OpenRead(path)
         Dim n As Integer
         Try
-            goon = "Question Type"
+            part = "Question Type"
             qtype = formatter.Deserialize(fs)
             qtype.FileName = path
             n = formatter.Deserialize(fs)
-            goon = "Test Options"
+            part = "Test Options"
             options = formatter.Deserialize(fs)
-            goon = "Splash Screen Options"
+            part = "Splash Screen Options"
             splash = formatter.Deserialize(fs)
-            goon = "Questions"
+            part = "Questions"
             ReDim test(n)
             For f = 1 To n
                 qText = formatter.Deserialize(fs)
@@ -324,7 +324,7 @@ Module Input_And_Output
             Return True
         Catch
             fs.Close()
-            MsgBox("Main Compilation: I am sorry I could not load the test (" & path & " " & goon & "): " & Err.Description)
+            MsgBox("Main Compilation: I am sorry I could not load the test (" & path & " " & part & "): " & Err.Description)
             Return False
         End Try
     End Function
@@ -460,7 +460,7 @@ Module Input_And_Output
     End Function
 
     Sub SaveTest(ByVal path As String, ByVal options As Options, ByVal splash As SplashScreen, ByVal qtype As questtypeEx, ByVal test() As question)
-        Dim goon As String
+        Dim part As String
         Dim f As Integer
         Dim n As Integer
         Dim fsd As Stream
@@ -476,21 +476,21 @@ Module Input_And_Output
         qtype.lastsaved = DateTime.Now
         qtype.FileName = path
         Try
-            goon = "Question Type"
+            part = "Question Type"
             formatter.Serialize(fsd, qtype)
             formatter.Serialize(fsd, n)
-            goon = "Test Options"
+            part = "Test Options"
             formatter.Serialize(fsd, options)
-            goon = "Splash Screen"
+            part = "Splash Screen"
             formatter.Serialize(fsd, splash)
-            goon = "Questions"
+            part = "Questions"
             For f = 1 To n
                 formatter.Serialize(fsd, test(f))
             Next
             fsd.Close()
         Catch
             fsd.Close()
-            MsgBox("I am sorry I could not save the test (" & goon & "): " & Err.Description)
+            MsgBox("I am sorry I could not save the test (" & part & "): " & Err.Description)
         End Try
     End Sub
     Sub quicksortIV(ByVal array() As IVFluid)
