@@ -299,7 +299,6 @@ Module Input_And_Output
     Function LoadTest(ByRef path As String, ByRef options As Options, ByRef splash As SplashScreen, ByRef qtype As questtypeEx, ByRef test() As question) As Boolean
 
         Dim f As Integer
-        Dim qText As question
         Dim formatter As New BinaryFormatter
         formatter.Binder = New SavedTypesBinder
         Dim part As String
@@ -317,8 +316,7 @@ Module Input_And_Output
             part = "Questions"
             ReDim test(n)
             For f = 1 To n
-                qText = formatter.Deserialize(fs)
-                test(f) = qText
+                test(f) = formatter.Deserialize(fs)
             Next
             fs.Close()
             Return True
