@@ -428,23 +428,23 @@ Module Input_And_Output
         End Try
 
     End Sub
-    Function loadlog(ByVal FileName As String, ByRef test1() As scorepad) As Boolean
+    Function loadlog(ByVal FileName As String, ByRef scores() As scorepad) As Boolean
         Dim r As Integer
-        Dim w As scorepad
+        Dim score As scorepad
         Dim formatter As New BinaryFormatter
         Dim fs As FileStream
         formatter.Binder = New SavedTypesBinder
         r = 1
-        ReDim test1(1)
-        test1(1) = New scorepad
+        ReDim scores(1)
+        scores(1) = New scorepad
         Try
             fs = New FileStream(FileName, FileMode.Open)
 
             Do While fs.Position < fs.Length 'do while more data remains in stream
-                w = formatter.Deserialize(fs)
-                ReDim Preserve test1(r)
-                test1(r) = New scorepad
-                test1(r) = w
+                score = formatter.Deserialize(fs)
+                ReDim Preserve scores(r)
+                scores(r) = New scorepad
+                scores(r) = score
                 r = r + 1
             Loop
             fs.Close()
