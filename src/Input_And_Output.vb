@@ -213,9 +213,9 @@ Module Input_And_Output
             MsgBox("I couldn't save the IV fluid database " & fileName)
         End Try
     End Function
-    Sub OpenDatabase(ByVal x)
+    Sub OpenDatabase(ByVal page)
         Try : Formdatabase.Close() : Catch : End Try
-        DatabaseTabPage = x
+        DatabaseTabPage = page
         Formdatabase = New FormDatabases
         Formdatabase.Show()
     End Sub
@@ -589,8 +589,8 @@ Module Input_And_Output
             End Try
         End If
     End Sub
-    Function ISSOLID(ByVal x) As Boolean
-        If x = "Tablet" Or x = "Capsule" Then
+    Function ISSOLID(ByVal doseform) As Boolean
+        If doseform = "Tablet" Or doseform = "Capsule" Then
             ISSOLID = True
         Else
             ISSOLID = False
