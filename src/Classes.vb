@@ -289,10 +289,8 @@ End Get
 Set(value As Boolean)
 ' The constructor assigns the backing fields directly, so this rule is applied only through the
 ' properties.
-Dim a As Boolean
-a = True
     pTestRandomise = value
-    If value = a Then pTestSteps = False
+    If value Then pTestSteps = False
 End Set
 End Property
 
@@ -301,10 +299,8 @@ Get
     TestSteps = pTestSteps
 End Get
 Set(value As Boolean)
-Dim a As Boolean
-a = True
     pTestSteps = value
-    If value = a Then pTestRandomise = False
+    If value Then pTestRandomise = False
 End Set
 End Property
 
@@ -1291,10 +1287,8 @@ Get
     StandAloneOnly = pStandAloneOnly
 End Get
 Set(ByVal Value As Boolean)
-Dim a As Boolean
-a = True
     pStandAloneOnly = Value
-    If Value = a Then pShowOnMainMenu = False
+    If Value Then pShowOnMainMenu = False
 End Set
 End Property
 
