@@ -49,18 +49,18 @@ Module Startup
         Next
 
         QD(0) = New questtypeEx
-        AddQuestionType(1, "Abbreviations", "Learn the abbreviations used on prescriptions and drug charts. Choose the meaning of each abbreviation.", 0, _
+        AddQuestionType(questiontype.Abbreviations, "Abbreviations", "Learn the abbreviations used on prescriptions and drug charts. Choose the meaning of each abbreviation.", 0, _
             "All abbreviation topics", "Frequency and timing", "Routes and preparations", "Units and measures")
-        AddQuestionType(2, "Twenty Four Hour Clock", "Convert between the 12 hour and the 24 hour clock, and work out the time after an interval.", 0, _
+        AddQuestionType(questiontype.Clock, "Twenty Four Hour Clock", "Convert between the 12 hour and the 24 hour clock, and work out the time after an interval.", 0, _
             "All clock questions", "12 hour to 24 hour", "24 hour to 12 hour", "Adding time")
-        AddQuestionType(3, "Metric Conversions", "Convert doses, volumes and lengths between metric units, for example grams to milligrams.", 1)
-        AddQuestionType(4, "Body Mass Index", "Work out a person's body mass index from their weight and height.", 2)
-        AddQuestionType(5, "Tablet Dosages", "Work out how many tablets or capsules to give for a prescribed dose.", 3)
-        AddQuestionType(6, "Fluid Dosages", "Work out the volume of a liquid medicine or injection to give for a prescribed dose.", 4)
-        AddQuestionType(7, "Drop Rates", "Work out the drip rate in drops per minute for an intravenous infusion.", 5, _
+        AddQuestionType(questiontype.Conversions, "Metric Conversions", "Convert doses, volumes and lengths between metric units, for example grams to milligrams.", 1)
+        AddQuestionType(questiontype.BMI, "Body Mass Index", "Work out a person's body mass index from their weight and height.", 2)
+        AddQuestionType(questiontype.Dose, "Tablet Dosages", "Work out how many tablets or capsules to give for a prescribed dose.", 3)
+        AddQuestionType(questiontype.FluidDose, "Fluid Dosages", "Work out the volume of a liquid medicine or injection to give for a prescribed dose.", 4)
+        AddQuestionType(questiontype.Droprate, "Drop Rates", "Work out the drip rate in drops per minute for an intravenous infusion.", 5, _
             "All drop rates", "Whole infusion", "Remaining volume")
-        AddQuestionType(8, "IV - Time to finish", "Work out how long an intravenous infusion will take to finish at a given drip rate.", 6)
-        AddQuestionType(9, "Dose per kilogram", "Work out a dose from the patient's weight and the dose per kilogram, then the volume to give.", 4)
+        AddQuestionType(questiontype.IV, "IV - Time to finish", "Work out how long an intravenous infusion will take to finish at a given drip rate.", 6)
+        AddQuestionType(questiontype.doseperkg, "Dose per kilogram", "Work out a dose from the patient's weight and the dose per kilogram, then the volume to give.", 4)
 
         loadDatabases()
         ' A database that could not be loaded starts empty, with authorship to save it under.
