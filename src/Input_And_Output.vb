@@ -13,18 +13,16 @@ Imports System.Windows.Forms
 Module Input_And_Output
     Sub loadDrug(ByVal filename As String)
         Dim pathroot As String
-        Dim f As Integer
-        Dim b As Integer
-        Dim l As Boolean = True
-        Dim e As Boolean = False
+        Dim fluidcount As Integer
+        Dim kgcount As Integer
         ReDim DrugSolid(0)
         ReDim DrugFluid(0)
         ReDim DrugKg(0)
-        f = 0
-        b = 0
+        fluidcount = 0
+        kgcount = 0
         pathroot = Input_And_Output.pathroot(Application.ExecutablePath) & "/"
         Dim t
-        Dim n As Integer = 0
+        Dim solidcount As Integer = 0
         Dim fs As Stream
 
         Try
@@ -35,8 +33,8 @@ Module Input_And_Output
             Dim formatter As New BinaryFormatter
             formatter.Binder = New SavedTypesBinder
             DBDrugAuthor = formatter.Deserialize(fs)
-            Dim f2 As Object = CInt(formatter.Deserialize(fs))
-            If f2 = 0 Then
+            Dim drugcount As Object = CInt(formatter.Deserialize(fs))
+            If drugcount = 0 Then
                 fs.Close()
                 Exit Sub
             End If
@@ -46,39 +44,39 @@ Module Input_And_Output
                 ReDim Preserve DBDrug(t)
                 DBDrug(t) = formatter.Deserialize(fs)
                 AddDrugClass(DBDrug(t).DrugClass)
-                If isDrugRange(DBDrug(t)) = l Then
-                    If DBDrug(t).IsSolid = l Then
-                        n = UBound(DrugSolid)
-                        If n < 1 Then
-                            n = 1
+                If isDrugRange(DBDrug(t)) Then
+                    If DBDrug(t).IsSolid Then
+                        solidcount = UBound(DrugSolid)
+                        If solidcount < 1 Then
+                            solidcount = 1
                         Else
-                            n = n + 1
+                            solidcount = solidcount + 1
                         End If
-                        ReDim Preserve DrugSolid(n)
-                        DrugSolid(n) = t
+                        ReDim Preserve DrugSolid(solidcount)
+                        DrugSolid(solidcount) = t
                     Else
-                        f = UBound(DrugFluid)
-                        If f < 1 Then
-                            f = 1
+                        fluidcount = UBound(DrugFluid)
+                        If fluidcount < 1 Then
+                            fluidcount = 1
                         Else
-                            f = f + 1
+                            fluidcount = fluidcount + 1
                         End If
-                        ReDim Preserve DrugFluid(f)
-                        DrugFluid(f) = t
+                        ReDim Preserve DrugFluid(fluidcount)
+                        DrugFluid(fluidcount) = t
                     End If
                 End If
-                If iskg(DBDrug(t)) = l Then
-                    b = UBound(DrugKg)
-                    If b < 1 Then
-                        b = 1
+                If iskg(DBDrug(t)) Then
+                    kgcount = UBound(DrugKg)
+                    If kgcount < 1 Then
+                        kgcount = 1
                     Else
-                        b = b + 1
+                        kgcount = kgcount + 1
                     End If
-                    ReDim Preserve DrugKg(b)
-                    DrugKg(b) = t
+                    ReDim Preserve DrugKg(kgcount)
+                    DrugKg(kgcount) = t
                 End If
 
-            Loop Until t = f2
+            Loop Until t = drugcount
             fs.Close()
         Catch
             MsgBox("Error loading " & filename & Err.Description)
@@ -128,14 +126,14 @@ Module Input_And_Output
             Dim formatter As New BinaryFormatter
             formatter.Binder = New SavedTypesBinder
             DBAbbAuthor = formatter.Deserialize(fs)
-            Dim h As Object = CInt(formatter.Deserialize(fs))
-            If h = 0 Then fs.Close() : Exit Sub
+            Dim count As Object = CInt(formatter.Deserialize(fs))
+            If count = 0 Then fs.Close() : Exit Sub
             f = 0
             Do
                 f = f + 1
                 ReDim Preserve DBAbbreviations(f)
                 DBAbbreviations(f) = formatter.Deserialize(fs)
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I can't find or open the abbreviation database " & filename & " " & Err.Description)
@@ -145,7 +143,7 @@ Module Input_And_Output
     Sub SaveAbbreviations(ByVal filename As String)
         If filename = "" Then filename = DCOPtions.FileName_Abbreviations
         Try
-            Dim h As Integer = UBound(DBAbbreviations)
+            Dim count As Integer = UBound(DBAbbreviations)
             Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & filename)
             Dim formatter As New BinaryFormatter
             Dim f
@@ -153,13 +151,13 @@ Module Input_And_Output
             DBAbbAuthor.LastSaved = System.DateTime.Today
             DBAbbAuthor.Source = "User Defined"
             formatter.Serialize(fs, DBAbbAuthor)
-            formatter.Serialize(fs, h)
+            formatter.Serialize(fs, count)
             f = 0
-            If h = 0 Then fs.Close() : Exit Sub
+            If count = 0 Then fs.Close() : Exit Sub
             Do
                 f = f + 1
                 formatter.Serialize(fs, DBAbbreviations(f))
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I couldn't save the abbreviations database " & filename)
@@ -178,14 +176,14 @@ Module Input_And_Output
             Dim formatter As New BinaryFormatter
             formatter.Binder = New SavedTypesBinder
             DBFluidAuthor = formatter.Deserialize(fs)
-            Dim h As Object = CInt(formatter.Deserialize(fs))
-            If h = 0 Then fs.Close() : Exit Sub
+            Dim count As Object = CInt(formatter.Deserialize(fs))
+            If count = 0 Then fs.Close() : Exit Sub
             f = 0
             Do
                 f = f + 1
                 ReDim Preserve DBIVFluids(f)
                 DBIVFluids(f) = formatter.Deserialize(fs)
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I can't find or open the IV fluids database " & filename & " " & Err.Description)
@@ -194,7 +192,7 @@ Module Input_And_Output
     Function SaveIVFluids(ByVal fileName As String)
         If fileName = "" Then fileName = DCOPtions.FileName_IVFluids
         Try
-            Dim h As Integer = UBound(DBIVFluids)
+            Dim count As Integer = UBound(DBIVFluids)
             Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & fileName)
             Dim formatter As New BinaryFormatter
             Dim f
@@ -203,21 +201,21 @@ Module Input_And_Output
             DBFluidAuthor.LastSaved = System.DateTime.Today
             DBFluidAuthor.Source = "User Defined"
             formatter.Serialize(fs, DBFluidAuthor)
-            formatter.Serialize(fs, h)
+            formatter.Serialize(fs, count)
             f = 0
-            If h = 0 Then fs.Close() : Exit Function
+            If count = 0 Then fs.Close() : Exit Function
             Do
                 f = f + 1
                 formatter.Serialize(fs, DBIVFluids(f))
-            Loop Until f = h
+            Loop Until f = count
             fs.Close()
         Catch
             MsgBox("I couldn't save the IV fluid database " & fileName)
         End Try
     End Function
-    Sub OpenDatabase(ByVal x)
+    Sub OpenDatabase(ByVal page)
         Try : Formdatabase.Close() : Catch : End Try
-        DatabaseTabPage = x
+        DatabaseTabPage = page
         Formdatabase = New FormDatabases
         Formdatabase.Show()
     End Sub
@@ -301,38 +299,35 @@ Module Input_And_Output
     Function LoadTest(ByRef path As String, ByRef options As Options, ByRef splash As SplashScreen, ByRef qtype As questtypeEx, ByRef test() As question) As Boolean
 
         Dim f As Integer
-        Dim qText As question
         Dim formatter As New BinaryFormatter
         formatter.Binder = New SavedTypesBinder
-        Dim goon As String
+        Dim part As String
         Dim fs As Stream = File.OpenRead(path)
         Dim n As Integer
         Try
-            goon = "Question Type"
+            part = "Question Type"
             qtype = formatter.Deserialize(fs)
             qtype.FileName = path
             n = formatter.Deserialize(fs)
-            goon = "Test Options"
+            part = "Test Options"
             options = formatter.Deserialize(fs)
-            goon = "Splash Screen Options"
+            part = "Splash Screen Options"
             splash = formatter.Deserialize(fs)
-            goon = "Questions"
+            part = "Questions"
             ReDim test(n)
             For f = 1 To n
-                qText = formatter.Deserialize(fs)
-                test(f) = qText
+                test(f) = formatter.Deserialize(fs)
             Next
             fs.Close()
             Return True
         Catch
             fs.Close()
-            MsgBox("Main Compilation: I am sorry I could not load the test (" & path & " " & goon & "): " & Err.Description)
+            MsgBox("Main Compilation: I am sorry I could not load the test (" & path & " " & part & "): " & Err.Description)
             Return False
         End Try
     End Function
     Function LoadQType(ByRef path As String, ByRef qtype As questtypeEx) As Boolean
 
-        Dim loadit As Boolean = True
         Dim formatter As New BinaryFormatter
         formatter.Binder = New SavedTypesBinder
 
@@ -343,7 +338,7 @@ Module Input_And_Output
             qtype = formatter.Deserialize(fs)
             qtype.FileName = path
             n = formatter.Deserialize(fs)
-            If n > 0 And qtype.ShowOnMainMenu = loadit Then
+            If n > 0 And qtype.ShowOnMainMenu Then
                 LoadQType = True
             End If
         Catch
@@ -433,23 +428,23 @@ Module Input_And_Output
         End Try
 
     End Sub
-    Function loadlog(ByVal FileName As String, ByRef test1() As scorepad) As Boolean
+    Function loadlog(ByVal FileName As String, ByRef scores() As scorepad) As Boolean
         Dim r As Integer
-        Dim w As scorepad
+        Dim score As scorepad
         Dim formatter As New BinaryFormatter
         Dim fs As FileStream
         formatter.Binder = New SavedTypesBinder
         r = 1
-        ReDim test1(1)
-        test1(1) = New scorepad
+        ReDim scores(1)
+        scores(1) = New scorepad
         Try
             fs = New FileStream(FileName, FileMode.Open)
 
             Do While fs.Position < fs.Length 'do while more data remains in stream
-                w = formatter.Deserialize(fs)
-                ReDim Preserve test1(r)
-                test1(r) = New scorepad
-                test1(r) = w
+                score = formatter.Deserialize(fs)
+                ReDim Preserve scores(r)
+                scores(r) = New scorepad
+                scores(r) = score
                 r = r + 1
             Loop
             fs.Close()
@@ -463,7 +458,7 @@ Module Input_And_Output
     End Function
 
     Sub SaveTest(ByVal path As String, ByVal options As Options, ByVal splash As SplashScreen, ByVal qtype As questtypeEx, ByVal test() As question)
-        Dim goon As String
+        Dim part As String
         Dim f As Integer
         Dim n As Integer
         Dim fsd As Stream
@@ -479,21 +474,21 @@ Module Input_And_Output
         qtype.lastsaved = DateTime.Now
         qtype.FileName = path
         Try
-            goon = "Question Type"
+            part = "Question Type"
             formatter.Serialize(fsd, qtype)
             formatter.Serialize(fsd, n)
-            goon = "Test Options"
+            part = "Test Options"
             formatter.Serialize(fsd, options)
-            goon = "Splash Screen"
+            part = "Splash Screen"
             formatter.Serialize(fsd, splash)
-            goon = "Questions"
+            part = "Questions"
             For f = 1 To n
                 formatter.Serialize(fsd, test(f))
             Next
             fsd.Close()
         Catch
             fsd.Close()
-            MsgBox("I am sorry I could not save the test (" & goon & "): " & Err.Description)
+            MsgBox("I am sorry I could not save the test (" & part & "): " & Err.Description)
         End Try
     End Sub
     Sub quicksortIV(ByVal array() As IVFluid)
@@ -553,7 +548,6 @@ Module Input_And_Output
         Next f
     End Sub
     Sub loadmenuitems(ByRef menuitems() As questtypeEx)
-        Dim loadit As Boolean = True
         Dim testname As String
         Dim item As questtypeEx
         Dim files() As String
@@ -562,7 +556,7 @@ Module Input_And_Output
             files = Directory.GetFiles(System.Windows.Forms.Application.CommonAppDataPath, "*.dct")
             For Each testname In files
                 item = New questtypeEx
-                If LoadQType(testname, item) = loadit Then
+                If LoadQType(testname, item) Then
                     ReDim Preserve menuitems(UBound(menuitems) + 1)
                     menuitems(UBound(menuitems)) = item
                 End If
@@ -574,7 +568,7 @@ Module Input_And_Output
             files = Directory.GetFiles(pathroot(System.Windows.Forms.Application.ExecutablePath), "*.dct")
             For Each testname In files
                 item = New questtypeEx
-                If LoadQType(testname, item) = loadit Then
+                If LoadQType(testname, item) Then
                     ReDim Preserve menuitems(UBound(menuitems) + 1)
                     menuitems(UBound(menuitems)) = item
                 End If
@@ -586,7 +580,7 @@ Module Input_And_Output
                 files = Directory.GetFiles(DCOPtions.AlternativeDirectory, "*.dct")
                 For Each testname In files
                     item = New questtypeEx
-                    If LoadQType(testname, item) = loadit Then
+                    If LoadQType(testname, item) Then
                         ReDim Preserve menuitems(UBound(menuitems) + 1)
                         menuitems(UBound(menuitems)) = item
                     End If
@@ -595,8 +589,8 @@ Module Input_And_Output
             End Try
         End If
     End Sub
-    Function ISSOLID(ByVal x) As Boolean
-        If x = "Tablet" Or x = "Capsule" Then
+    Function ISSOLID(ByVal doseform) As Boolean
+        If doseform = "Tablet" Or doseform = "Capsule" Then
             ISSOLID = True
         Else
             ISSOLID = False
