@@ -79,7 +79,7 @@ Public Class FormDatabases
     ''' </summary>
     Private Function checkdrugvalidity() As Boolean
         Const valid As Boolean = True
-        Dim temp, temp2, temp3 As Double
+        Dim dose, strength, fraction As Double
         Dim tempmetricNo As metricNo
         Dim tempDouble As Double
         Dim tempmetricNo2 As metricNo
@@ -99,7 +99,7 @@ Public Class FormDatabases
             Try
                 ' Assigning the text to a Double is the number test. Empty or non-numeric text
                 ' throws and lands in the Catch.
-                temp = TextBoxDrugDose.Text
+                dose = TextBoxDrugDose.Text
 
             Catch
                 MsgBox("Please enter a dose for this drug")
@@ -115,7 +115,7 @@ Public Class FormDatabases
             ' required only for those forms.
             If PanelDrugIn.Visible = valid Then
                 Try
-                    temp = TextBoxDrugDoseIn.Text
+                    dose = TextBoxDrugDoseIn.Text
 
                 Catch
                     MsgBox("Please enter the volume of fluid which this drug is in")
@@ -143,7 +143,7 @@ Public Class FormDatabases
             Else
                 If usualcheck = valid Then
                     Try
-                        temp = TextBoxDrugUsualDoseFrom.Text
+                        dose = TextBoxDrugUsualDoseFrom.Text
 
                     Catch
                         MsgBox("Please enter a dose range 'from' for this drug")
@@ -154,7 +154,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxDrugUsualDoseTo.Text
+                        dose = TextBoxDrugUsualDoseTo.Text
                     Catch
                         MsgBox("Please enter a dose range 'to' for this drug")
                         TextBoxDrugUsualDoseTo.Text = ""
@@ -164,7 +164,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxDrugDoseIncrement.Text
+                        dose = TextBoxDrugDoseIncrement.Text
                     Catch
                         MsgBox("Please enter a dose increment for this drug")
                         TextBoxDrugDoseIncrement.Text = ""
@@ -179,11 +179,11 @@ Public Class FormDatabases
                         tempmetricNo = New metricNo(TextBoxDrugUsualDoseTo.Text, ComboBoxDrugUsualDoseToUnit.Text, "g", 1)
                         tempDouble = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
                         tempmetricNo2 = New metricNo(TextBoxDrugUsualDoseFrom.Text, ComboBoxDrugUsualDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
                         ' Both bounds are compared after conversion to the strength's prefix, so 1
                         ' g against 500 mg is ordered correctly. Only a 'from' above the 'to' is
                         ' rejected; equal bounds pass.
-                        If temp > tempDouble Then
+                        If dose > tempDouble Then
                             MsgBox("The dose range 'from' must be equal or greater than the dose range 'to'")
                             TextBoxDrugUsualDoseFrom.Text = ""
                             TextBoxDrugDoseIncrement.Select()
@@ -200,20 +200,20 @@ Public Class FormDatabases
                         ' so these assignments do not fail on the text.
                         tempDouble = TextBoxDrugUsualDoseFrom.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxDrugUsualDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        ' temp3 is the fractional part of dose divided by tablet strength, both in
+                        ' fraction is the fractional part of dose divided by tablet strength, both in
                         ' the strength's prefix. With a 500 mg tablet, 750 mg gives 1.5, a
                         ' fraction of 0.5, and passes; 600 mg gives 1.2, a fraction of 0.2, and is
                         ' rejected. The equality is exact, so only results that land exactly on a
                         ' quarter pass.
-                        temp3 = temp / temp2 - Int(temp / temp2)
+                        fraction = dose / strength - Int(dose / strength)
                         ' The direct comparisons accept a quarter, a half, three quarters or one
                         ' whole tablet. The fraction tests accept any whole count plus 0, 0.25,
                         ' 0.5 or 0.75.
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose from' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -225,12 +225,12 @@ Public Class FormDatabases
 
                         tempDouble = TextBoxDrugUsualDoseTo.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxDrugUsualDoseToUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose to' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -241,12 +241,12 @@ Public Class FormDatabases
                         End If
                         tempDouble = TextBoxDrugDoseIncrement.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxDrugIncrementUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the dose increment must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -262,10 +262,10 @@ Public Class FormDatabases
 
                 If kgcheck = valid Then
                     Try
-                        temp = TextBoxDividedDoses.Text
+                        dose = TextBoxDividedDoses.Text
                         ' A zero count is rewritten to 1 rather than rejected. Blank or
                         ' non-numeric text fails.
-                        If temp = 0 Then TextBoxDividedDoses.Text = "1"
+                        If dose = 0 Then TextBoxDividedDoses.Text = "1"
                     Catch
                         MsgBox("Please enter the number of doses that the dose / kg should be divided into over 24 hours e.g. 1 = / day, 2 = 2 divided doses in 24hrs, 3 = 3 divided doses in 24hrs etc")
                         TextBoxDividedDoses.Focus()
@@ -275,7 +275,7 @@ Public Class FormDatabases
 
 
                     Try
-                        temp = TextBoxKgDoseFrom.Text
+                        dose = TextBoxKgDoseFrom.Text
 
                     Catch
                         MsgBox("Please enter a Kg dose range 'from' for this drug")
@@ -285,7 +285,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxKgDoseTo.Text
+                        dose = TextBoxKgDoseTo.Text
                     Catch
                         MsgBox("Please enter a Kg dose range 'to' for this drug")
                         TextBoxKgDoseTo.Text = ""
@@ -294,7 +294,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxKgDoseIncrement.Text
+                        dose = TextBoxKgDoseIncrement.Text
                     Catch
                         MsgBox("Please enter a Kg dose increment for this drug")
                         TextBoxKgDoseIncrement.Text = ""
@@ -308,8 +308,8 @@ Public Class FormDatabases
 
                         tempDouble = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
                         tempmetricNo2 = New metricNo(TextBoxKgDoseFrom.Text, ComboBoxKgDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
-                        If temp > tempDouble Then
+                        dose = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        If dose > tempDouble Then
                             MsgBox("The dose kg range 'from' must be equal or greater than the dose range 'to'")
                             TextBoxKgDoseFrom.Text = ""
                             TextBoxKgDoseIncrement.Select()
@@ -324,12 +324,12 @@ Public Class FormDatabases
                     If LCase(ComboBoxDrugTypeOfPreparation.Text) = "tablet" Or LCase(ComboBoxDrugTypeOfPreparation.Text) = "capsule" Then
                         tempDouble = TextBoxKgDoseFrom.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxKgDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose from' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -340,12 +340,12 @@ Public Class FormDatabases
                         End If
                         tempDouble = TextBoxKgDoseTo.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxKgDoseToUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose to' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -356,12 +356,12 @@ Public Class FormDatabases
                         End If
                         tempDouble = TextBoxKgDoseIncrement.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxKgDoseIncrementUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the dose increment must be at least a quarter or multiple of 0.25 of a tablet. ")
