@@ -385,7 +385,7 @@ Public Class FormDatabases
     ''' exceeds its 'to'. Increments are tested only for being numbers.
     ''' </summary>
     Private Function checkIVValidity() As Boolean
-        Dim temp As Double
+        Dim number As Double
         Dim checkValidate As Boolean
         checkValidate = True
 
@@ -394,7 +394,7 @@ Public Class FormDatabases
             checkValidate = False
         Else
             Try
-                temp = TextBoxIVVolumeFrom.Text
+                number = TextBoxIVVolumeFrom.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Volume Usual Range - From")
@@ -402,7 +402,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVVolumeTo.Text
+                number = TextBoxIVVolumeTo.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Volume Usual Range - To")
@@ -410,7 +410,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVTimeFrom.Text
+                number = TextBoxIVTimeFrom.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number Time Range - From")
@@ -418,7 +418,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVTimeTo.Text
+                number = TextBoxIVTimeTo.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number Time Range - To")
@@ -426,7 +426,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVTimeIncrement.Text
+                number = TextBoxIVTimeIncrement.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Time Increment")
@@ -434,7 +434,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVVolumeIncrement.Text
+                number = TextBoxIVVolumeIncrement.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Volume Increment")
