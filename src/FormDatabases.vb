@@ -676,8 +676,8 @@ Public Class FormDatabases
         ListBoxDrug.Items.Clear()
         quicksortDrug(DBDrug)
         Dim x
-        Dim temp As New metricNo(0, "m", "g", 1)
-        Dim temp2 As New metricNo(0, "m", "g", 1)
+        Dim strength As New metricNo(0, "m", "g", 1)
+        Dim volume As New metricNo(0, "m", "g", 1)
         Dim tempstring As String
 
         ' Slot 0 is never shown, and slot x appears at list index x - 1, which is why the
@@ -686,16 +686,16 @@ Public Class FormDatabases
             ' The add and edit handlers repeat this caption format and pick a row by matching its
             ' text, so all three formats must stay identical.
             tempstring = DBDrug(x).GenericName & " " & DBDrug(x).DoseForm & " "
-            temp = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
+            strength = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
 
-            tempstring &= temp.shortValue
+            tempstring &= strength.shortValue
 
 
             ' A drug with no volume shows only its strength. A positive volume adds " in" and the
             ' volume, formatted with unit l.
             If DBDrug(x).DoseIn > 0 Then
-                temp2 = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
-                tempstring = tempstring & " in " & temp2.shortValue
+                volume = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
+                tempstring = tempstring & " in " & volume.shortValue
             End If
             ListBoxDrug.Items.Add(tempstring)
         Next x
@@ -860,8 +860,8 @@ Public Class FormDatabases
         Const valid As Boolean = True
         If checkdrugvalidity() = valid Then
             Dim temp
-            Dim testmetric As New metricNo(0, "m", "g", 1)
-            Dim testmetric2 As New metricNo(0, "m", "g", 1)
+            Dim strength As New metricNo(0, "m", "g", 1)
+            Dim volume As New metricNo(0, "m", "g", 1)
             Dim tempstring As String
             temp = ListBoxDrug.SelectedIndex + 1
             Try
@@ -869,14 +869,14 @@ Public Class FormDatabases
                 ' The caption is built from the edited entry after addDrug, so the row is reselected
                 ' by its new text wherever the sort places it.
                 tempstring = DBDrug(temp).GenericName & " " & DBDrug(temp).DoseForm & " "
-                testmetric = New metricNo(DBDrug(temp).Dose, DBDrug(temp).DosePrefix, "g", 1)
+                strength = New metricNo(DBDrug(temp).Dose, DBDrug(temp).DosePrefix, "g", 1)
 
-                tempstring = tempstring & testmetric.shortValue
+                tempstring = tempstring & strength.shortValue
 
 
                 If DBDrug(temp).DoseIn > 0 Then
-                    testmetric2 = New metricNo(DBDrug(temp).DoseIn, DBDrug(temp).DoseInPrefix, "l", 1)
-                    tempstring = tempstring & " in " & testmetric2.shortValue
+                    volume = New metricNo(DBDrug(temp).DoseIn, DBDrug(temp).DoseInPrefix, "l", 1)
+                    tempstring = tempstring & " in " & volume.shortValue
                 End If
 
                 changedDrug = True
@@ -1196,8 +1196,8 @@ Public Class FormDatabases
         Const valid As Boolean = True
         If checkdrugvalidity() = valid Then
             Dim UBValue, x
-            Dim testmetric As New metricNo(0, "m", "g", 1)
-            Dim testmetric2 As New metricNo(0, "m", "g", 1)
+            Dim strength As New metricNo(0, "m", "g", 1)
+            Dim volume As New metricNo(0, "m", "g", 1)
             Dim tempstring As String
 
             UBValue = UBound(DBDrug) + 1
@@ -1212,12 +1212,12 @@ Public Class FormDatabases
             ' Built after addDrug, so it matches the caption populateDrugListBox gives the new
             ' entry. Selecting by text then finds the row wherever the sort placed it.
             tempstring = DBDrug(x).GenericName & " " & DBDrug(x).DoseForm & " "
-            testmetric = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
+            strength = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
 
-            tempstring = tempstring & testmetric.shortValue
+            tempstring = tempstring & strength.shortValue
             If DBDrug(x).DoseIn > 0 Then
-                testmetric2 = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
-                tempstring = tempstring & " in " & testmetric2.shortValue
+                volume = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
+                tempstring = tempstring & " in " & volume.shortValue
             End If
             populateDrugListBox()
             ' Changing the selection raises SelectedIndexChanged, which loads the entry into the
