@@ -859,23 +859,23 @@ Public Class FormDatabases
     Private Sub ButtonDrugEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDrugEdit.Click
         Const valid As Boolean = True
         If checkdrugvalidity() = valid Then
-            Dim temp
+            Dim slot
             Dim strength As New metricNo(0, "m", "g", 1)
             Dim volume As New metricNo(0, "m", "g", 1)
             Dim tempstring As String
-            temp = ListBoxDrug.SelectedIndex + 1
+            slot = ListBoxDrug.SelectedIndex + 1
             Try
                 addDrug(ListBoxDrug.SelectedIndex + 1)
                 ' The caption is built from the edited entry after addDrug, so the row is reselected
                 ' by its new text wherever the sort places it.
-                tempstring = DBDrug(temp).GenericName & " " & DBDrug(temp).DoseForm & " "
-                strength = New metricNo(DBDrug(temp).Dose, DBDrug(temp).DosePrefix, "g", 1)
+                tempstring = DBDrug(slot).GenericName & " " & DBDrug(slot).DoseForm & " "
+                strength = New metricNo(DBDrug(slot).Dose, DBDrug(slot).DosePrefix, "g", 1)
 
                 tempstring = tempstring & strength.shortValue
 
 
-                If DBDrug(temp).DoseIn > 0 Then
-                    volume = New metricNo(DBDrug(temp).DoseIn, DBDrug(temp).DoseInPrefix, "l", 1)
+                If DBDrug(slot).DoseIn > 0 Then
+                    volume = New metricNo(DBDrug(slot).DoseIn, DBDrug(slot).DoseInPrefix, "l", 1)
                     tempstring = tempstring & " in " & volume.shortValue
                 End If
 
