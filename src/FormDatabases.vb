@@ -467,24 +467,24 @@ Public Class FormDatabases
         End If
         checkIVValidity = checkValidate
     End Function
-    Private Sub addIVFluid(ByVal a)
+    Private Sub addIVFluid(ByVal slot)
         ' These conversions depend on checkIVValidity having passed, since non-numeric text would
         ' throw here.
-        DBIVFluids(a) = New IVFluid(TextBoxIVFluidName.Text, CDbl(TextBoxIVVolumeFrom.Text), CDbl(TextBoxIVVolumeTo.Text), CDbl(TextBoxIVVolumeIncrement.Text), CDbl(TextBoxIVTimeFrom.Text), CDbl(TextBoxIVTimeTo.Text), CDbl(TextBoxIVTimeIncrement.Text), CheckBoxIVPrep1.Checked, CheckBoxIVPrep2.Checked, CheckBoxIVPrep3.Checked, CheckBoxIVPrep4.Checked)
+        DBIVFluids(slot) = New IVFluid(TextBoxIVFluidName.Text, CDbl(TextBoxIVVolumeFrom.Text), CDbl(TextBoxIVVolumeTo.Text), CDbl(TextBoxIVVolumeIncrement.Text), CDbl(TextBoxIVTimeFrom.Text), CDbl(TextBoxIVTimeTo.Text), CDbl(TextBoxIVTimeIncrement.Text), CheckBoxIVPrep1.Checked, CheckBoxIVPrep2.Checked, CheckBoxIVPrep3.Checked, CheckBoxIVPrep4.Checked)
         IVClearControls()
         populateIVFluidListBox()
     End Sub
-    Private Sub addAbbreviation(ByVal a)
+    Private Sub addAbbreviation(ByVal slot)
         Const valid As Boolean = True
 
-        DBAbbreviations(a) = New Abbreviation
-        DBAbbreviations(a).name = TextBoxAbbreviation.Text
-        DBAbbreviations(a).Definition = TextBoxAbbreviationDefinition.Text
+        DBAbbreviations(slot) = New Abbreviation
+        DBAbbreviations(slot).name = TextBoxAbbreviation.Text
+        DBAbbreviations(slot).Definition = TextBoxAbbreviationDefinition.Text
         ' checkAbbreviationvalidity requires a checked topic button before this runs. If none were
         ' checked, topic would keep its default.
-        If RadioButtonAbbreviation1.Checked = valid Then DBAbbreviations(a).topic = 1
-        If RadioButtonAbbreviation2.Checked = valid Then DBAbbreviations(a).topic = 2
-        If RadioButtonAbbreviation3.Checked = valid Then DBAbbreviations(a).topic = 3
+        If RadioButtonAbbreviation1.Checked = valid Then DBAbbreviations(slot).topic = 1
+        If RadioButtonAbbreviation2.Checked = valid Then DBAbbreviations(slot).topic = 2
+        If RadioButtonAbbreviation3.Checked = valid Then DBAbbreviations(slot).topic = 3
         TextBoxAbbreviation.Text = ""
         TextBoxAbbreviationDefinition.Text = ""
         populateAbbreviationListBox()
