@@ -1029,11 +1029,11 @@ Public Class FormDatabases
 
     Private Function checkAbbreviationvalidity() As Boolean
         Const valid As Boolean = True
-        Dim checkValidate2 As Boolean
-        checkValidate2 = True
+        Dim checkValidate As Boolean
+        checkValidate = True
         ' Both checks always run, so one click can show two messages.
         If TextBoxAbbreviation.Text = "" Or TextBoxAbbreviationDefinition.Text = "" Then
-            checkValidate2 = False
+            checkValidate = False
             MsgBox("Please enter a value for the abbreviation name and definition")
         End If
 
@@ -1042,10 +1042,10 @@ Public Class FormDatabases
         If RadioButtonAbbreviation2.Checked = valid Then checked = True
         If RadioButtonAbbreviation3.Checked = valid Then checked = True
         If checked = False Then
-            checkValidate2 = False
+            checkValidate = False
             MsgBox("Please enter a value for the abbreviation class")
         End If
-        checkAbbreviationvalidity = checkValidate2
+        checkAbbreviationvalidity = checkValidate
     End Function
 
     Private Sub ButtonAbbreviationAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbbreviationAdd.Click
