@@ -1020,10 +1020,9 @@ Public Class FormDatabases
 
     Private Sub ButtonDrugInstructionsEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDrugInstructionsEdit.Click
         If TextBoxDrugInstructions.Text = "" Then Exit Sub
-        Dim foundit As Integer = drugInstructionsCurrentlySelectedItem
         ' Below 1 means no instruction is selected.
-        If foundit < 1 Then Exit Sub
-        DrugInstructionsTemp(foundit) = TextBoxDrugInstructions.Text
+        If drugInstructionsCurrentlySelectedItem < 1 Then Exit Sub
+        DrugInstructionsTemp(drugInstructionsCurrentlySelectedItem) = TextBoxDrugInstructions.Text
         PopulateDrugInstructionsList()
     End Sub
 
