@@ -1134,10 +1134,10 @@ Public Class FormDatabases
         ButtonAbbreviationEdit.Enabled = True
 
     End Sub
-    Private Sub checkAbbreviation(ByVal x)
+    Private Sub checkAbbreviation(ByVal topic)
         ' Any value other than 1, 2 or 3, such as the 0 passed on clear, unchecks all three topic
         ' buttons.
-        Select Case x
+        Select Case topic
             Case 1
                 RadioButtonAbbreviation1.Checked = True
                 RadioButtonAbbreviation2.Checked = False
