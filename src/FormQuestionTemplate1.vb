@@ -639,7 +639,7 @@ endit:
 
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculator.Click
+    Private Sub ButtonCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculator.Click
         Dim notfound As Boolean = True
         Try
             ' Reuses a calculator already started by its process ID. AppActivate throws if that
@@ -772,7 +772,7 @@ endit:
 
     End Sub
 
-    Private Sub Answer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAnswer.KeyPress
+    Private Sub txtAnswer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAnswer.KeyPress
         ' Character code 13 is Enter, which submits the answer like the check button.
         If Asc(e.KeyChar) = 13 Then checkanswer()
     End Sub
