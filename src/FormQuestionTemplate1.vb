@@ -127,7 +127,7 @@ Public Class FormQuestionTemplate1
 
     Private Sub GenerateQuestion()
         Dim qaflag As Boolean = False
-        Dim foo As Double
+        Dim picture As Double
         Dim i As Integer
         Dim j As Integer
         Dim name As String = ""
@@ -288,11 +288,11 @@ Public Class FormQuestionTemplate1
                             ' NumberOfImages, until one holds a positive picture number. After 10
                             ' misses, -1 selects the default picture.
                             Do
-                                foo = QD(QType)(CInt(Int(Rnd(1) * QD(QType).NumberOfImages + 1)))
+                                picture = QD(QType)(CInt(Int(Rnd(1) * QD(QType).NumberOfImages + 1)))
                                 exloop += 1
-                            Loop Until foo > 0 Or exloop = 10
-                            If exloop = 10 Then foo = -1
-                            CurrentQuestion.SystemPicture = foo
+                            Loop Until picture > 0 Or exloop = 10
+                            If exloop = 10 Then picture = -1
+                            CurrentQuestion.SystemPicture = picture
                         End If
 
                 End Select
