@@ -129,7 +129,6 @@ Public Class FormQuestionTemplate1
         Dim qaflag As Boolean = False
         Dim picture As Double
         Dim i As Integer
-        Dim j As Integer
         Dim name As String = ""
 
         If HangMan = True Then
@@ -212,8 +211,7 @@ Public Class FormQuestionTemplate1
 
                         name &= "24hr Clock - " & QD(QType).LevelDescription(i)
                     Else
-                        j = 0
-                        CurrentQuestion = GenerateTwentyForHourConversion(j)
+                        CurrentQuestion = GenerateTwentyForHourConversion(0)
                         lblQuestion.Text = CurrentQuestion.text
 
                         name &= "Twenty Four Hour Clock"
