@@ -124,14 +124,13 @@ Public Class FormLogResults
     Private Sub ListViewSession_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewSession.SelectedIndexChanged
 
         Dim i As Integer
-        Dim multiple As Boolean = True
         Try
 
 
             ' MultiSelect is off, so the first selected row is the only one. When a deselect
             ' raises this event with nothing selected, selectedSession keeps its previous value.
             For i = 0 To ListViewSession.Items.Count - 1
-                If ListViewSession.Items(i).Selected = multiple Then
+                If ListViewSession.Items(i).Selected = True Then
                     selectedSession = i
                     Exit For
                 End If
@@ -582,7 +581,6 @@ RefreshCont:
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        Dim files As Boolean = True
         ' Display open dialog 
 
         Dim oFile As New System.Windows.Forms.OpenFileDialog()
@@ -599,7 +597,7 @@ RefreshCont:
 
 
             ' plog is replaced only when loadlog reports success; mlog is left alone.
-            If loadlog(oFile.FileName, templog) = files Then
+            If loadlog(oFile.FileName, templog) = True Then
                 plog = templog
                 If UBound(plog) > 0 Then
                     RefreshLog()
