@@ -142,7 +142,6 @@ Public Class FormLogResults
     End Sub
     Private Sub RefreshSummary(ByVal x As Integer)
         'x=selectedsession
-        Dim results As Boolean = True
         Dim K As Integer
         Dim i As Integer
         Dim total As String
@@ -276,9 +275,9 @@ RefreshCont:
         End If
         K = 15
 
-        ' userinfo = results means at least one login field is set. The user row is only shown for
+        ' userinfo = True means at least one login field is set. The user row is only shown for
         ' a single session.
-        If multiplesessions = False And userinfo = results Then
+        If multiplesessions = False And userinfo = True Then
             PanelSummary.Height = 69
             Summary.Height = 69
             PanelSummaryResults.Visible = True
@@ -311,15 +310,15 @@ RefreshCont:
             'grid
             '-----
             missedout = missedout + 1
-            If multiplesessions = results Then
+            If multiplesessions = True Then
                 ListView1.Items.Add(x)
-                If plog(x).Correct(i) = results Then
+                If plog(x).Correct(i) = True Then
                     ListView1.Items(missedout).Checked = True
                 End If
                 ListView1.Items(missedout).SubItems.Add(i)
             Else
                 ListView1.Items.Add(i)
-                If plog(x).Correct(i) = results Then
+                If plog(x).Correct(i) = True Then
                     ListView1.Items(i - 1).Checked = True
                 End If
 
@@ -349,7 +348,7 @@ RefreshCont:
             message = Format(i, "##") & ". " & total
 
 
-            If plog(x).Correct(i) = results Then
+            If plog(x).Correct(i) = True Then
                 RichTextBoxTest.SelectionColor = Color.Black
             Else
                 RichTextBoxTest.SelectionColor = Color.Red
@@ -357,9 +356,9 @@ RefreshCont:
 
 
             ' With both boxes unticked, no line is written for the question.
-            If CheckBoxShowQuestion.Checked = results Or CheckBoxShowAnswer.Checked = results Then
+            If CheckBoxShowQuestion.Checked = True Or CheckBoxShowAnswer.Checked = True Then
                 RichTextBoxTest.AppendText(message)
-                If CheckBoxShowAnswer.Checked = results Then
+                If CheckBoxShowAnswer.Checked = True Then
                     RichTextBoxTest.SelectionColor = Color.Blue
                     RichTextBoxTest.AppendText(" - " & plog(x)(i) & " (" & plog(x).CorrectAnswer(i) & ")")
                 End If
@@ -368,7 +367,7 @@ RefreshCont:
         Next
         RichTextBoxTest.AppendText(vbCrLf)
         ' A single session always ends after one pass; All mode stops after the last session.
-        If multiplesessions = results Then
+        If multiplesessions = True Then
             If x = UBound(plog) Then
                 extraheight = True
             Else
@@ -378,7 +377,7 @@ RefreshCont:
         Else
             extraheight = True
         End If
-        If extraheight <> results Then 'loop here
+        If extraheight <> True Then 'loop here
             GoTo RefreshCont
         End If
     End Sub
