@@ -142,11 +142,11 @@ Public Class FormLogResults
     End Sub
     Private Sub RefreshSummary(ByVal x As Integer)
         'x=selectedsession
-        Dim K As Integer
+        Dim gap As Integer
         Dim i As Integer
-        Dim total As String
+        Dim questiontext As String
         Dim message As String
-        Dim missedout As Integer = -1
+        Dim row As Integer = -1
         Dim multiplesessions As Boolean
         Dim tScore As Integer
         Dim tMark As Integer
@@ -189,7 +189,7 @@ Public Class FormLogResults
             ' until it reaches UBound(plog).
             x = 1
         End If
-        Dim extraheight As Boolean = False
+        Dim finished As Boolean = False
 
         'reset list view
         '---------------
@@ -224,7 +224,7 @@ RefreshCont:
         RichTextBoxTest.AppendText("Drug Calculations Test Results" + vbCrLf)
         RichTextBoxTest.AppendText("Test Name:" + plog(x).TestName + vbCrLf)
         RichTextBoxTest.AppendText("Test completed: " + CStr(plog(x).dateandtime.Date.ToLongDateString) + " " + plog(x).dateandtime.ToShortTimeString + vbCrLf)
-        K = 0
+        gap = 0
         labellog1.Text = plog(x).LoginField1
         labellog2.Text = plog(x).LoginField2
         labellog3.Text = plog(x).LoginField3
@@ -232,12 +232,12 @@ RefreshCont:
         LabelTextLog2.Text = plog(x).LoginText2
         LabelTextLog3.Text = plog(x).LoginText3
         ' Gap in pixels between a caption and its value, doubled between pairs.
-        K = 10
-        LabelTextLog1.Left = labellog1.Width + labellog1.Left + K
-        labellog2.Left = LabelTextLog1.Width + LabelTextLog1.Left + K + K
-        LabelTextLog2.Left = labellog2.Width + labellog2.Left + K
-        labellog3.Left = LabelTextLog2.Width + LabelTextLog2.Left + K + K
-        LabelTextLog3.Left = labellog3.Width + labellog3.Left + K
+        gap = 10
+        LabelTextLog1.Left = labellog1.Width + labellog1.Left + gap
+        labellog2.Left = LabelTextLog1.Width + LabelTextLog1.Left + gap + gap
+        LabelTextLog2.Left = labellog2.Width + labellog2.Left + gap
+        labellog3.Left = LabelTextLog2.Width + LabelTextLog2.Left + gap + gap
+        LabelTextLog3.Left = labellog3.Width + labellog3.Left + gap
 
 
         userinfo = False
@@ -273,7 +273,7 @@ RefreshCont:
         If message <> "" Then
             message = "User details: " & message & vbCrLf + vbCrLf
         End If
-        K = 15
+        gap = 15
 
         ' userinfo = True means at least one login field is set. The user row is only shown for
         ' a single session.
@@ -309,13 +309,13 @@ RefreshCont:
         For i = 1 To plog(x).TotalNumberofQuestions
             'grid
             '-----
-            missedout = missedout + 1
+            row = row + 1
             If multiplesessions = True Then
                 ListView1.Items.Add(x)
                 If plog(x).Correct(i) = True Then
-                    ListView1.Items(missedout).Checked = True
+                    ListView1.Items(row).Checked = True
                 End If
-                ListView1.Items(missedout).SubItems.Add(i)
+                ListView1.Items(row).SubItems.Add(i)
             Else
                 ListView1.Items.Add(i)
                 If plog(x).Correct(i) = True Then
@@ -324,28 +324,28 @@ RefreshCont:
 
             End If
 
-            total = plog(x).Question(i)
+            questiontext = plog(x).Question(i)
             ' Line breaks are flattened so each question fits on one grid row.
-            total = total.Replace(vbCrLf, " ")
-            ListView1.Items(missedout).SubItems.Add(total)
-            ListView1.Items(missedout).SubItems.Add(plog(x).CorrectAnswer(i))
+            questiontext = questiontext.Replace(vbCrLf, " ")
+            ListView1.Items(row).SubItems.Add(questiontext)
+            ListView1.Items(row).SubItems.Add(plog(x).CorrectAnswer(i))
             ' The default indexed member holds the given answer.
-            ListView1.Items(missedout).SubItems.Add(plog(x)(i))
+            ListView1.Items(row).SubItems.Add(plog(x)(i))
 
             'text results
             RichTextBoxTest.SelectionHangingIndent = 30
 
 
-            total = plog(x).Question(i)
-            total = total.Replace(vbCrLf, " ")
+            questiontext = plog(x).Question(i)
+            questiontext = questiontext.Replace(vbCrLf, " ")
 
             If CheckBoxShowQuestion.Checked = False Then
-                total = ""
+                questiontext = ""
             End If
 
 
             ' The number is kept even when the question text is hidden.
-            message = Format(i, "##") & ". " & total
+            message = Format(i, "##") & ". " & questiontext
 
 
             If plog(x).Correct(i) = True Then
@@ -369,15 +369,15 @@ RefreshCont:
         ' A single session always ends after one pass; All mode stops after the last session.
         If multiplesessions = True Then
             If x = UBound(plog) Then
-                extraheight = True
+                finished = True
             Else
                 x = x + 1
 
             End If
         Else
-            extraheight = True
+            finished = True
         End If
-        If extraheight <> True Then 'loop here
+        If finished <> True Then 'loop here
             GoTo RefreshCont
         End If
     End Sub
