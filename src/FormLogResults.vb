@@ -16,9 +16,7 @@ Public Class FormLogResults
 
     Public Property log() As Array
         Get
-            Dim logvalue() As scorepad
-            logvalue = plog
-            Return logvalue
+            Return plog
         End Get
         Set(ByVal Value As Array)
             plog = Value
