@@ -221,7 +221,7 @@ RefreshCont:
         RichTextBoxTest.SelectionFont = Label3.Font
         RichTextBoxTest.AppendText("Drug Calculations Test Results" + vbCrLf)
         RichTextBoxTest.AppendText("Test Name:" + plog(x).TestName + vbCrLf)
-        RichTextBoxTest.AppendText("Test completed: " + CStr(plog(x).dateandtime.Date.ToLongDateString) + " " + plog(x).dateandtime.ToShortTimeString + vbCrLf)
+        RichTextBoxTest.AppendText("Test completed: " + plog(x).dateandtime.Date.ToLongDateString + " " + plog(x).dateandtime.ToShortTimeString + vbCrLf)
         gap = 0
         labellog1.Text = plog(x).LoginField1
         labellog2.Text = plog(x).LoginField2
