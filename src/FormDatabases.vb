@@ -79,7 +79,7 @@ Public Class FormDatabases
     ''' </summary>
     Private Function checkdrugvalidity() As Boolean
         Const valid As Boolean = True
-        Dim temp, temp2, temp3 As Double
+        Dim dose, strength, fraction As Double
         Dim tempmetricNo As metricNo
         Dim tempDouble As Double
         Dim tempmetricNo2 As metricNo
@@ -99,7 +99,7 @@ Public Class FormDatabases
             Try
                 ' Assigning the text to a Double is the number test. Empty or non-numeric text
                 ' throws and lands in the Catch.
-                temp = TextBoxDrugDose.Text
+                dose = TextBoxDrugDose.Text
 
             Catch
                 MsgBox("Please enter a dose for this drug")
@@ -115,7 +115,7 @@ Public Class FormDatabases
             ' required only for those forms.
             If PanelDrugIn.Visible = valid Then
                 Try
-                    temp = TextBoxDrugDoseIn.Text
+                    dose = TextBoxDrugDoseIn.Text
 
                 Catch
                     MsgBox("Please enter the volume of fluid which this drug is in")
@@ -143,7 +143,7 @@ Public Class FormDatabases
             Else
                 If usualcheck = valid Then
                     Try
-                        temp = TextBoxDrugUsualDoseFrom.Text
+                        dose = TextBoxDrugUsualDoseFrom.Text
 
                     Catch
                         MsgBox("Please enter a dose range 'from' for this drug")
@@ -154,7 +154,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxDrugUsualDoseTo.Text
+                        dose = TextBoxDrugUsualDoseTo.Text
                     Catch
                         MsgBox("Please enter a dose range 'to' for this drug")
                         TextBoxDrugUsualDoseTo.Text = ""
@@ -164,7 +164,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxDrugDoseIncrement.Text
+                        dose = TextBoxDrugDoseIncrement.Text
                     Catch
                         MsgBox("Please enter a dose increment for this drug")
                         TextBoxDrugDoseIncrement.Text = ""
@@ -179,11 +179,11 @@ Public Class FormDatabases
                         tempmetricNo = New metricNo(TextBoxDrugUsualDoseTo.Text, ComboBoxDrugUsualDoseToUnit.Text, "g", 1)
                         tempDouble = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
                         tempmetricNo2 = New metricNo(TextBoxDrugUsualDoseFrom.Text, ComboBoxDrugUsualDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
                         ' Both bounds are compared after conversion to the strength's prefix, so 1
                         ' g against 500 mg is ordered correctly. Only a 'from' above the 'to' is
                         ' rejected; equal bounds pass.
-                        If temp > tempDouble Then
+                        If dose > tempDouble Then
                             MsgBox("The dose range 'from' must be equal or greater than the dose range 'to'")
                             TextBoxDrugUsualDoseFrom.Text = ""
                             TextBoxDrugDoseIncrement.Select()
@@ -200,20 +200,20 @@ Public Class FormDatabases
                         ' so these assignments do not fail on the text.
                         tempDouble = TextBoxDrugUsualDoseFrom.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxDrugUsualDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        ' temp3 is the fractional part of dose divided by tablet strength, both in
+                        ' fraction is the fractional part of dose divided by tablet strength, both in
                         ' the strength's prefix. With a 500 mg tablet, 750 mg gives 1.5, a
                         ' fraction of 0.5, and passes; 600 mg gives 1.2, a fraction of 0.2, and is
                         ' rejected. The equality is exact, so only results that land exactly on a
                         ' quarter pass.
-                        temp3 = temp / temp2 - Int(temp / temp2)
+                        fraction = dose / strength - Int(dose / strength)
                         ' The direct comparisons accept a quarter, a half, three quarters or one
                         ' whole tablet. The fraction tests accept any whole count plus 0, 0.25,
                         ' 0.5 or 0.75.
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose from' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -225,12 +225,12 @@ Public Class FormDatabases
 
                         tempDouble = TextBoxDrugUsualDoseTo.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxDrugUsualDoseToUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose to' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -241,12 +241,12 @@ Public Class FormDatabases
                         End If
                         tempDouble = TextBoxDrugDoseIncrement.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxDrugIncrementUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the dose increment must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -262,10 +262,10 @@ Public Class FormDatabases
 
                 If kgcheck = valid Then
                     Try
-                        temp = TextBoxDividedDoses.Text
+                        dose = TextBoxDividedDoses.Text
                         ' A zero count is rewritten to 1 rather than rejected. Blank or
                         ' non-numeric text fails.
-                        If temp = 0 Then TextBoxDividedDoses.Text = "1"
+                        If dose = 0 Then TextBoxDividedDoses.Text = "1"
                     Catch
                         MsgBox("Please enter the number of doses that the dose / kg should be divided into over 24 hours e.g. 1 = / day, 2 = 2 divided doses in 24hrs, 3 = 3 divided doses in 24hrs etc")
                         TextBoxDividedDoses.Focus()
@@ -275,7 +275,7 @@ Public Class FormDatabases
 
 
                     Try
-                        temp = TextBoxKgDoseFrom.Text
+                        dose = TextBoxKgDoseFrom.Text
 
                     Catch
                         MsgBox("Please enter a Kg dose range 'from' for this drug")
@@ -285,7 +285,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxKgDoseTo.Text
+                        dose = TextBoxKgDoseTo.Text
                     Catch
                         MsgBox("Please enter a Kg dose range 'to' for this drug")
                         TextBoxKgDoseTo.Text = ""
@@ -294,7 +294,7 @@ Public Class FormDatabases
                         Exit Function
                     End Try
                     Try
-                        temp = TextBoxKgDoseIncrement.Text
+                        dose = TextBoxKgDoseIncrement.Text
                     Catch
                         MsgBox("Please enter a Kg dose increment for this drug")
                         TextBoxKgDoseIncrement.Text = ""
@@ -308,8 +308,8 @@ Public Class FormDatabases
 
                         tempDouble = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
                         tempmetricNo2 = New metricNo(TextBoxKgDoseFrom.Text, ComboBoxKgDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
-                        If temp > tempDouble Then
+                        dose = tempmetricNo2.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        If dose > tempDouble Then
                             MsgBox("The dose kg range 'from' must be equal or greater than the dose range 'to'")
                             TextBoxKgDoseFrom.Text = ""
                             TextBoxKgDoseIncrement.Select()
@@ -324,12 +324,12 @@ Public Class FormDatabases
                     If LCase(ComboBoxDrugTypeOfPreparation.Text) = "tablet" Or LCase(ComboBoxDrugTypeOfPreparation.Text) = "capsule" Then
                         tempDouble = TextBoxKgDoseFrom.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxKgDoseFromUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose from' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -340,12 +340,12 @@ Public Class FormDatabases
                         End If
                         tempDouble = TextBoxKgDoseTo.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxKgDoseToUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the 'dose to' must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -356,12 +356,12 @@ Public Class FormDatabases
                         End If
                         tempDouble = TextBoxKgDoseIncrement.Text
                         tempmetricNo = New metricNo(tempDouble, ComboBoxKgDoseIncrementUnit.Text, "g", 1)
-                        temp = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
+                        dose = tempmetricNo.MetricConvert(ListBoxDrugDoseUnit.Text)
 
-                        temp2 = TextBoxDrugDose.Text
+                        strength = TextBoxDrugDose.Text
 
-                        temp3 = temp / temp2 - Int(temp / temp2)
-                        If temp = temp2 Or temp = 0.5 * temp2 Or temp = 0.25 * temp2 Or temp = 0.75 * temp2 Or temp3 = 0.25 Or temp3 = 0.75 Or temp3 = 0.5 Or temp3 = 0 Then
+                        fraction = dose / strength - Int(dose / strength)
+                        If dose = strength Or dose = 0.5 * strength Or dose = 0.25 * strength Or dose = 0.75 * strength Or fraction = 0.25 Or fraction = 0.75 Or fraction = 0.5 Or fraction = 0 Then
 
                         Else
                             MsgBox("For tablets the dose increment must be at least a quarter or multiple of 0.25 of a tablet. ")
@@ -385,7 +385,7 @@ Public Class FormDatabases
     ''' exceeds its 'to'. Increments are tested only for being numbers.
     ''' </summary>
     Private Function checkIVValidity() As Boolean
-        Dim temp As Double
+        Dim number As Double
         Dim checkValidate As Boolean
         checkValidate = True
 
@@ -394,7 +394,7 @@ Public Class FormDatabases
             checkValidate = False
         Else
             Try
-                temp = TextBoxIVVolumeFrom.Text
+                number = TextBoxIVVolumeFrom.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Volume Usual Range - From")
@@ -402,7 +402,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVVolumeTo.Text
+                number = TextBoxIVVolumeTo.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Volume Usual Range - To")
@@ -410,7 +410,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVTimeFrom.Text
+                number = TextBoxIVTimeFrom.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number Time Range - From")
@@ -418,7 +418,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVTimeTo.Text
+                number = TextBoxIVTimeTo.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number Time Range - To")
@@ -426,7 +426,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVTimeIncrement.Text
+                number = TextBoxIVTimeIncrement.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Time Increment")
@@ -434,7 +434,7 @@ Public Class FormDatabases
                 Exit Function
             End Try
             Try
-                temp = TextBoxIVVolumeIncrement.Text
+                number = TextBoxIVVolumeIncrement.Text
             Catch
                 checkValidate = False
                 MsgBox("Please enter a number for Volume Increment")
@@ -467,24 +467,24 @@ Public Class FormDatabases
         End If
         checkIVValidity = checkValidate
     End Function
-    Private Sub addIVFluid(ByVal a)
+    Private Sub addIVFluid(ByVal slot)
         ' These conversions depend on checkIVValidity having passed, since non-numeric text would
         ' throw here.
-        DBIVFluids(a) = New IVFluid(TextBoxIVFluidName.Text, CDbl(TextBoxIVVolumeFrom.Text), CDbl(TextBoxIVVolumeTo.Text), CDbl(TextBoxIVVolumeIncrement.Text), CDbl(TextBoxIVTimeFrom.Text), CDbl(TextBoxIVTimeTo.Text), CDbl(TextBoxIVTimeIncrement.Text), CheckBoxIVPrep1.Checked, CheckBoxIVPrep2.Checked, CheckBoxIVPrep3.Checked, CheckBoxIVPrep4.Checked)
+        DBIVFluids(slot) = New IVFluid(TextBoxIVFluidName.Text, CDbl(TextBoxIVVolumeFrom.Text), CDbl(TextBoxIVVolumeTo.Text), CDbl(TextBoxIVVolumeIncrement.Text), CDbl(TextBoxIVTimeFrom.Text), CDbl(TextBoxIVTimeTo.Text), CDbl(TextBoxIVTimeIncrement.Text), CheckBoxIVPrep1.Checked, CheckBoxIVPrep2.Checked, CheckBoxIVPrep3.Checked, CheckBoxIVPrep4.Checked)
         IVClearControls()
         populateIVFluidListBox()
     End Sub
-    Private Sub addAbbreviation(ByVal a)
+    Private Sub addAbbreviation(ByVal slot)
         Const valid As Boolean = True
 
-        DBAbbreviations(a) = New Abbreviation
-        DBAbbreviations(a).name = TextBoxAbbreviation.Text
-        DBAbbreviations(a).Definition = TextBoxAbbreviationDefinition.Text
+        DBAbbreviations(slot) = New Abbreviation
+        DBAbbreviations(slot).name = TextBoxAbbreviation.Text
+        DBAbbreviations(slot).Definition = TextBoxAbbreviationDefinition.Text
         ' checkAbbreviationvalidity requires a checked topic button before this runs. If none were
         ' checked, topic would keep its default.
-        If RadioButtonAbbreviation1.Checked = valid Then DBAbbreviations(a).topic = 1
-        If RadioButtonAbbreviation2.Checked = valid Then DBAbbreviations(a).topic = 2
-        If RadioButtonAbbreviation3.Checked = valid Then DBAbbreviations(a).topic = 3
+        If RadioButtonAbbreviation1.Checked = valid Then DBAbbreviations(slot).topic = 1
+        If RadioButtonAbbreviation2.Checked = valid Then DBAbbreviations(slot).topic = 2
+        If RadioButtonAbbreviation3.Checked = valid Then DBAbbreviations(slot).topic = 3
         TextBoxAbbreviation.Text = ""
         TextBoxAbbreviationDefinition.Text = ""
         populateAbbreviationListBox()
@@ -676,8 +676,8 @@ Public Class FormDatabases
         ListBoxDrug.Items.Clear()
         quicksortDrug(DBDrug)
         Dim x
-        Dim temp As New metricNo(0, "m", "g", 1)
-        Dim temp2 As New metricNo(0, "m", "g", 1)
+        Dim strength As New metricNo(0, "m", "g", 1)
+        Dim volume As New metricNo(0, "m", "g", 1)
         Dim tempstring As String
 
         ' Slot 0 is never shown, and slot x appears at list index x - 1, which is why the
@@ -686,16 +686,16 @@ Public Class FormDatabases
             ' The add and edit handlers repeat this caption format and pick a row by matching its
             ' text, so all three formats must stay identical.
             tempstring = DBDrug(x).GenericName & " " & DBDrug(x).DoseForm & " "
-            temp = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
+            strength = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
 
-            tempstring &= temp.shortValue
+            tempstring &= strength.shortValue
 
 
             ' A drug with no volume shows only its strength. A positive volume adds " in" and the
             ' volume, formatted with unit l.
             If DBDrug(x).DoseIn > 0 Then
-                temp2 = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
-                tempstring = tempstring & " in " & temp2.shortValue
+                volume = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
+                tempstring = tempstring & " in " & volume.shortValue
             End If
             ListBoxDrug.Items.Add(tempstring)
         Next x
@@ -859,24 +859,24 @@ Public Class FormDatabases
     Private Sub ButtonDrugEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDrugEdit.Click
         Const valid As Boolean = True
         If checkdrugvalidity() = valid Then
-            Dim temp
-            Dim testmetric As New metricNo(0, "m", "g", 1)
-            Dim testmetric2 As New metricNo(0, "m", "g", 1)
+            Dim slot
+            Dim strength As New metricNo(0, "m", "g", 1)
+            Dim volume As New metricNo(0, "m", "g", 1)
             Dim tempstring As String
-            temp = ListBoxDrug.SelectedIndex + 1
+            slot = ListBoxDrug.SelectedIndex + 1
             Try
                 addDrug(ListBoxDrug.SelectedIndex + 1)
                 ' The caption is built from the edited entry after addDrug, so the row is reselected
                 ' by its new text wherever the sort places it.
-                tempstring = DBDrug(temp).GenericName & " " & DBDrug(temp).DoseForm & " "
-                testmetric = New metricNo(DBDrug(temp).Dose, DBDrug(temp).DosePrefix, "g", 1)
+                tempstring = DBDrug(slot).GenericName & " " & DBDrug(slot).DoseForm & " "
+                strength = New metricNo(DBDrug(slot).Dose, DBDrug(slot).DosePrefix, "g", 1)
 
-                tempstring = tempstring & testmetric.shortValue
+                tempstring = tempstring & strength.shortValue
 
 
-                If DBDrug(temp).DoseIn > 0 Then
-                    testmetric2 = New metricNo(DBDrug(temp).DoseIn, DBDrug(temp).DoseInPrefix, "l", 1)
-                    tempstring = tempstring & " in " & testmetric2.shortValue
+                If DBDrug(slot).DoseIn > 0 Then
+                    volume = New metricNo(DBDrug(slot).DoseIn, DBDrug(slot).DoseInPrefix, "l", 1)
+                    tempstring = tempstring & " in " & volume.shortValue
                 End If
 
                 changedDrug = True
@@ -1020,20 +1020,19 @@ Public Class FormDatabases
 
     Private Sub ButtonDrugInstructionsEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDrugInstructionsEdit.Click
         If TextBoxDrugInstructions.Text = "" Then Exit Sub
-        Dim foundit As Integer = drugInstructionsCurrentlySelectedItem
         ' Below 1 means no instruction is selected.
-        If foundit < 1 Then Exit Sub
-        DrugInstructionsTemp(foundit) = TextBoxDrugInstructions.Text
+        If drugInstructionsCurrentlySelectedItem < 1 Then Exit Sub
+        DrugInstructionsTemp(drugInstructionsCurrentlySelectedItem) = TextBoxDrugInstructions.Text
         PopulateDrugInstructionsList()
     End Sub
 
     Private Function checkAbbreviationvalidity() As Boolean
         Const valid As Boolean = True
-        Dim checkValidate2 As Boolean
-        checkValidate2 = True
+        Dim checkValidate As Boolean
+        checkValidate = True
         ' Both checks always run, so one click can show two messages.
         If TextBoxAbbreviation.Text = "" Or TextBoxAbbreviationDefinition.Text = "" Then
-            checkValidate2 = False
+            checkValidate = False
             MsgBox("Please enter a value for the abbreviation name and definition")
         End If
 
@@ -1042,10 +1041,10 @@ Public Class FormDatabases
         If RadioButtonAbbreviation2.Checked = valid Then checked = True
         If RadioButtonAbbreviation3.Checked = valid Then checked = True
         If checked = False Then
-            checkValidate2 = False
+            checkValidate = False
             MsgBox("Please enter a value for the abbreviation class")
         End If
-        checkAbbreviationvalidity = checkValidate2
+        checkAbbreviationvalidity = checkValidate
     End Function
 
     Private Sub ButtonAbbreviationAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbbreviationAdd.Click
@@ -1135,10 +1134,10 @@ Public Class FormDatabases
         ButtonAbbreviationEdit.Enabled = True
 
     End Sub
-    Private Sub checkAbbreviation(ByVal x)
+    Private Sub checkAbbreviation(ByVal topic)
         ' Any value other than 1, 2 or 3, such as the 0 passed on clear, unchecks all three topic
         ' buttons.
-        Select Case x
+        Select Case topic
             Case 1
                 RadioButtonAbbreviation1.Checked = True
                 RadioButtonAbbreviation2.Checked = False
@@ -1196,8 +1195,8 @@ Public Class FormDatabases
         Const valid As Boolean = True
         If checkdrugvalidity() = valid Then
             Dim UBValue, x
-            Dim testmetric As New metricNo(0, "m", "g", 1)
-            Dim testmetric2 As New metricNo(0, "m", "g", 1)
+            Dim strength As New metricNo(0, "m", "g", 1)
+            Dim volume As New metricNo(0, "m", "g", 1)
             Dim tempstring As String
 
             UBValue = UBound(DBDrug) + 1
@@ -1212,12 +1211,12 @@ Public Class FormDatabases
             ' Built after addDrug, so it matches the caption populateDrugListBox gives the new
             ' entry. Selecting by text then finds the row wherever the sort placed it.
             tempstring = DBDrug(x).GenericName & " " & DBDrug(x).DoseForm & " "
-            testmetric = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
+            strength = New metricNo(DBDrug(x).Dose, DBDrug(x).DosePrefix, "g", 1)
 
-            tempstring = tempstring & testmetric.shortValue
+            tempstring = tempstring & strength.shortValue
             If DBDrug(x).DoseIn > 0 Then
-                testmetric2 = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
-                tempstring = tempstring & " in " & testmetric2.shortValue
+                volume = New metricNo(DBDrug(x).DoseIn, DBDrug(x).DoseInPrefix, "l", 1)
+                tempstring = tempstring & " in " & volume.shortValue
             End If
             populateDrugListBox()
             ' Changing the selection raises SelectedIndexChanged, which loads the entry into the

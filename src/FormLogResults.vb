@@ -16,9 +16,7 @@ Public Class FormLogResults
 
     Public Property log() As Array
         Get
-            Dim logvalue() As scorepad
-            logvalue = plog
-            Return logvalue
+            Return plog
         End Get
         Set(ByVal Value As Array)
             plog = Value
@@ -124,14 +122,13 @@ Public Class FormLogResults
     Private Sub ListViewSession_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewSession.SelectedIndexChanged
 
         Dim i As Integer
-        Dim multiple As Boolean = True
         Try
 
 
             ' MultiSelect is off, so the first selected row is the only one. When a deselect
             ' raises this event with nothing selected, selectedSession keeps its previous value.
             For i = 0 To ListViewSession.Items.Count - 1
-                If ListViewSession.Items(i).Selected = multiple Then
+                If ListViewSession.Items(i).Selected = True Then
                     selectedSession = i
                     Exit For
                 End If
@@ -143,12 +140,11 @@ Public Class FormLogResults
     End Sub
     Private Sub RefreshSummary(ByVal x As Integer)
         'x=selectedsession
-        Dim results As Boolean = True
-        Dim K As Integer
+        Dim gap As Integer
         Dim i As Integer
-        Dim total As String
+        Dim questiontext As String
         Dim message As String
-        Dim missedout As Integer = -1
+        Dim row As Integer = -1
         Dim multiplesessions As Boolean
         Dim tScore As Integer
         Dim tMark As Integer
@@ -191,7 +187,7 @@ Public Class FormLogResults
             ' until it reaches UBound(plog).
             x = 1
         End If
-        Dim extraheight As Boolean = False
+        Dim finished As Boolean = False
 
         'reset list view
         '---------------
@@ -225,8 +221,8 @@ RefreshCont:
         RichTextBoxTest.SelectionFont = Label3.Font
         RichTextBoxTest.AppendText("Drug Calculations Test Results" + vbCrLf)
         RichTextBoxTest.AppendText("Test Name:" + plog(x).TestName + vbCrLf)
-        RichTextBoxTest.AppendText("Test completed: " + CStr(plog(x).dateandtime.Date.ToLongDateString) + " " + plog(x).dateandtime.ToShortTimeString + vbCrLf)
-        K = 0
+        RichTextBoxTest.AppendText("Test completed: " + plog(x).dateandtime.Date.ToLongDateString + " " + plog(x).dateandtime.ToShortTimeString + vbCrLf)
+        gap = 0
         labellog1.Text = plog(x).LoginField1
         labellog2.Text = plog(x).LoginField2
         labellog3.Text = plog(x).LoginField3
@@ -234,12 +230,12 @@ RefreshCont:
         LabelTextLog2.Text = plog(x).LoginText2
         LabelTextLog3.Text = plog(x).LoginText3
         ' Gap in pixels between a caption and its value, doubled between pairs.
-        K = 10
-        LabelTextLog1.Left = labellog1.Width + labellog1.Left + K
-        labellog2.Left = LabelTextLog1.Width + LabelTextLog1.Left + K + K
-        LabelTextLog2.Left = labellog2.Width + labellog2.Left + K
-        labellog3.Left = LabelTextLog2.Width + LabelTextLog2.Left + K + K
-        LabelTextLog3.Left = labellog3.Width + labellog3.Left + K
+        gap = 10
+        LabelTextLog1.Left = labellog1.Width + labellog1.Left + gap
+        labellog2.Left = LabelTextLog1.Width + LabelTextLog1.Left + gap + gap
+        LabelTextLog2.Left = labellog2.Width + labellog2.Left + gap
+        labellog3.Left = LabelTextLog2.Width + LabelTextLog2.Left + gap + gap
+        LabelTextLog3.Left = labellog3.Width + labellog3.Left + gap
 
 
         userinfo = False
@@ -275,11 +271,11 @@ RefreshCont:
         If message <> "" Then
             message = "User details: " & message & vbCrLf + vbCrLf
         End If
-        K = 15
+        gap = 15
 
-        ' userinfo = results means at least one login field is set. The user row is only shown for
+        ' userinfo = True means at least one login field is set. The user row is only shown for
         ' a single session.
-        If multiplesessions = False And userinfo = results Then
+        If multiplesessions = False And userinfo = True Then
             PanelSummary.Height = 69
             Summary.Height = 69
             PanelSummaryResults.Visible = True
@@ -311,46 +307,46 @@ RefreshCont:
         For i = 1 To plog(x).TotalNumberofQuestions
             'grid
             '-----
-            missedout = missedout + 1
-            If multiplesessions = results Then
+            row = row + 1
+            If multiplesessions = True Then
                 ListView1.Items.Add(x)
-                If plog(x).Correct(i) = results Then
-                    ListView1.Items(missedout).Checked = True
+                If plog(x).Correct(i) = True Then
+                    ListView1.Items(row).Checked = True
                 End If
-                ListView1.Items(missedout).SubItems.Add(i)
+                ListView1.Items(row).SubItems.Add(i)
             Else
                 ListView1.Items.Add(i)
-                If plog(x).Correct(i) = results Then
+                If plog(x).Correct(i) = True Then
                     ListView1.Items(i - 1).Checked = True
                 End If
 
             End If
 
-            total = plog(x).Question(i)
+            questiontext = plog(x).Question(i)
             ' Line breaks are flattened so each question fits on one grid row.
-            total = total.Replace(vbCrLf, " ")
-            ListView1.Items(missedout).SubItems.Add(total)
-            ListView1.Items(missedout).SubItems.Add(plog(x).CorrectAnswer(i))
+            questiontext = questiontext.Replace(vbCrLf, " ")
+            ListView1.Items(row).SubItems.Add(questiontext)
+            ListView1.Items(row).SubItems.Add(plog(x).CorrectAnswer(i))
             ' The default indexed member holds the given answer.
-            ListView1.Items(missedout).SubItems.Add(plog(x)(i))
+            ListView1.Items(row).SubItems.Add(plog(x)(i))
 
             'text results
             RichTextBoxTest.SelectionHangingIndent = 30
 
 
-            total = plog(x).Question(i)
-            total = total.Replace(vbCrLf, " ")
+            questiontext = plog(x).Question(i)
+            questiontext = questiontext.Replace(vbCrLf, " ")
 
             If CheckBoxShowQuestion.Checked = False Then
-                total = ""
+                questiontext = ""
             End If
 
 
             ' The number is kept even when the question text is hidden.
-            message = Format(i, "##") & ". " & total
+            message = Format(i, "##") & ". " & questiontext
 
 
-            If plog(x).Correct(i) = results Then
+            If plog(x).Correct(i) = True Then
                 RichTextBoxTest.SelectionColor = Color.Black
             Else
                 RichTextBoxTest.SelectionColor = Color.Red
@@ -358,9 +354,9 @@ RefreshCont:
 
 
             ' With both boxes unticked, no line is written for the question.
-            If CheckBoxShowQuestion.Checked = results Or CheckBoxShowAnswer.Checked = results Then
+            If CheckBoxShowQuestion.Checked = True Or CheckBoxShowAnswer.Checked = True Then
                 RichTextBoxTest.AppendText(message)
-                If CheckBoxShowAnswer.Checked = results Then
+                If CheckBoxShowAnswer.Checked = True Then
                     RichTextBoxTest.SelectionColor = Color.Blue
                     RichTextBoxTest.AppendText(" - " & plog(x)(i) & " (" & plog(x).CorrectAnswer(i) & ")")
                 End If
@@ -369,17 +365,17 @@ RefreshCont:
         Next
         RichTextBoxTest.AppendText(vbCrLf)
         ' A single session always ends after one pass; All mode stops after the last session.
-        If multiplesessions = results Then
+        If multiplesessions = True Then
             If x = UBound(plog) Then
-                extraheight = True
+                finished = True
             Else
                 x = x + 1
 
             End If
         Else
-            extraheight = True
+            finished = True
         End If
-        If extraheight <> results Then 'loop here
+        If finished <> True Then 'loop here
             GoTo RefreshCont
         End If
     End Sub
@@ -582,7 +578,6 @@ RefreshCont:
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        Dim files As Boolean = True
         ' Display open dialog 
 
         Dim oFile As New System.Windows.Forms.OpenFileDialog()
@@ -599,7 +594,7 @@ RefreshCont:
 
 
             ' plog is replaced only when loadlog reports success; mlog is left alone.
-            If loadlog(oFile.FileName, templog) = files Then
+            If loadlog(oFile.FileName, templog) = True Then
                 plog = templog
                 If UBound(plog) > 0 Then
                     RefreshLog()

@@ -127,9 +127,8 @@ Public Class FormQuestionTemplate1
 
     Private Sub GenerateQuestion()
         Dim qaflag As Boolean = False
-        Dim foo As Double
+        Dim picture As Double
         Dim i As Integer
-        Dim j As Integer
         Dim name As String = ""
 
         If HangMan = True Then
@@ -212,8 +211,7 @@ Public Class FormQuestionTemplate1
 
                         name &= "24hr Clock - " & QD(QType).LevelDescription(i)
                     Else
-                        j = 0
-                        CurrentQuestion = GenerateTwentyForHourConversion(j)
+                        CurrentQuestion = GenerateTwentyForHourConversion(0)
                         lblQuestion.Text = CurrentQuestion.text
 
                         name &= "Twenty Four Hour Clock"
@@ -288,11 +286,11 @@ Public Class FormQuestionTemplate1
                             ' NumberOfImages, until one holds a positive picture number. After 10
                             ' misses, -1 selects the default picture.
                             Do
-                                foo = QD(QType)(CInt(Int(Rnd(1) * QD(QType).NumberOfImages + 1)))
+                                picture = QD(QType)(CInt(Int(Rnd(1) * QD(QType).NumberOfImages + 1)))
                                 exloop += 1
-                            Loop Until foo > 0 Or exloop = 10
-                            If exloop = 10 Then foo = -1
-                            CurrentQuestion.SystemPicture = foo
+                            Loop Until picture > 0 Or exloop = 10
+                            If exloop = 10 Then picture = -1
+                            CurrentQuestion.SystemPicture = picture
                         End If
 
                 End Select
@@ -639,7 +637,7 @@ endit:
 
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculator.Click
+    Private Sub ButtonCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculator.Click
         Dim notfound As Boolean = True
         Try
             ' Reuses a calculator already started by its process ID. AppActivate throws if that
@@ -772,7 +770,7 @@ endit:
 
     End Sub
 
-    Private Sub Answer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAnswer.KeyPress
+    Private Sub txtAnswer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAnswer.KeyPress
         ' Character code 13 is Enter, which submits the answer like the check button.
         If Asc(e.KeyChar) = 13 Then checkanswer()
     End Sub
