@@ -653,7 +653,7 @@ Public Class FormDatabases
             AbbreviationSelected = -1
             Exit Sub
         End If
-        QuickSortAbbreviations(DBAbbreviations)
+        SortAbbreviations(DBAbbreviations)
         For x = 1 To UBValue
             ListBoxAbbreviation.Items.Add(DBAbbreviations(x).name & " - " & DBAbbreviations(x).Definition)
         Next x
@@ -674,7 +674,7 @@ Public Class FormDatabases
             Exit Sub
         End If
         ListBoxDrug.Items.Clear()
-        quicksortDrug(DBDrug)
+        SortDrugs(DBDrug)
         Dim x
         Dim strength As New metricNo(0, "m", "g", 1)
         Dim volume As New metricNo(0, "m", "g", 1)
@@ -733,7 +733,7 @@ Public Class FormDatabases
             Exit Sub
         End If
         ListBoxIVFluids.Items.Clear()
-        quicksortIV(DBIVFluids)
+        SortIVFluids(DBIVFluids)
 
         For x = 1 To UBValue
             ListBoxIVFluids.Items.Add(DBIVFluids(x).name)

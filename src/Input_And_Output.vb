@@ -491,7 +491,7 @@ Module Input_And_Output
             MsgBox("I am sorry I could not save the test (" & part & "): " & Err.Description)
         End Try
     End Sub
-    Sub quicksortIV(ByVal array() As IVFluid)
+    Sub SortIVFluids(ByVal array() As IVFluid)
         Dim holder As New IVFluid("", "", "", "", "", "", "", False, False, False, False)
         Dim t As Integer
         Dim f As Integer
@@ -510,7 +510,7 @@ Module Input_And_Output
             Next t
         Next f
     End Sub
-    Sub QuickSortAbbreviations(ByVal array() As Abbreviation)
+    Sub SortAbbreviations(ByVal array() As Abbreviation)
         Dim holder As New Abbreviation
         Dim t As Integer
         Dim f As Integer
@@ -529,7 +529,7 @@ Module Input_And_Output
             Next t
         Next f
     End Sub
-    Sub quicksortDrug(ByVal array() As Drug)
+    Sub SortDrugs(ByVal array() As Drug)
         Dim holder As New Drug
         Dim t As Integer
         Dim f As Integer
