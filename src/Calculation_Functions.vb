@@ -1668,7 +1668,7 @@ Module Calculation_Functions
     ''' and level 3 the 24 hour time after an interval; level 0 picks one of them. Every accepted
     ''' spelling goes into answers, and the numeric answer is the time as HHmm (for example 1430).
     ''' </summary>
-    Public Function GenerateTwentyForHourConversion(ByVal level As Integer) As question
+    Public Function GenerateTwentyFourHourConversion(ByVal level As Integer) As question
         Dim q As question
         Dim tc As TimeClock
         Dim spellings() As String

@@ -200,18 +200,18 @@ Public Class FormQuestionTemplate1
 
                 Case questiontype.Clock
                     If specificlevel > 0 Then
-                        CurrentQuestion = GenerateTwentyForHourConversion(specificlevel)
+                        CurrentQuestion = GenerateTwentyFourHourConversion(specificlevel)
                         lblQuestion.Text = CurrentQuestion.text
                         name &= "24hr Clock - " & QD(QType).LevelDescription(specificlevel)
                     ElseIf DCoptions.Steps = True And RandomQuestion = False Then
                         i = steptest()
 
-                        CurrentQuestion = GenerateTwentyForHourConversion(i)
+                        CurrentQuestion = GenerateTwentyFourHourConversion(i)
                         lblQuestion.Text = CurrentQuestion.text
 
                         name &= "24hr Clock - " & QD(QType).LevelDescription(i)
                     Else
-                        CurrentQuestion = GenerateTwentyForHourConversion(0)
+                        CurrentQuestion = GenerateTwentyFourHourConversion(0)
                         lblQuestion.Text = CurrentQuestion.text
 
                         name &= "Twenty Four Hour Clock"

@@ -245,7 +245,7 @@ Partial Public Class FormTestCreator
             Case questiontype.Abbreviations
                 CreateQuestion = GenerateAbbreviation(iqChild)
             Case questiontype.Clock
-                CreateQuestion = GenerateTwentyForHourConversion(iqChild)
+                CreateQuestion = GenerateTwentyFourHourConversion(iqChild)
             Case questiontype.Conversions
                 CreateQuestion = GenerateConversion()
             Case questiontype.BMI

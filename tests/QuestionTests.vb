@@ -99,11 +99,11 @@ Public Class QuestionTests
     <Fact>
     Public Sub ClockLevelsAskEachWayAndAcceptTheirSpellings()
         InitialiseProgram()
-        Dim q1 As question = GenerateTwentyForHourConversion(1)
+        Dim q1 As question = GenerateTwentyFourHourConversion(1)
         Assert.Equal(q1.answer, CDbl(q1.answers(2)))
-        Dim q2 As question = GenerateTwentyForHourConversion(2)
+        Dim q2 As question = GenerateTwentyFourHourConversion(2)
         Assert.Equal(11, q2.NoOfAnswers)
-        Dim q3 As question = GenerateTwentyForHourConversion(3)
+        Dim q3 As question = GenerateTwentyFourHourConversion(3)
         Assert.Equal(12, q3.NoOfAnswers)
         Assert.Equal(q3.answer, CDbl(q3.answers(2)))
         For Each q As question In New question() {q1, q2, q3}
@@ -118,7 +118,7 @@ Public Class QuestionTests
         Dim f As FormQuestionTemplate1 = StartTest(2)
         Try
             For Each unit As String In New String() {" hours", " h"}
-                CurrentQuestion = GenerateTwentyForHourConversion(3)
+                CurrentQuestion = GenerateTwentyFourHourConversion(3)
                 Answer(f, CurrentQuestion.answers(2) & unit)
             Next
             Assert.Equal("True", Score.Correct(1))
