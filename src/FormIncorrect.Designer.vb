@@ -23,7 +23,7 @@ Partial Class FormIncorrect
     Friend WithEvents ButtonYes As System.Windows.Forms.Button
     Friend WithEvents ButtonNo As System.Windows.Forms.Button
     Friend WithEvents PanelYesNo As System.Windows.Forms.Panel
-    Friend WithEvents LabelPromt As System.Windows.Forms.Label
+    Friend WithEvents LabelPrompt As System.Windows.Forms.Label
     Friend WithEvents CheckBoxDontShowAgain As System.Windows.Forms.CheckBox
 
     Private Sub InitializeComponent()
@@ -32,7 +32,7 @@ Partial Class FormIncorrect
         Me.ButtonYes = New System.Windows.Forms.Button
         Me.ButtonNo = New System.Windows.Forms.Button
         Me.PanelYesNo = New System.Windows.Forms.Panel
-        Me.LabelPromt = New System.Windows.Forms.Label
+        Me.LabelPrompt = New System.Windows.Forms.Label
         Me.CheckBoxDontShowAgain = New System.Windows.Forms.CheckBox
         Me.SuspendLayout()
         '
@@ -77,15 +77,15 @@ Partial Class FormIncorrect
         Me.PanelYesNo.Size = New System.Drawing.Size(192, 24)
         Me.PanelYesNo.TabIndex = 44
         '
-        'LabelPromt
+        'LabelPrompt
         '
-        Me.LabelPromt.BackColor = System.Drawing.Color.Transparent
-        Me.LabelPromt.Location = New System.Drawing.Point(16, 16)
-        Me.LabelPromt.Name = "LabelPromt"
-        Me.LabelPromt.Size = New System.Drawing.Size(256, 80)
-        Me.LabelPromt.TabIndex = 45
-        Me.LabelPromt.Text = "You answered:"
-        Me.LabelPromt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelPrompt.BackColor = System.Drawing.Color.Transparent
+        Me.LabelPrompt.Location = New System.Drawing.Point(16, 16)
+        Me.LabelPrompt.Name = "LabelPrompt"
+        Me.LabelPrompt.Size = New System.Drawing.Size(256, 80)
+        Me.LabelPrompt.TabIndex = 45
+        Me.LabelPrompt.Text = "You answered:"
+        Me.LabelPrompt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'CheckBoxDontShowAgain
         '
@@ -100,7 +100,7 @@ Partial Class FormIncorrect
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(280, 232)
         Me.Controls.Add(Me.CheckBoxDontShowAgain)
-        Me.Controls.Add(Me.LabelPromt)
+        Me.Controls.Add(Me.LabelPrompt)
         Me.Controls.Add(Me.ButtonOK)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.PanelYesNo)

@@ -14,12 +14,12 @@ Public Class FormIncorrect
 
         ' An empty answer means the question was skipped.
         If IncorrectQ.yourAnswer = "" Then
-            LabelPromt.Text = "You did not answer this question."
+            LabelPrompt.Text = "You did not answer this question."
         Else
-            LabelPromt.Text = "You answered: " & IncorrectQ.yourAnswer
+            LabelPrompt.Text = "You answered: " & IncorrectQ.yourAnswer
         End If
 
-        LabelPromt.Text &= vbCrLf & "The correct answer was " & IncorrectQ.actualAnswer
+        LabelPrompt.Text &= vbCrLf & "The correct answer was " & IncorrectQ.actualAnswer
 
         ' On entry ShowHelp says whether the solution may be offered; it is then cleared, so only
         ' the Yes button sets it for the caller to read after closing.
@@ -28,7 +28,7 @@ Public Class FormIncorrect
             Me.PanelYesNo.Visible = True
             Me.CheckBox1.Visible = True
             Me.ButtonOK.Visible = False
-            LabelPromt.Text &= vbCrLf & "Would you like to see the solution?"
+            LabelPrompt.Text &= vbCrLf & "Would you like to see the solution?"
         Else
             Me.CheckBox1.Visible = False
             Me.PanelYesNo.Visible = False
@@ -80,7 +80,7 @@ Public Class FormIncorrect
         End If
     End Sub
 
-    Private Sub LabelPromt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelPromt.Click
+    Private Sub LabelPromt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelPrompt.Click
 
     End Sub
 End Class
