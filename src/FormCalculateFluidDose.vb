@@ -118,7 +118,7 @@ Public Class FormCalculateFluidDose
 
         d = New CalculateFluidDose(DrugDoseRequired, drugdoseonhand, drugvolumeonhand, "", "")
 
-        txtanswer.text = d.Metricvalue.longValue
+        txtAnswer.Text = d.Metricvalue.longValue
 
         help = d.help
         help1 = d.help1

@@ -27,7 +27,7 @@ Module Input_And_Output
 
         Try
             'UNDERSTANDING A STREAM. A STREAM IS A DATA BITE This must be treated in a sequential way
-            If filename = "" Then filename = DCOPtions.FileName_Drugs
+            If filename = "" Then filename = DCoptions.FileName_Drugs
             fs = File.OpenRead(pathroot & filename)
             'Create New BinaryFOrmatter
             Dim formatter As New BinaryFormatter
@@ -86,7 +86,7 @@ Module Input_And_Output
         End Try
     End Sub
     Function SaveDrug(ByVal fileName As String)
-        If fileName = "" Then fileName = DCOPtions.FileName_Drugs
+        If fileName = "" Then fileName = DCoptions.FileName_Drugs
         Try
 
             Dim n As Integer = UBound(DBDrug)
@@ -116,7 +116,7 @@ Module Input_And_Output
     End Function
     Sub loadAbbreviations(ByVal filename As String)
         Dim pathroot As String
-        If filename = "" Then filename = DCOPtions.FileName_Abbreviations
+        If filename = "" Then filename = DCoptions.FileName_Abbreviations
         pathroot = Input_And_Output.pathroot(Application.ExecutablePath) & "/"
         Dim f
         Try
@@ -141,7 +141,7 @@ Module Input_And_Output
         End Try
     End Sub
     Sub SaveAbbreviations(ByVal filename As String)
-        If filename = "" Then filename = DCOPtions.FileName_Abbreviations
+        If filename = "" Then filename = DCoptions.FileName_Abbreviations
         Try
             Dim count As Integer = UBound(DBAbbreviations)
             Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & filename)
@@ -165,7 +165,7 @@ Module Input_And_Output
     End Sub
     Sub loadIVFluids(ByVal filename As String)
         Dim pathroot As String
-        If filename = "" Then filename = DCOPtions.FileName_IVFluids
+        If filename = "" Then filename = DCoptions.FileName_IVFluids
 
         pathroot = Input_And_Output.pathroot(Application.ExecutablePath) & "/"
         Dim f
@@ -190,7 +190,7 @@ Module Input_And_Output
         End Try
     End Sub
     Function SaveIVFluids(ByVal fileName As String)
-        If fileName = "" Then fileName = DCOPtions.FileName_IVFluids
+        If fileName = "" Then fileName = DCoptions.FileName_IVFluids
         Try
             Dim count As Integer = UBound(DBIVFluids)
             Dim fs As Stream = System.IO.File.Create(pathroot(Application.ExecutablePath) & "/" & fileName)
@@ -575,9 +575,9 @@ Module Input_And_Output
             Next
         Catch
         End Try
-        If DCOPtions.AlternativeDirectory <> "" Then
+        If DCoptions.AlternativeDirectory <> "" Then
             Try
-                files = Directory.GetFiles(DCOPtions.AlternativeDirectory, "*.dct")
+                files = Directory.GetFiles(DCoptions.AlternativeDirectory, "*.dct")
                 For Each testname In files
                     item = New questtypeEx
                     If LoadQType(testname, item) Then
