@@ -1,3 +1,4 @@
+Imports Microsoft.Win32
 Imports System.Drawing.Printing
 
 Partial Public Class FormTestCreator
